@@ -1,0 +1,67 @@
+Partial Class FMMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents FLEETWATCHCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SUPPLYWATCHCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ERSTELLLTWERTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ERSTELLTWANNTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GEAENDERTWANNTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents GEAENDERTWERTextBox1 As System.Windows.Forms.TextBox
+
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FILTERTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents cmbMandanten As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Private WithEvents rptViewerBestellungen As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents tsbtnChangelog As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TBCHANGE_LOG_GERAETBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TBCHANGE_LOG_GERAETTableAdapter As BRAMEVIO.MyDatasetTableAdapters.TBCHANGE_LOG_GERAETTableAdapter
+    Friend WithEvents VWSUPPLIES_GERAETBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem8 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem8 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbtnSuppliesSetStatusOnHold As System.Windows.Forms.ToolStripButton
+    Friend WithEvents VWSUPPLIES_AKTUELLDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents VWSUPPLIES_AKTUELLDataGridViewSupplyID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn38 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn39 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn40 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn41 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn42 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn44 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn50 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn49 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VWSUPPLIES_AKTUELLDataGridViewOnHold As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn51 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn45 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn46 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn47 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ViewSUPPLY_STATUS_VERFOLGUNGBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ViewSUPPLY_STATUS_VERFOLGUNGTableAdapter As BRAMEVIO.MyDatasetTableAdapters.ViewSUPPLY_STATUS_VERFOLGUNGTableAdapter
+    Friend WithEvents SplitContainerSupplies As System.Windows.Forms.SplitContainer
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents BindingNavigator2 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem9 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem9 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MeldedatumDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StatusDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MarkerDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ErfasstWannDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BindingNavigator3 As System.Windows.Forms.BindingNavigator
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmImport_Report
+    Inherits System.Windows.Forms.Form
+
+End Class
