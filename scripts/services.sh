@@ -1,9 +1,63 @@
 #!/usr/bin/env bash
-# Starts (or stops) what the programs and tests need on this machine.
+# Starts or stops what the programs and tests need on this machine, all on loopback:
+#   MariaDB (data in .data/mariadb, port $MARIADB_PORT, default 3306) with the schema
+#   003_BRAMEVIO/Database/MC2_SUPPLYWATCH.sql, and the SQL Server stand-in stubs/SqlServer
+#   (port $SQL_PORT, default 1433).
+#   scripts/services.sh start          start what is not running; load the schema if it is not loaded
+#   scripts/services.sh start --fresh  the same, and load the schema again (drops the data)
+#   scripts/services.sh stop
 set -uo pipefail
 cd "$(dirname "$0")/.."
+root=$(pwd)
+data="$root/.data"
+MARIADB_PORT=${MARIADB_PORT:-3306}
+SQL_PORT=${SQL_PORT:-1433}
+sock="$data/mariadb.sock"
+schema="$root/003_BRAMEVIO/Database/MC2_SUPPLYWATCH.sql"
+standin="$root/stubs/SqlServer/bin/Debug/net48/SqlServer.exe"
+sql() { mariadb --protocol=socket --socket="$sock" -u root "$@"; }
+
+port_open() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
+wait_port() { for _ in $(seq 1 150); do port_open "$1" && return 0; sleep 0.2; done; echo "port $1 did not open" >&2; return 1; }
+stop_pid() { [ -f "$1" ] && kill "$(cat "$1")" 2>/dev/null; rm -f "$1"; }
+
+start_mariadb() {
+    mkdir -p "$data"
+    if [ -S "$sock" ] && sql -e "SELECT 1" >/dev/null 2>&1; then return 0; fi
+    if [ ! -d "$data/mariadb/mysql" ]; then
+        mariadb-install-db --no-defaults --user="$(id -un)" --datadir="$data/mariadb" \
+            --auth-root-authentication-method=normal >"$data/mariadb-install.log" 2>&1 || { cat "$data/mariadb-install.log"; return 1; }
+    fi
+    mariadbd --no-defaults --user="$(id -un)" --datadir="$data/mariadb" --socket="$sock" \
+        --port="$MARIADB_PORT" --bind-address=127.0.0.1 --pid-file="$data/mariadb.pid" \
+        --skip-name-resolve --lower-case-table-names=0 >"$data/mariadb.log" 2>&1 &
+    wait_port "$MARIADB_PORT" || { cat "$data/mariadb.log"; return 1; }
+    sql -e "CREATE USER IF NOT EXISTS 'sa'@'127.0.0.1' IDENTIFIED BY 'standin'; GRANT ALL ON *.* TO 'sa'@'127.0.0.1';"
+}
+
+load_schema() {
+    if [ "$1" = yes ] || ! sql -e "USE MC2_SUPPLYWATCH" >/dev/null 2>&1; then
+        [ -f "$schema" ] || return 0
+        sql < "$schema" || { echo "loading $schema failed" >&2; return 1; }
+    fi
+}
+
+start_standin() {
+    [ -f "$schema" ] || return 0   # nothing to serve before the schema exists
+    port_open "$SQL_PORT" && return 0
+    [ -f "$standin" ] || { echo "$standin is not built" >&2; return 1; }
+    MARIADB_PORT=$MARIADB_PORT SQL_PORT=$SQL_PORT nohup mono "$standin" >"$data/sqlserver.log" 2>&1 &
+    echo $! >"$data/sqlserver.pid"
+    wait_port "$SQL_PORT" || { cat "$data/sqlserver.log"; return 1; }
+}
+
 case "${1:-start}" in
-  start) ;;
-  stop) ;;
-  *) echo "usage: $0 start|stop"; exit 2 ;;
+  start)
+    fresh=no; [ "${2:-}" = "--fresh" ] && fresh=yes
+    start_mariadb && load_schema $fresh && start_standin ;;
+  stop)
+    stop_pid "$data/sqlserver.pid"
+    [ -f "$data/mariadb.pid" ] && kill "$(cat "$data/mariadb.pid")" 2>/dev/null
+    rm -f "$data/mariadb.pid"; true ;;
+  *) echo "usage: $0 start [--fresh] | stop"; exit 2 ;;
 esac

@@ -4,7 +4,7 @@
 set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build SupplyMonitor.sln -c Debug -nologo -v q || exit 1
-scripts/services.sh start || exit 1
+scripts/services.sh start --fresh || exit 1
 export MONO_IOMAP=all
 results=$(mktemp -d)
 status=0
