@@ -259,7 +259,7 @@ Partial Public Class FMMain
                                                 ' and the remainder must convert to Integer.
                                                 S_ID = OrderID.Replace("#2", "")
                                                 Dim SQLgetBB As String = String.Format("SELECT ISNULL(MAX(GUID), 0) FROM TBSUPPLY_BESTELLUNG WHERE (SUPPLY_ID = {0})", S_ID)
-                                                BestellGUID = Execute_Scalar(SQLgetBB, True)
+                                                BestellGUID = ClassDatabase.Execute_Scalar(SQLgetBB, True)
                                             Else
                                                 If OrderID.StartsWith("#1") = True Then
                                                     BestellGUID = OrderID.Replace("#1", "")
@@ -293,7 +293,7 @@ Partial Public Class FMMain
                                                         ' Single quotes are doubled so the values stay valid
                                                         ' SQL string literals.
                                                         SQLUpdGUID = String.Format("UPDATE TBSUPPLY_BESTELLUNG SET BESTELLNR = '{0}', FILE_ORDER_CONFIRM = '{1}' WHERE GUID = {2}", CStr(Device).Replace("'", "''"), File.Name.Replace("'", "''"), BestellGUID)
-                                                        If Execute_non_Query(SQLUpdGUID, True) = True Then
+                                                        If ClassDatabase.Execute_non_Query(SQLUpdGUID, True) = True Then
                                                             Anzahl_Bestellungen += 1
                                                         End If
                                                     Catch ex As Exception

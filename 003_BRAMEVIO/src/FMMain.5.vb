@@ -222,7 +222,7 @@ Partial Public Class FMMain
     End Sub
 
 
-    Private Sub btnsetBestellt_Click(sender As Object, e As EventArgs)
+    Private Sub btnsetBestellt_Click(sender As Object, e As EventArgs) Handles btnsetBestellt.Click
         If VWSUPPLIES_2_ORDERBindingSource.Count > 0 Then
 
             Try
@@ -312,7 +312,7 @@ Partial Public Class FMMain
                     Dim markt As String = CType(DGTBWH_Markt_Bestellungen.CurrentCell.Value, String)
 
                     If chkbDatumfilterOrder.Checked = True Then
-                        TBSUPPLY_BESTELLUNGViewTableAdapter.FillBy_DatumMArkt(MyDataset.VWSUPPLY_BESTELLUNG_FRONTEND, markt, dtpOrder_von.Value, dtpOrder_bis.Value)
+                        TBSUPPLY_BESTELLUNGViewTableAdapter.FillBy_DatumMArkt(MyDataset.VWSUPPLY_BESTELLUNG_FRONTEND, dtpOrder_von.Value, dtpOrder_bis.Value, markt)
                     Else
                         TBSUPPLY_BESTELLUNGViewTableAdapter.Fill_ByMarkt(MyDataset.VWSUPPLY_BESTELLUNG_FRONTEND, markt)
                     End If

@@ -15,7 +15,7 @@ Partial Public Class FMMain
     ''' Marks the focused supply as ordered and then reloads the supplies of the device focused in
     ''' GridViewGeraete.
     ''' </summary>
-    Private Sub tsbtnChangebestellt_Click(sender As Object, e As EventArgs)
+    Private Sub tsbtnChangebestellt_Click(sender As Object, e As EventArgs) Handles tsbtnChangebestellt.Click
         Try
             Cursor = Cursors.WaitCursor
             ' With no current row this throws, and the outer Catch reports it.
@@ -186,11 +186,11 @@ Partial Public Class FMMain
         Dim sFILENAME = ClassHelper.GetSelectionGridName("GridViewProduktVertrag")
         Me.GridControlProduktVertrag.MainView.SaveLayoutToXml(sFILENAME)
     End Sub
-    Private Sub ToolStripButton16_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton16_Click(sender As Object, e As EventArgs) Handles ToolStripButton16.Click
         Load_Bestellung_Gesendet()
     End Sub
 
-    Private Sub tsbtn_setBack2Besterford_Click(sender As Object, e As EventArgs)
+    Private Sub tsbtn_setBack2Besterford_Click(sender As Object, e As EventArgs) Handles tsbtn_setBack2Besterford.Click
         Try
             If GridViewBestellungen_Gesendet.RowCount > 0 Then
                 Dim sSQL As String
@@ -247,11 +247,11 @@ Partial Public Class FMMain
         End Try
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Process.Start(Application.UserAppDataPath)
     End Sub
 
-    Private Sub ToolStripButton38_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton38_Click(sender As Object, e As EventArgs) Handles tsbtnSet2BestelltManually.Click
         ' MessageBox.Show returns a DialogResult, which is compared here with MsgBoxResult. Both
         ' enums give No the value 7 and Yes the value 6, so the comparison holds.
         Dim res As MsgBoxResult = MessageBox.Show("Wirklich manuell auf BESTELLT setzen?", "Bestätigung::", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -293,7 +293,7 @@ Partial Public Class FMMain
         End Try
     End Sub
 
-    Private Sub GridViewBestellUebersicht_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs)
+    Private Sub GridViewBestellUebersicht_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridViewBestellUebersicht.RowUpdated
         Try
             ' Guards against edits fired while the form is still loading.
             If Not FormLoaded Then Return
@@ -322,7 +322,7 @@ Partial Public Class FMMain
 
     End Sub
 
-    Private Sub ToolStripButton37_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton37_Click(sender As Object, e As EventArgs) Handles ToolStripButton37.Click
         Dim SDSaveFileDialog As New SaveFileDialog()
         SDSaveFileDialog.Filter = "Excel (*.xls)|*.xls|Excel (*.xlsx)|*.xlsx"
         SDSaveFileDialog.Title = "Export to Excel:"
@@ -348,13 +348,15 @@ Partial Public Class FMMain
     ''' <summary>
     ''' Column moves go through the same routine, but nothing reloads unless the device ID changes.
     ''' </summary>
-    Private Sub GridViewGeraete_FocusedColumnChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedColumnChangedEventArgs)
+    Private Sub GridViewGeraete_FocusedColumnChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedColumnChangedEventArgs) Handles GridViewGeraete.FocusedColumnChanged
         ROWCOL_Change_Geraet()
     End Sub
 
-    Private Sub GridViewGeraete_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    Private Sub GridViewGeraete_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridViewGeraete.FocusedRowChanged
         ROWCOL_Change_Geraet()
     End Sub
+
+    Dim CURRENT_GERAETE_ID As Integer
 
     Public Sub ROWCOL_Change_Geraet()
         If Not FormLoaded Then Return
