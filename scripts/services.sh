@@ -2,7 +2,8 @@
 # Starts or stops what the programs and tests need on this machine, all on loopback:
 #   MariaDB (data in .data/mariadb, port $MARIADB_PORT, default 3306) with the schema
 #   003_BRAMEVIO/Database/MC2_SUPPLYWATCH.sql, and the SQL Server stand-in stubs/SqlServer
-#   (port $SQL_PORT, default 1433).
+#   (port $SQL_PORT, default 1433), and an SMTP server for the mail exporter (Debian's python3-aiosmtpd,
+#   port $SMTP_PORT, default 2525) that stores every mail it receives in the Maildir .data/mail.
 #   scripts/services.sh start          start what is not running; load the schema if it is not loaded
 #   scripts/services.sh start --fresh  the same, and load the schema again (drops the data)
 #   scripts/services.sh stop
@@ -12,6 +13,7 @@ root=$(pwd)
 data="$root/.data"
 MARIADB_PORT=${MARIADB_PORT:-3306}
 SQL_PORT=${SQL_PORT:-1433}
+SMTP_PORT=${SMTP_PORT:-2525}
 sock="$data/mariadb.sock"
 schema="$root/003_BRAMEVIO/Database/MC2_SUPPLYWATCH.sql"
 standin="$root/stubs/SqlServer/bin/Debug/net48/SqlServer.exe"
@@ -51,12 +53,22 @@ start_standin() {
     wait_port "$SQL_PORT" || { cat "$data/sqlserver.log"; return 1; }
 }
 
+start_smtp() {
+    port_open "$SMTP_PORT" && return 0
+    # aiosmtpd makes the Maildir (new/, cur/, tmp/) itself when the folder does not exist yet
+    nohup /usr/bin/python3 -m aiosmtpd -n -l "127.0.0.1:$SMTP_PORT" -c aiosmtpd.handlers.Mailbox "$data/mail" \
+        >"$data/smtp.log" 2>&1 &
+    echo $! >"$data/smtp.pid"
+    wait_port "$SMTP_PORT" || { cat "$data/smtp.log"; return 1; }
+}
+
 case "${1:-start}" in
   start)
     fresh=no; [ "${2:-}" = "--fresh" ] && fresh=yes
-    start_mariadb && load_schema $fresh && start_standin ;;
+    start_mariadb && load_schema $fresh && start_standin && start_smtp ;;
   stop)
     stop_pid "$data/sqlserver.pid"
+    stop_pid "$data/smtp.pid"
     [ -f "$data/mariadb.pid" ] && kill "$(cat "$data/mariadb.pid")" 2>/dev/null
     rm -f "$data/mariadb.pid"; true ;;
   *) echo "usage: $0 start [--fresh] | stop"; exit 2 ;;

@@ -322,7 +322,7 @@ Public Class ClassBWProfilExport
             If Not IsSaved Then
                 If Not _profilname Is Nothing And Not _originalProfilname Is Nothing Then
                     Dim xmlDocument As New Xml.XmlDocument
-                    xmlDocument.Load(My.Settings.conFile_Reporting)
+                    xmlDocument.Load(ClassBWProfileExport.xmlConfigFile)
                     Dim xmlElement As Xml.XmlElement = Nothing
                     For Each profilNode As Xml.XmlElement In xmlDocument.SelectNodes("//Settings/Profile/Profil")
                         If profilNode.GetAttribute("profilname") = _originalProfilname Then
@@ -356,7 +356,7 @@ Public Class ClassBWProfilExport
                     xmlElement.Attributes("emailbest").Value = _emailbest
                     xmlElement.Attributes("lastExport").Value = _lastExport
 
-                    xmlDocument.Save(My.Settings.conFile_Reporting)
+                    xmlDocument.Save(ClassBWProfileExport.xmlConfigFile)
 
                     _saved = True
                     If mitMeldung Then

@@ -49,6 +49,7 @@ Partial Public Class FMMain
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ClassLogger.Init("", "BRAMEVIO")
             tscmbaktiv.SelectedIndex = 0
 
             ' Each address overwrites the label text, so only the last entry of AddressList stays
