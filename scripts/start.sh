@@ -10,6 +10,12 @@ case "${1:-}" in
 esac
 dotnet build SupplyMonitor.sln -c Debug -nologo -v q || exit 1
 scripts/services.sh start || exit 1
+# the program's own settings point at the local SQL Server stand-in (see scripts/settings.py)
+cs="Data Source=127.0.0.1,${SQL_PORT:-1433};Initial Catalog=MC2_SUPPLYWATCH;User ID=sa;Password=standin"
+case "$1" in
+  bramevio) python3 scripts/settings.py "$exe" BRAMEVIO.My.MySettings \
+                "user:ConfigConnectionString=$cs" "app:BRAMEVIOConnectionString=$cs" || exit 1 ;;
+esac
 export MONO_IOMAP=all
 if [ -n "${DISPLAY:-}" ]; then
     exec mono "$exe"
