@@ -5,11 +5,12 @@ GROUP is the settings class (e.g. BRAMEVIO.My.MySettings).
 user: values go into the local user.config, which Mono reads last:
       $XDG_DATA_HOME (~/.local/share)/<company>/<exe name>_Url_<sha1 of file://EXE>/user.config.
       Mono saves roaming settings (SettingsManageability.Roaming) to ~/.config/... but does not read them
-      back, so the saved roaming values are copied into the local file first and survive a restart.
+      back, so the saved roaming values (all but empty ones) are copied into the local file first and
+      survive a restart.
 app:  values go into EXE.config (applicationSettings, and connectionStrings for connection strings).
 The company folder is the assembly's company, which the SDK sets to the assembly name."""
 import hashlib, os, sys
-import xml.etree.ElementTree as ET
+from xml.dom import minidom
 
 exe, group, pairs = os.path.abspath(sys.argv[1]), sys.argv[2], sys.argv[3:]
 name = os.path.basename(exe)
@@ -20,54 +21,64 @@ conf = os.environ.get("XDG_CONFIG_HOME") or os.path.expanduser("~/.config")
 SECTION = "System.Configuration.%s, System, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089"
 
 
-def load(path, root_tag="configuration"):
+def load(path):
     try:
-        return ET.parse(path).getroot()
-    except (OSError, ET.ParseError):
-        return ET.Element(root_tag)
+        return minidom.parse(path)
+    except (OSError, Exception):
+        return minidom.parseString("<configuration />")
 
 
-def section(root, group_name, group_type):
-    sections = root.find("configSections")
-    if sections is None:
-        sections = ET.Element("configSections")
-        root.insert(0, sections)
-    decl = sections.find("sectionGroup[@name='%s']" % group_name)
-    if decl is None:
-        decl = ET.SubElement(sections, "sectionGroup", name=group_name, type=SECTION % group_type)
-    if decl.find("section[@name='%s']" % group) is None:
-        ET.SubElement(decl, "section", name=group, type=SECTION % "ClientSettingsSection", requirePermission="false")
-    holder = root.find(group_name)
-    if holder is None:
-        holder = ET.SubElement(root, group_name)
-    settings = holder.find(group)
-    if settings is None:
-        settings = ET.SubElement(holder, group)
-    return settings
+def child(parent, tag, first=False, **attrs):
+    for node in parent.childNodes:
+        if node.nodeType == node.ELEMENT_NODE and node.tagName == tag and \
+                all(node.getAttribute(k) == v for k, v in attrs.items() if k in ("name",)):
+            return node
+    node = parent.ownerDocument.createElement(tag)
+    for k, v in attrs.items():
+        node.setAttribute(k, v)
+    if first and parent.firstChild is not None:
+        parent.insertBefore(node, parent.firstChild)
+    else:
+        parent.appendChild(node)
+    return node
+
+
+def section(doc, group_name, group_type):
+    root = doc.documentElement
+    decl = child(child(root, "configSections", first=True), "sectionGroup", name=group_name, type=SECTION % group_type)
+    child(decl, "section", name=group, type=SECTION % "ClientSettingsSection", requirePermission="false")
+    return child(child(root, group_name), group)
 
 
 def put(settings, key, value):
-    node = settings.find("setting[@name='%s']" % key)
-    if node is None:
-        node = ET.SubElement(settings, "setting", name=key, serializeAs="String")
-    val = node.find("value")
-    if val is None:
-        val = ET.SubElement(node, "value")
-    val.text = value
+    node = child(settings, "setting", name=key, serializeAs="String")
+    for old in list(node.childNodes):
+        node.removeChild(old)
+    node.appendChild(settings.ownerDocument.createElement("value")).appendChild(
+        settings.ownerDocument.createTextNode(value))
 
 
-def save(root, path):
+def save(doc, path):
     os.makedirs(os.path.dirname(path), exist_ok=True)
-    ET.ElementTree(root).write(path, encoding="utf-8", xml_declaration=True)
+    with open(path, "w", encoding="utf-8") as f:
+        f.write(doc.toxml(encoding="utf-8").decode("utf-8"))
 
 
 local_path = os.path.join(data, company, folder, "user.config")
+def text_of(node):
+    values = node.getElementsByTagName("value")
+    return "".join(t.data for t in values[0].childNodes if t.nodeType == t.TEXT_NODE).strip() if values else ""
+
+
 local = load(local_path)
 user = section(local, "userSettings", "UserSettingsGroup")
-roaming = load(os.path.join(conf, company, folder, "user.config")).find("userSettings/" + group)
-for node in (roaming if roaming is not None else []):
-    if node.find("value") is not None:
-        put(user, node.get("name"), node.find("value").text or "")
+for node in user.getElementsByTagName("setting"):
+    if not text_of(node):   # Mono also saves the untouched defaults it read, as empty values: those stay defaults
+        user.removeChild(node)
+for roaming in load(os.path.join(conf, company, folder, "user.config")).getElementsByTagName(group):
+    for node in roaming.getElementsByTagName("setting"):
+        if text_of(node):
+            put(user, node.getAttribute("name"), text_of(node))
 
 exe_config = load(exe + ".config")
 app = None
@@ -77,15 +88,10 @@ for pair in pairs:
     if scope == "user":
         put(user, key, value)
     else:
-        app = app if app is not None else section(exe_config, "applicationSettings", "ApplicationSettingsGroup")
+        app = app or section(exe_config, "applicationSettings", "ApplicationSettingsGroup")
         put(app, key, value)
-        strings = exe_config.find("connectionStrings")
-        if strings is None:
-            strings = ET.SubElement(exe_config, "connectionStrings")
-        entry = strings.find("add[@name='%s.%s']" % (group, key))
-        if entry is None:
-            entry = ET.SubElement(strings, "add", name="%s.%s" % (group, key))
-        entry.set("connectionString", value)
+        child(child(exe_config.documentElement, "connectionStrings"), "add", name="%s.%s" % (group, key)) \
+            .setAttribute("connectionString", value)
 save(local, local_path)
 if app is not None:
     save(exe_config, exe + ".config")

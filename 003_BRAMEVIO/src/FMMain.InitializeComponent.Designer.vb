@@ -3505,6 +3505,7 @@ Partial Class FMMain
         '
         'TBSTATUSDataGridView
         '
+        Me.TBSTATUSDataGridView.AllowUserToAddRows = False
         Me.TBSTATUSDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TBSTATUSDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.statusBezeichnung, Me.StatusBeschreibung, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.Statusgeaendertwer, Me.DataGridViewTextBoxColumn8})
         Me.TBSTATUSDataGridView.DataSource = Me.TBSTATUSBindingSource
@@ -3648,6 +3649,7 @@ Partial Class FMMain
         '
         'TBSUPPLY_DEFINITIONDataGridView
         '
+        Me.TBSUPPLY_DEFINITIONDataGridView.AllowUserToAddRows = False
         Me.TBSUPPLY_DEFINITIONDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TBSUPPLY_DEFINITIONDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn26, Me.SUPPLY_NAME_DATEI, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32})
         Me.TBSUPPLY_DEFINITIONDataGridView.DataSource = Me.TBSUPPLY_DEFINITIONBindingSource
