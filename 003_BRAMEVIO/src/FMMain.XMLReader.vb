@@ -32,15 +32,18 @@ Partial Public Class FMMain
 
             ' Only active contracts count; a report for any other contract is noted for the import
             ' report and not read.
-            For Each row As DataRow In TBVERTRAEGETableAdapter.GetData().Rows
-                If CStr(row("VERTRAGSNR")) = vertrag Then vertrag_id = row("GUID")
-            Next
-            If vertrag_id = 0 Then
+            Dim Vertraege() As DataRow = TBVERTRAEGETableAdapter.GetData().Select("VERTRAGSNR = '" & vertrag.Replace("'", "''") & "'")
+            If Vertraege.Length = 0 Then
                 TBVERTRAG_NOTEXISTTableAdapter.Insert(vertrag, markt, filename)
                 ClassLoggerSW.Add(" ==> Vertrag nicht vorhanden: " & vertrag & " - Markt: " & markt & " - Datei: " & filename, False)
                 MoveFile(filepath, filename, pathImport, pathImportArchiv, True)
                 Return False
             End If
+
+            vertrag_id = Vertraege(0)("GUID")
+            ' The active reference list (serial numbers) of all contracts; this file's contract is
+            ' filtered per device.
+            Dim Referenzliste As DataTable = TBPRODUKT_VERTRAGTableAdapter.GetData()
 
             If TBMELDEDATUMTableAdapter.cmdDateexists(meldedatum, markt).GetValueOrDefault = 0 Then
                 TBMELDEDATUMTableAdapter.Insert(meldedatum, markt, Environment.UserName)
@@ -64,11 +67,14 @@ Partial Public Class FMMain
                 End If
 
                 ' Insert_Geraet has set vSerienNrGeraet and vGeraete_Bez for this device.
-                _GID = TBGERAETTableAdapter.cmdGetGERAET_ID(vSerienNrGeraet).GetValueOrDefault
-                If _GID = 0 Then
+                If Referenzliste.Select("VERTRAG_ID = " & vertrag_id & " AND SERIEN_NR = '" & vSerienNrGeraet.Replace("'", "''") & "'").Length = 0 Then
                     TBGERAETE_NOTINLISTTableAdapter.Insert(vertrag_id, vGeraete_Bez, markt, Environment.UserName, Now, Environment.UserName, Now)
                     ClassLoggerSW.Add(" ==> Gerät nicht in der Referenzliste: " & vGeraete_Bez & " - " & vSerienNrGeraet, False)
-                ElseIf swaktiv Then
+                End If
+
+                ' The database has found or created the device of the tracking row by its serial.
+                _GID = TBGERAETTableAdapter.cmdGetGERAET_ID(vSerienNrGeraet).GetValueOrDefault
+                If _GID <> 0 And swaktiv Then
                     ' Supplies are tracked only for clients with SupplyWatch active.
                     If Insert_Supply(filename, vSerienNrGeraet, _GID, meldedatum) = False Then
                         MoveFile(filepath, filename, pathImport, pathImportArchiv, True)
