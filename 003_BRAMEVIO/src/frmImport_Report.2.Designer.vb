@@ -1289,6 +1289,7 @@ Partial Class frmImport_Report
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.VWGERAET_MELDUNG_FEHLTBindingSource
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl1.Location = New System.Drawing.Point(3, 28)
         Me.GridControl1.MainView = Me.GridView1
@@ -1316,6 +1317,7 @@ Partial Class frmImport_Report
         '
         'GridControl2
         '
+        Me.GridControl2.DataSource = Me.VWSUPPLY_OHNE_ZOBindingSource
         Me.GridControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl2.Location = New System.Drawing.Point(3, 28)
         Me.GridControl2.MainView = Me.GridView2
@@ -1343,6 +1345,7 @@ Partial Class frmImport_Report
         '
         'GridControl3
         '
+        Me.GridControl3.DataSource = Me.VWSUPPLIES_NICHT_DEFBindingSource
         Me.GridControl3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl3.Location = New System.Drawing.Point(3, 28)
         Me.GridControl3.MainView = Me.GridView3
@@ -1370,6 +1373,7 @@ Partial Class frmImport_Report
         '
         'GridControl4
         '
+        Me.GridControl4.DataSource = Me.VWSILENT_SUPPLIESBindingSource
         Me.GridControl4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl4.Location = New System.Drawing.Point(3, 28)
         Me.GridControl4.MainView = Me.GridView4

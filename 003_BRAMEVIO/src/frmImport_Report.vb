@@ -7,7 +7,7 @@ Imports System.Data.SqlClient
 Partial Public Class frmImport_Report
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmImport_Report_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmImport_Report_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             Dim _path As String
             _path = Application.UserAppDataPath.ToString + "\config\Datagrid\"
@@ -45,7 +45,7 @@ Partial Public Class frmImport_Report
         End Try
     End Sub
 
-    Private Sub frmImport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmImport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             Dim msg As String = "VWNotInListTableAdapter"
             ' The connection string is set before every Fill, so each adapter reads from the
@@ -176,17 +176,7 @@ Partial Public Class frmImport_Report
     Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExcel_Geraetemeldung.Click
         Try
             Cursor = Cursors.WaitCursor
-            Dim s As New SaveFileDialog()
-            With s
-                .Filter = "Excel-Mappe (*.xls)|*.xls|All files (*.*)|*.*"
-                .FilterIndex = 1
-                .RestoreDirectory = True
-                .Title = "Excel-Speicherort wählen:"
-            End With
-
-            If s.ShowDialog() = DialogResult.OK Then
-                MsgBox("Export nach Excel erfolgreich abgeschlossen!", MsgBoxStyle.Information, "Erfolg:")
-            End If
+            XLS_Mit_Filter(Me.DS_Reporting, "VWGERAET_MELDUNG_FEHLT", "Gerätemeldung fehlt")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler bei tsbExcel.Click:")
         End Try
@@ -226,26 +216,26 @@ Partial Public Class frmImport_Report
 
     End Sub
 
-    Private Sub ToolStripButton19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton19.Click
         Cursor = Cursors.WaitCursor
         XLS_Mit_Filter(Me.DS_Reporting, "VWSUPPLY_OHNE_ZO", "Supplies ohne ZO")
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub ToolStripButton29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton29.Click
         Cursor = Cursors.WaitCursor
         XLS_Mit_Filter(Me.DS_Reporting, "VWSILENT_SUPPLIES", "Silent Supplies")
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub ToolStripButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton34.Click
         Cursor = Cursors.WaitCursor
         XLS_Mit_Filter(Me.DS_Reporting, "VWSUPPLIES_NICHT_DEF", "Nicht definierte Supplies")
         Cursor = Cursors.Default
     End Sub
 
 
-    Private Sub ToolStripButton24_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton24_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton24.Click
         Cursor = Cursors.WaitCursor
         XLS_Mit_Filter(Me.DS_Reporting, "VWSILENT_GERAET", "SilentDevices")
         Cursor = Cursors.Default

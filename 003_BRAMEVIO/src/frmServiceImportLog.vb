@@ -120,4 +120,30 @@ Public Class frmServiceImportLog
     Private Sub ToolStripButton7_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton7.Click
         Load2()
     End Sub
+
+    Private Sub ToolStripButton8_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton8.Click
+        Me.Cursor = Cursors.WaitCursor
+        Try
+            'Excel-Export
+            Dim saveXLSXdlg As New SaveFileDialog()
+
+            With saveXLSXdlg
+                .Filter = "Excel-Mappe (*.xlsx)|*.xlsx|All files (*.*)|*.*"
+                .FilterIndex = 1
+                .RestoreDirectory = True
+                .Title = "Excel-Speicherort wählen:"
+            End With
+
+            If saveXLSXdlg.ShowDialog() = DialogResult.OK Then
+
+                Me.GridControl2.ExportToXlsx(saveXLSXdlg.FileName)
+                MsgBox("Export nach Excel erfolgreich abgeschlossen!", MsgBoxStyle.Information, "Erfolg:")
+
+            End If
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler bei ToolStripButton8.Click:")
+        End Try
+        Me.Cursor = Cursors.Default
+    End Sub
 End Class
