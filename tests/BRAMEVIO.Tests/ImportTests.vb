@@ -2,9 +2,9 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Xml.Linq
 
-''' <summary>XML import of device reports (FMMain tsbImport/tsbImport1/tsbImport2, XMLReader).</summary>
+''' <summary>FMMain's imports: device reports (XML, tsbImport/tsbImport1/tsbImport2) and order confirmations (.xls).</summary>
 <Collection("UI")>
-Public Class XmlImportTests
+Public Class ImportTests
 
     Private ReadOnly _ordner As String = Path.Combine(Path.GetTempPath(), "bramevio_xml_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly _datum As String = Date.Today.ToString("dd.MM.yyyy")
@@ -49,11 +49,15 @@ Public Class XmlImportTests
 
     ''' <summary>Runs an import button and waits until the worker has ended; the message boxes are answered.</summary>
     Private Shared Sub Importieren(main As FMMain, button As ToolStripButton, Optional abbrechen As Boolean = False)
-        Dim worker = CType(GetType(FMMain).GetField("bwXMLverarbeiten", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main), ComponentModel.BackgroundWorker)
-        button.PerformClick()
+        Importieren(main, AddressOf button.PerformClick, "bwXMLverarbeiten", abbrechen)
+    End Sub
+
+    Private Shared Sub Importieren(main As FMMain, klick As Action, workerName As String, Optional abbrechen As Boolean = False)
+        Dim worker = CType(GetType(FMMain).GetField(workerName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main), ComponentModel.BackgroundWorker)
+        klick()
         If abbrechen Then main.tsbtnAbbrechen.PerformClick()
         Dim ende = Date.Now.AddSeconds(60)
-        Do While (worker.IsBusy OrElse main.tsbtnAbbrechen.Available) AndAlso Date.Now < ende
+        Do While (worker.IsBusy OrElse main.tsProgressBar.Available) AndAlso Date.Now < ende
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
@@ -136,6 +140,28 @@ Public Class XmlImportTests
         Assert.True(File.Exists(Path.Combine(_ordner, "Archiv", ohne)))
         Assert.Equal(1, Zahl("SELECT COUNT(*) FROM TBGERAETE_VERFOLGUNG WHERE DATEINAME = @p0", ohne))
         Assert.Equal(0, Zahl("SELECT COUNT(*) FROM TBSUPPLY_VERFOLGUNG S INNER JOIN TBGERAET G ON G.GUID = S.GERAET_ID WHERE G.SERIENNR = @p0", c))
+    End Sub
+
+    ' Reading .xls needs the Jet OLE DB provider, a Windows DLL: under Mono the file stays (README).
+    <Fact>
+    Public Sub Order_confirmations_are_counted_on_the_tab_and_without_the_Jet_provider_stay_in_the_folder()
+        Dim ordner = Path.Combine(_ordner, "Bestellungen")
+        Directory.CreateDirectory(ordner)
+        File.WriteAllBytes(Path.Combine(ordner, "Bestellung_1.xls"), {0})
+
+        Using boxen = MessageBoxes.Answer(DialogResult.OK), main As New FMMain()
+            main.Show()
+            main.TCMain.SelectedIndex = 0
+            main.TCUebersicht.SelectedTab = main.tpGeraet_Order
+            main.TCGeraeteOrder.SelectedTab = main.TabPageBestell_Import
+            Assert.Equal("Import Bestellungen" & vbNewLine & "Unverarbeitet: 1 Files", main.btnImportBestellungen.Text)
+            Importieren(main, AddressOf main.btnImportBestellungen.PerformClick, "bwBestellungen_verarbeiten")
+            main.Close()
+        End Using
+
+        Assert.Contains("Datei: " & vbNewLine & Path.Combine(ordner, "Bestellung_1.xls") & vbNewLine & " wurde nicht verarbeitet!", MessageBoxes.Texts)
+        Assert.Contains(MessageBoxes.Texts, Function(t) t.StartsWith("Keine Dateien zum Verarbeiten vorhanden oder"))
+        Assert.True(File.Exists(Path.Combine(ordner, "Bestellung_1.xls")))
     End Sub
 
     Private Shared Function Liste(sql As String, ParamArray werte As Object()) As List(Of String)
