@@ -102,6 +102,26 @@ Public Class ImportTests
     End Sub
 
     <Fact>
+    Public Sub The_sample_report_imports()
+        Dim beispiel = "K1 - 4711_ALLIN_15.03.2024_Bericht.xml"
+        File.Copy(Path.GetFullPath(Path.Combine(My.Application.Info.DirectoryPath, "..", "..", "..", "..", "..", "003_BRAMEVIO", "Samples", beispiel)), Path.Combine(_ordner, beispiel))
+        Db.Exec("INSERT INTO TBMANDANTEN (NAME, KENNZEICHEN, SUPPLYWATCH) SELECT 'Mandant K1', 'K1', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM TBMANDANTEN WHERE KENNZEICHEN = 'K1')")
+        Db.Exec("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) SELECT '4711', 'test' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM TBVERTRAEGE WHERE VERTRAGSNR = '4711')")
+        Dim zeilen = "SELECT COUNT(*) FROM TBSUPPLY_VERFOLGUNG WHERE SERIENNR IN ('CB-0001', 'CC-0002', 'CM-0003', 'CY-0004', 'CB-0101', '4711Serial') AND MELDEDATUM = '15.03.2024'"
+        Dim vorher = Zahl(zeilen)
+
+        Using boxen = MessageBoxes.Answer(DialogResult.OK), main As New FMMain()
+            main.Show()
+            Importieren(main, main.tsbImport)
+            main.Close()
+        End Using
+
+        Assert.Contains("Es wurden 1 Dateien erfolgreich verarbeitet!", MessageBoxes.Texts)
+        Assert.True(File.Exists(Path.Combine(_ordner, "Archiv", beispiel)))
+        Assert.Equal(6, Zahl(zeilen) - vorher)
+    End Sub
+
+    <Fact>
     Public Sub Empty_folder_gives_the_message_and_cancel_leaves_the_files()
         Using boxen = MessageBoxes.Answer(DialogResult.OK), main As New FMMain()
             main.Show()
