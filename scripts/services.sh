@@ -4,7 +4,7 @@
 #   003_BRAMEVIO/Database/MC2_SUPPLYWATCH.sql, and the SQL Server stand-in stubs/SqlServer
 #   (port $SQL_PORT, default 1433).
 #   scripts/services.sh start          start what is not running; load the schema if it is not loaded
-#   scripts/services.sh start --fresh  the same, and load the schema again (drops the data)
+#   scripts/services.sh start --fresh  the same, load the schema again (drops the data), restart the stand-in
 #   scripts/services.sh stop
 set -uo pipefail
 cd "$(dirname "$0")/.."
@@ -19,7 +19,13 @@ sql() { mariadb --protocol=socket --socket="$sock" -u root "$@"; }
 
 port_open() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 wait_port() { for _ in $(seq 1 150); do port_open "$1" && return 0; sleep 0.2; done; echo "port $1 did not open" >&2; return 1; }
-stop_pid() { [ -f "$1" ] && kill "$(cat "$1")" 2>/dev/null; rm -f "$1"; }
+stop_pid() {
+    if [ -f "$1" ]; then
+        local pid; pid=$(cat "$1"); kill "$pid" 2>/dev/null
+        for _ in $(seq 1 50); do kill -0 "$pid" 2>/dev/null || break; sleep 0.1; done
+    fi
+    rm -f "$1"
+}
 
 start_mariadb() {
     mkdir -p "$data"
@@ -37,13 +43,11 @@ start_mariadb() {
 
 load_schema() {
     if [ "$1" = yes ] || ! sql -e "USE MC2_SUPPLYWATCH" >/dev/null 2>&1; then
-        [ -f "$schema" ] || return 0
         sql < "$schema" || { echo "loading $schema failed" >&2; return 1; }
     fi
 }
 
 start_standin() {
-    [ -f "$schema" ] || return 0   # nothing to serve before the schema exists
     port_open "$SQL_PORT" && return 0
     [ -f "$standin" ] || { echo "$standin is not built" >&2; return 1; }
     MARIADB_PORT=$MARIADB_PORT SQL_PORT=$SQL_PORT nohup mono "$standin" >"$data/sqlserver.log" 2>&1 &
@@ -54,6 +58,7 @@ start_standin() {
 case "${1:-start}" in
   start)
     fresh=no; [ "${2:-}" = "--fresh" ] && fresh=yes
+    [ $fresh = yes ] && stop_pid "$data/sqlserver.pid"   # a fresh start also runs the stand-in as last built
     start_mariadb && load_schema $fresh && start_standin ;;
   stop)
     stop_pid "$data/sqlserver.pid"

@@ -200,9 +200,10 @@ Friend Class Session
                         End If
                     End Using
                 End Using
-            Catch ex As MySqlException
-                Console.WriteLine("error " & ex.Number & ": " & ex.Message & vbLf & "  in: " & stmt)
-                w.Error(ex.Number, ex.Message)
+            Catch ex As Exception When Not TypeOf ex Is IOException
+                Dim number = If(TypeOf ex Is MySqlException, DirectCast(ex, MySqlException).Number, 50000)
+                Console.WriteLine("error " & number & ": " & ex.Message & vbLf & "  in: " & stmt)
+                w.Error(number, ex.Message)
                 If doneToken = &HFD Then w.Done(DoneError)
                 Return False
             End Try

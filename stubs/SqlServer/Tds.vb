@@ -332,10 +332,16 @@ Friend Class TdsWriter
     End Sub
 
     Public Sub Row(types As IList(Of TdsType), values As Object())
-        _w.Write(CByte(&HD1))
-        For i = 0 To types.Count - 1
-            Value(types(i), values(i))
-        Next
+        Dim start = _ms.Position
+        Try
+            _w.Write(CByte(&HD1))
+            For i = 0 To types.Count - 1
+                Value(types(i), values(i))
+            Next
+        Catch
+            _ms.SetLength(start)      ' no half row before the error that follows
+            Throw
+        End Try
     End Sub
 
     Private Sub Value(t As TdsType, v As Object)
