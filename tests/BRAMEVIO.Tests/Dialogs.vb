@@ -18,7 +18,11 @@ Public Class FileDialogs
         _timer.Start()
     End Sub
 
+    ''' <summary>How many file dialogs were answered since the last Answer.</summary>
+    Public Shared Property Answered As Integer
+
     Public Shared Function Answer(file As String) As FileDialogs
+        Answered = 0
         Return New FileDialogs(file)
     End Function
 
@@ -27,6 +31,7 @@ Public Class FileDialogs
             If f.GetType().Name <> "DialogForm" OrElse Not f.Visible Then Continue For
             Dim dlg = f.GetType().GetField("owner", Hidden).GetValue(f)
             If Not TypeOf dlg Is FileDialog Then Continue For
+            Answered += 1
             If _file Is Nothing Then
                 GetType(FileDialog).GetMethod("OnClickCancelButton", Hidden).Invoke(dlg, {Nothing, EventArgs.Empty})
             Else

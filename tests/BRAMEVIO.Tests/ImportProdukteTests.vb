@@ -1,0 +1,53 @@
+''' <summary>
+''' frmImport_Produkte, the reference-list import (FMMain tsbtn_showImport). Reading the .xls sheet
+''' needs the Jet OLE DB provider (Windows only), so only what comes before it is driven here.
+''' </summary>
+<Collection("UI")>
+Public Class ImportProdukteTests
+
+    Private ReadOnly mandantName As String = Db.Unique("Mandant")
+    Private ReadOnly mandant As Integer
+    Private ReadOnly erfasser As String = Db.Unique("user")
+
+    Public Sub New()
+        Db.UseStandIn()
+        mandant = Db.Insert("INSERT INTO TBMANDANTEN (NAME) VALUES (@p0)", mandantName)
+        Db.Exec("INSERT INTO TBREFLISTE_HISTORY (MANDANT_ID, ERFASSTWER) VALUES (@p0, @p1)", mandant, erfasser)
+        Db.Exec("INSERT INTO TBIMPORT_PRODUKT (VERTRAGSNR, SERIEN_NR, ERFASSTWER, MANDANT_ID) VALUES ('V1', 'SN1', 'test', @p0)", mandant)
+    End Sub
+
+    ' As FMMain opens it: the default instance, modal; the steps run while it is shown.
+    Private Shared Sub Show(steps As Action(Of frmImport_Produkte))
+        Using New Modal(Of frmImport_Produkte)(steps)
+            Global.BRAMEVIO.My.MyProject.Forms.frmImport_Produkte.ShowDialog()
+        End Using
+    End Sub
+
+    Private Function ImportRows() As Integer
+        Return CInt(Db.Exec("SELECT COUNT(*) FROM TBIMPORT_PRODUKT WHERE MANDANT_ID = @p0", mandant))
+    End Function
+
+    <Fact>
+    Public Sub Lists_the_clients_and_shows_the_import_history()
+        Show(Sub(f)
+                 Assert.Equal(-1, f.cmbMandant.SelectedIndex)
+                 Assert.Contains(mandantName, f.cmbMandant.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("NAME"))))
+                 f.TabControl1.SelectedIndex = 1
+                 Assert.Contains(erfasser, f.TBREFLISTE_HISTORYDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Import_without_client_or_file_keeps_the_old_import()
+        Show(Sub(f)
+                 Using FileDialogs.Answer(Nothing)
+                     f.btnStartImport.PerformClick()
+                     Assert.Equal(0, FileDialogs.Answered)
+                     f.cmbMandant.SelectedValue = mandant
+                     f.btnStartImport.PerformClick()
+                     Assert.Equal(1, FileDialogs.Answered)
+                 End Using
+             End Sub)
+        Assert.Equal(1, ImportRows())
+    End Sub
+End Class
