@@ -5,7 +5,7 @@
 #   (port $SQL_PORT, default 1433), and an SMTP server for the mail exporter (Debian's python3-aiosmtpd,
 #   port $SMTP_PORT, default 2525) that stores every mail it receives in the Maildir .data/mail.
 #   scripts/services.sh start          start what is not running; load the schema if it is not loaded
-#   scripts/services.sh start --fresh  the same, and load the schema again (drops the data)
+#   scripts/services.sh start --fresh  the same, load the schema again (drops the data), restart the stand-in
 #   scripts/services.sh stop
 set -uo pipefail
 cd "$(dirname "$0")/.."
@@ -21,7 +21,13 @@ sql() { mariadb --protocol=socket --socket="$sock" -u root "$@"; }
 
 port_open() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 wait_port() { for _ in $(seq 1 150); do port_open "$1" && return 0; sleep 0.2; done; echo "port $1 did not open" >&2; return 1; }
-stop_pid() { [ -f "$1" ] && kill "$(cat "$1")" 2>/dev/null; rm -f "$1"; }
+stop_pid() {
+    if [ -f "$1" ]; then
+        local pid; pid=$(cat "$1"); kill "$pid" 2>/dev/null
+        for _ in $(seq 1 50); do kill -0 "$pid" 2>/dev/null || break; sleep 0.1; done
+    fi
+    rm -f "$1"
+}
 
 start_mariadb() {
     mkdir -p "$data"
@@ -39,13 +45,11 @@ start_mariadb() {
 
 load_schema() {
     if [ "$1" = yes ] || ! sql -e "USE MC2_SUPPLYWATCH" >/dev/null 2>&1; then
-        [ -f "$schema" ] || return 0
         sql < "$schema" || { echo "loading $schema failed" >&2; return 1; }
     fi
 }
 
 start_standin() {
-    [ -f "$schema" ] || return 0   # nothing to serve before the schema exists
     port_open "$SQL_PORT" && return 0
     [ -f "$standin" ] || { echo "$standin is not built" >&2; return 1; }
     MARIADB_PORT=$MARIADB_PORT SQL_PORT=$SQL_PORT nohup mono "$standin" >"$data/sqlserver.log" 2>&1 &
@@ -65,6 +69,7 @@ start_smtp() {
 case "${1:-start}" in
   start)
     fresh=no; [ "${2:-}" = "--fresh" ] && fresh=yes
+    [ $fresh = yes ] && stop_pid "$data/sqlserver.pid"   # a fresh start also runs the stand-in as last built
     start_mariadb && load_schema $fresh && start_standin && start_smtp ;;
   stop)
     stop_pid "$data/sqlserver.pid"
