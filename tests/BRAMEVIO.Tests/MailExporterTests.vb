@@ -9,7 +9,6 @@ Public Class MailExporterTests
 
     Public Sub New()
         Directory.CreateDirectory(_ordner)
-        Global.BRAMEVIO.My.MySettings.Default.ConfigConnectionString = TestDb.ConnectionString
         SmtpPort_eintragen()
         ' every test starts with an empty profile store
         ClassBWProfileExport.Init()
@@ -44,15 +43,32 @@ Public Class MailExporterTests
         Return Path.Combine(_ordner, name & "_" & Date.Now.ToString("yyyy_MM_dd") & ".csv")
     End Function
 
-    Private Shared Sub Exporter_starten()
-        Using main As New FMMain()
-            main.Show()
+    ''' <summary>Starts the exporter from FMMain's menu, answers Yes; returns the texts of the message boxes.</summary>
+    Private Shared Function Exporter_starten() As List(Of String)
+        Using w = MainWindow.Open()
             Using MessageBoxes.Answer(DialogResult.Yes)
-                main.StarteMailExporterToolStripMenuItem.PerformClick()
+                w.Form.StarteMailExporterToolStripMenuItem.PerformClick()
             End Using
-            Assert.Contains("Wollen Sie den Durchlauf aller hinterlegten Profile starten?" & vbNewLine & "Rückgängig machen nicht möglich!", MessageBoxes.Texts)
-            main.Close()
+            Assert.Equal("Wollen Sie den Durchlauf aller hinterlegten Profile starten?" & vbNewLine & "Rückgängig machen nicht möglich!", MessageBoxes.Texts(0))
+            Return MessageBoxes.Texts.ToList()
         End Using
+    End Function
+
+    <Fact>
+    Public Sub Profile_menu_item_opens_the_profile_editor_with_the_stored_profiles()
+        Profil_anlegen("Menue", "SELECT 1", False)
+        Dim gelistet As String() = Nothing
+        Using w = MainWindow.Open(), t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   Dim frm = Application.OpenForms.OfType(Of frmBGExportProfileigenschaften)().FirstOrDefault(Function(f) f.Visible)
+                                   If frm Is Nothing Then Exit Sub
+                                   gelistet = frm.lstProfile.Items.Cast(Of String).ToArray()
+                                   frm.Close()
+                               End Sub
+            t.Start()
+            w.Form.ProfileMailExporterToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal({"Menue"}, gelistet)
     End Sub
 
     <Fact>
@@ -60,9 +76,7 @@ Public Class MailExporterTests
         Dim name = "Mail_" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Profil_anlegen(name, "SELECT 1 AS Nr, 'eins; zwei' AS Wert", True)
 
-        Exporter_starten()
-
-        Assert.Contains("Mail-Exporter beendet: 1 Profil(e) exportiert.", MessageBoxes.Texts)
+        Assert.Contains("Mail-Exporter beendet: 1 Profil(e) exportiert.", Exporter_starten())
         Assert.Equal({"Nr;Wert", "1;""eins; zwei"""}, File.ReadAllLines(Datei(name)))
         Dim mail = Directory.GetFiles(Postfach).Select(Function(f) File.ReadAllText(f)).Single(Function(t) t.Contains("Subject: Export " & name))
         Assert.Contains("To: ""an@example.test"" <an@example.test>", mail)
@@ -75,18 +89,17 @@ Public Class MailExporterTests
 
     <Fact>
     Public Sub Failing_SQL_is_logged_profile_not_due_is_skipped_and_the_others_still_run()
-        Dim fehler = Profil_anlegen("Fehler", "SELECT * FROM TBGIBTESNICHT", False)
+        Dim sqlFehler = "SELECT * FROM TBGIBTESNICHT_" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Profil_anlegen("Fehler", sqlFehler, False)
         Dim nichtFaellig = Profil_anlegen("NichtFaellig", "SELECT 1 AS Nr", False)
         nichtFaellig.lastExport = _heute
         nichtFaellig.Save(False)
         Profil_anlegen("Faellig", "SELECT 2 AS Nr", False)
 
-        Exporter_starten()
-
-        Assert.Contains("Mail-Exporter beendet: 1 Profil(e) exportiert.", MessageBoxes.Texts)
+        Assert.Contains("Mail-Exporter beendet: 1 Profil(e) exportiert.", Exporter_starten())
         Dim log = File.ReadAllText(Path.Combine(My.Application.Info.DirectoryPath, "Log", "BRAMEVIO" & Date.Now.ToString("yyyy_MM_dd") & ".txt"))
         Assert.Contains("Fehler bei Return_Datatable: ", log)
-        Assert.Contains("#SQL: SELECT * FROM TBGIBTESNICHT", log)
+        Assert.Contains("#SQL: " & sqlFehler, log)
         Assert.False(File.Exists(Datei("Fehler")))
         Assert.False(File.Exists(Datei("NichtFaellig")))
         Assert.Equal({"Nr", "2"}, File.ReadAllLines(Datei("Faellig")))
