@@ -600,12 +600,13 @@ Partial Public Class FMMain
                     Else
                         aktiv = False
                     End If
+                    ' The current supplies are cleared so rows belonging to the previous client's
+                    ' devices are not shown next to the new device list; the device the new list
+                    ' focuses then loads its own.
+                    Me.MyDataset.VWSUPPLIES_AKTUELL.Clear()
+                    CURRENT_GERAETE_ID = 0
                     TBGERAETTableAdapter.Fill(Me.MyDataset.TBGERAET, aktiv, mandantenNummer)
 
-
-                    ' The current supplies are cleared so rows belonging to the previous client's
-                    ' devices are not shown next to the new device list.
-                    Me.MyDataset.VWSUPPLIES_AKTUELL.Clear()
 
 
                 Else

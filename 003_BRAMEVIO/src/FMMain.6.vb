@@ -270,7 +270,8 @@ Partial Public Class FMMain
     Private Sub tsbtnONHOLD_Click(sender As Object, e As EventArgs) Handles tsbtnONHOLD.Click
         Try
             Dim verf_id As Integer = GridViewGeraete.GetFocusedRowCellValue(GridViewGeraete.Columns("GUID"))
-            Dim onhold As Boolean = GridViewGeraete.GetFocusedRowCellValue(GridViewGeraete.Columns("colONHOLD"))
+            Dim onhold As Boolean = GridViewGeraete.GetFocusedRowCellValue(GridViewGeraete.Columns("ONHOLD")
+)
             Dim wert As Integer
             ' Toggles the flag: 1 when it is off, 0 when it is on. The list is then reloaded for
             ' the client named in the combo box.
@@ -478,7 +479,7 @@ Partial Public Class FMMain
         If cmbMandanten.SelectedIndex = -1 Then
             Exit Sub
         End If
-        Dim mandID As Integer = Me.TBMANDANTENTableAdapter.cmdGetMandID(cmbMandanten.SelectedItem)
+        Dim mandID As Integer = Me.TBMANDANTENTableAdapter.cmdGetMandID(cmbMandanten.SelectedItem).GetValueOrDefault()
 
         ' Only set in memory here; it is written to disk by a later My.Settings.Save.
         My.Settings.Mandant_ID = mandID
@@ -571,7 +572,8 @@ Partial Public Class FMMain
 
     Private Sub VWSUPPLIES_AKTUELLDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles VWSUPPLIES_AKTUELLDataGridView.SelectionChanged
         Try
-            If FormLoaded = True And VWSUPPLIES_AKTUELLDataGridView.RowCount > 0 Then
+            If FormLoaded = True And VWSUPPLIES_AKTUELLDataGridView.CurrentRow IsNot Nothing Then
+
 
                 Dim zeile As Integer = VWSUPPLIES_AKTUELLDataGridView.CurrentRow.Index
 

@@ -1,0 +1,157 @@
+Imports System.Drawing
+Imports BRAMEVIO
+
+''' <summary>The devices of a client (J8), the current supplies of a device (J9) and the supplies overview (J10).</summary>
+<Collection("UI")>
+Public Class DeviceTests
+
+    Private Shared Function Handle(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String, value As Object) As Integer
+        Return Enumerable.Range(0, view.RowCount).Single(Function(h) value.Equals(view.GetRowCellValue(h, field)))
+    End Function
+
+    Private Shared Function Ids(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As List(Of Integer)
+        Return Enumerable.Range(0, view.RowCount).Select(Function(h) CInt(view.GetRowCellValue(h, field))).OrderBy(Function(i) i).ToList()
+    End Function
+
+    <Fact>
+    Public Sub J8_devices_of_a_client_active_or_not_focus_loads_supplies_and_change_log_on_hold_and_tracking()
+        Dim g = NeuesGeraet()
+        Dim zweites = NeuesGeraetZu(g, "SN" & Uid(), True)
+        Dim inaktiv = NeuesGeraetZu(g, "SN" & Uid(), False)
+        Dim toner = NeuerSupply(g, "Toner", 50, 1)
+        Dim trommel = NeuerSupply(g, "Trommel", 60, 1)
+        MainWindow.Sql("UPDATE TBGERAET SET MARKT = @p0 WHERE GUID = @p1", g.Markt & " Ost", g.Id)
+        Using w = MainWindow.Open(), boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = w.Form
+            Dim view = f.GridViewGeraete
+            ' no client chosen
+            f.cmbMandanten.SelectedIndex = 0
+            f.tsbGeraeteRefresh.PerformClick()
+            Assert.Equal({"Bitte einen Mandanten wählen!"}, MessageBoxes.Texts)
+            MessageBoxes.Texts.Clear()
+
+            Assert.Equal(Color.OrangeRed, f.cmbMandanten.BackColor)
+
+            f.cmbMandanten.SelectedItem = g.Mandant
+            f.tscmbaktiv.SelectedIndex = 1
+            f.tsbGeraeteRefresh.PerformClick()
+            Assert.Equal({inaktiv}, Ids(view, "GUID"))
+            f.tscmbaktiv.SelectedIndex = 0
+            f.tsbGeraeteRefresh.PerformClick()
+            Assert.Equal({g.Id, zweites}, Ids(view, "GUID"))
+
+            ' the focused device shows its supplies and its change log
+            view.FocusedRowHandle = Handle(view, "GUID", zweites)
+            Assert.Empty(f.MyDataset.VWSUPPLIES_AKTUELL.Rows)
+            view.FocusedRowHandle = Handle(view, "GUID", g.Id)
+            Assert.Equal({toner, trommel}, Werte(f.MyDataset.VWSUPPLIES_AKTUELL, "SUPPLY_ID").Cast(Of Integer).OrderBy(Function(i) i))
+            Assert.Equal(2, f.VWSUPPLIES_AKTUELLDataGridView.RowCount)
+            Assert.Contains(" Ost", CStr(f.MyDataset.TBCHANGE_LOG_GERAET.Rows.Cast(Of DataRow).Single()("BESCHREIBUNG")))
+
+            f.tsbtnChangelog.PerformClick()
+            Assert.False(f.SplitContainerGeraet.Collapsed)
+            Assert.Equal("Ausblenden ChangeLog", f.tsbtnChangelog.Text)
+            Assert.Equal(1, f.TBCHANGE_LOG_GERAETDataGridView.RowCount)
+            f.tsbtnChangelog.PerformClick()
+            Assert.True(f.SplitContainerGeraet.Collapsed)
+            Assert.Equal("Zeige ChangeLog", f.tsbtnChangelog.Text)
+
+            ' on hold and back
+            For Each expected In {True, False}
+                view.FocusedRowHandle = Handle(view, "GUID", g.Id)
+                f.tsbtnONHOLD.PerformClick()
+                Assert.Equal(expected, MainWindow.Sql("SELECT ONHOLD FROM TBGERAET WHERE GUID = @p0", g.Id))
+                Assert.Equal(expected, view.GetRowCellValue(Handle(view, "GUID", g.Id), "ONHOLD"))
+            Next
+
+            ' the tracking window for the focused device
+            view.FocusedRowHandle = Handle(view, "GUID", zweites)
+            f.tsbGeraeteverfolgung_Geraet.PerformClick()
+            Dim frm = Application.OpenForms.OfType(Of frmNachverfolgung)().Single()
+            Assert.Equal(zweites, BRAMEVIO.My.MySettings.Default.verf_id)
+            Assert.Equal({zweites}, Ids(frm.GridViewGeraet, "GUID"))
+            frm.Close()
+            ' open_Verfolgung drops a first, never shown instance; its finalizer runs now, while the display is
+            ' there (at unload, Mono's System.Drawing fails in it and the runner ends without its summary)
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+
+            Assert.Empty(MessageBoxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J9_supply_of_a_device_shows_history_and_marker_is_put_on_hold_and_set_to_ordered()
+        Dim g = NeuesGeraet()
+        Dim toner = NeuerSupply(g, "Toner", 50, 1)
+        Dim trommel = NeuerSupply(g, "Trommel", 10, 2)
+        MainWindow.Sql("UPDATE TBSUPPLIES SET MARKER = 'Kartusche klemmt', STATUS_ID = 5 WHERE GUID = @p0", trommel)
+        Using w = MainWindow.Open(), boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = w.Form
+            f.cmbMandanten.SelectedItem = g.Mandant
+            ' the device the list focuses shows its supplies
+            f.tsbGeraeteRefresh.PerformClick()
+            Dim grid = f.VWSUPPLIES_AKTUELLDataGridView
+            Dim row = Function(id As Integer) grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = id).Index
+
+            ' the selected supply: its status history and its marker
+            grid.CurrentCell = grid(0, row(trommel))
+            Assert.Equal({"Bestellung erforderlich", "Unklar"}, Werte(f.MyDataset.ViewSUPPLY_STATUS_VERFOLGUNG, "STATUS").Cast(Of String))
+            Assert.True(f.tslbl_Hinweis.Visible)
+            Assert.Equal("Kartusche klemmt", f.tslbl_Hinweis.Text)
+
+            ' on hold and back
+            For Each expected In {True, False}
+                grid.CurrentCell = grid(0, row(toner))
+                f.tsbtnSuppliesSetStatusOnHold.PerformClick()
+                Assert.Equal(expected, MainWindow.Sql("SELECT ON_HOLD FROM TBSUPPLIES WHERE GUID = @p0", toner))
+                Assert.Equal(expected, grid("VWSUPPLIES_AKTUELLDataGridViewOnHold", row(toner)).Value)
+            Next
+            Assert.Equal(Environment.UserName, MainWindow.Sql("SELECT GEAENDERTWER FROM TBSUPPLIES WHERE GUID = @p0", toner))
+
+            ' ordered by hand
+            grid.CurrentCell = grid(0, row(trommel))
+            f.tsbtnChangebestellt.PerformClick()
+            Assert.Equal(4, MainWindow.Sql("SELECT STATUS_ID FROM TBSUPPLIES WHERE GUID = @p0", trommel))
+            Assert.Equal("BESTELL_STATUS durch User per Oberfläche", MainWindow.Sql("SELECT MARKER FROM TBSUPPLIES WHERE GUID = @p0", trommel))
+            Assert.Equal("Bestellt", Zeilen(f.MyDataset.VWSUPPLIES_AKTUELL, "SUPPLY_ID", trommel).Single()("STATUS"))
+            Assert.Empty(MessageBoxes.Texts)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J10_supplies_overview_with_status_filter_and_a_threshold_edited_in_the_grid()
+        Dim g = NeuesGeraet()
+        Dim ok = NeuerSupply(g, "Toner", 50, 1)
+        Dim leer = NeuerSupply(g, "Trommel", 10, 2)
+        Using w = MainWindow.Open(), boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = w.Form
+            f.TCUebersicht.SelectedIndex = 1
+            f.tsbSupplies_Refresh.PerformClick()
+            Dim view = f.GridViewVWSupplies
+            Assert.Equal(MainWindow.Sql("SELECT COUNT(*) FROM TBSUPPLIES"), view.RowCount)
+
+            f.chbFilterStatus.Checked = True
+            Assert.True(f.TBWH_STATUSFILTERDataGridView.Visible)
+            Dim filter = f.TBWH_STATUSFILTERDataGridView
+            filter.CurrentCell = filter.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = "Bestellung erforderlich").Cells(0)
+            Assert.Contains(leer, Ids(view, "SUPPLY_ID"))
+            Assert.DoesNotContain(ok, Ids(view, "SUPPLY_ID"))
+            Assert.All(Werte(f.MyDataset.VWSUPPLIES, "STATUS"), Sub(s) Assert.Equal("Bestellung erforderlich", s))
+            f.chbFilterStatus.Checked = False
+            Assert.False(filter.Visible)
+            Assert.Contains(ok, Ids(view, "SUPPLY_ID"))
+
+            ' a threshold edited in the grid is written when the row is left
+            Dim h = Handle(view, "SUPPLY_ID", ok)
+            view.FocusedRowHandle = h
+            Dim cells = f.GridControlVWSupplies.Controls.OfType(Of DataGridView)().Single()
+            cells.Rows(h).Cells.Cast(Of DataGridViewCell)().Single(Function(c) c.OwningColumn.DataPropertyName = "SCHWELLENWERT").Value = 33
+            view.FocusedRowHandle = If(h = 0, 1, 0)
+            Assert.Equal(33, MainWindow.Sql("SELECT SCHWELLENWERT FROM TBSUPPLIES WHERE GUID = @p0", ok))
+            Assert.Equal(Environment.UserName, MainWindow.Sql("SELECT GEAENDERTWER FROM TBSUPPLIES WHERE GUID = @p0", ok))
+            Assert.Null(f.MyDataset.VWSUPPLIES.GetChanges())
+            Assert.Empty(MessageBoxes.Texts)
+        End Using
+    End Sub
+End Class
