@@ -65,13 +65,14 @@ Partial Public Class FMMain
     End Sub
 
     Private Sub ToolStripButton38_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton38.Click
-        ' Toggle the tracking panel, loading its data before the panel is shown.
+        ' Toggle the tracking panel; its data is loaded once the panel is shown.
         If Not SPCOrder.Panel2Collapsed Then
             SPCOrder.Panel2Collapsed = True
         Else
-            Load_Nachverfolgung_Supplies()
             SPCOrder.Panel2Collapsed = False
+            Load_Nachverfolgung_Supplies()
         End If
+
     End Sub
 
     Private Sub GridViewSupplies2Order_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridViewSupplies2Order.FocusedRowChanged
