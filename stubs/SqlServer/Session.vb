@@ -88,9 +88,11 @@ Friend Class Session
         Return con
     End Function
 
-    ' A pooled connection is handed out again: roll back what is open, return to the login database.
+    ' A pooled connection is handed out again: a full reset starts a fresh MariaDB session (what is open is
+    ' rolled back; MySqlConnector's prepared statements go with the old one: reused across leases, their
+    ' cached column metadata can point into a buffer since overwritten), else return to the login database.
     Private Sub ResetConnection(w As TdsWriter, rollback As Boolean)
-        If rollback AndAlso _inTransaction Then Exec("ROLLBACK") : _inTransaction = False
+        If rollback Then _db.Dispose() : _db = Open(_loginDatabase) : _inTransaction = False
         If _loginDatabase <> "" AndAlso _db.Database <> _loginDatabase Then _db.ChangeDatabase(_loginDatabase)
         w.EnvChangeBytes(18, New Byte() {}, New Byte() {})
     End Sub

@@ -126,6 +126,7 @@ Public Class DeviceTests
         Dim leer = NeuerSupply(g, "Trommel", 10, 2)
         Using w = MainWindow.Open(), boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = w.Form
+            f.TCMain.SelectedIndex = 0              ' a start without import folders shows the settings
             f.TCUebersicht.SelectedIndex = 1
             f.tsbSupplies_Refresh.PerformClick()
             Dim view = f.GridViewVWSupplies

@@ -59,6 +59,7 @@ Public Class ExportTests
         Next
         Using w = MainWindow.Open(), boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = w.Form
+            f.TCMain.SelectedIndex = 0              ' a start without import folders shows the settings
             f.TCUebersicht.SelectedIndex = 3
 
             ' the export before any query shows only the placeholder

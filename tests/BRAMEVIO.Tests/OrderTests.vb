@@ -220,6 +220,7 @@ Public Class OrderTests
             Dim f = w.Form
             Dim view = f.GridViewBestellUebersicht
             f.cmbMandanten.SelectedItem = g.Mandant
+            f.TCMain.SelectedIndex = 0              ' a start without import folders shows the settings
             f.TCUebersicht.SelectedIndex = 3        ' loads the store list
             f.TCUebersicht.SelectedIndex = 2
             f.TCGeraeteOrder.SelectedIndex = 3
