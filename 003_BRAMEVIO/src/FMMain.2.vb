@@ -608,7 +608,6 @@ Partial Public Class FMMain
                     TBGERAETTableAdapter.Fill(Me.MyDataset.TBGERAET, aktiv, mandantenNummer)
 
 
-
                 Else
 
                     MsgBox("Bitte einen Mandanten wählen!", MsgBoxStyle.Exclamation, "Keine Auswahl:")

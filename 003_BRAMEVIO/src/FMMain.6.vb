@@ -270,8 +270,7 @@ Partial Public Class FMMain
     Private Sub tsbtnONHOLD_Click(sender As Object, e As EventArgs) Handles tsbtnONHOLD.Click
         Try
             Dim verf_id As Integer = GridViewGeraete.GetFocusedRowCellValue(GridViewGeraete.Columns("GUID"))
-            Dim onhold As Boolean = GridViewGeraete.GetFocusedRowCellValue(GridViewGeraete.Columns("ONHOLD")
-)
+            Dim onhold As Boolean = GridViewGeraete.GetFocusedRowCellValue(GridViewGeraete.Columns("ONHOLD"))
             Dim wert As Integer
             ' Toggles the flag: 1 when it is off, 0 when it is on. The list is then reloaded for
             ' the client named in the combo box.
@@ -573,7 +572,6 @@ Partial Public Class FMMain
     Private Sub VWSUPPLIES_AKTUELLDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles VWSUPPLIES_AKTUELLDataGridView.SelectionChanged
         Try
             If FormLoaded = True And VWSUPPLIES_AKTUELLDataGridView.CurrentRow IsNot Nothing Then
-
 
                 Dim zeile As Integer = VWSUPPLIES_AKTUELLDataGridView.CurrentRow.Index
 

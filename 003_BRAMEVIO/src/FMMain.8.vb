@@ -72,7 +72,6 @@ Partial Public Class FMMain
             SPCOrder.Panel2Collapsed = False
             Load_Nachverfolgung_Supplies()
         End If
-
     End Sub
 
     Private Sub GridViewSupplies2Order_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridViewSupplies2Order.FocusedRowChanged
