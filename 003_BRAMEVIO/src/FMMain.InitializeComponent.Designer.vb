@@ -4704,7 +4704,6 @@ Partial Class FMMain
         Me.Name = "FMMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "BRAMEVIO"
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.StatusStrip_Main.ResumeLayout(False)
         Me.StatusStrip_Main.PerformLayout()
         Me.tsbtnSupplyverfolgung.ResumeLayout(False)
