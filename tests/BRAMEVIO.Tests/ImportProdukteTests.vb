@@ -40,12 +40,12 @@ Public Class ImportProdukteTests
     <Fact>
     Public Sub Import_without_client_or_file_keeps_the_old_import()
         Show(Sub(f)
-                 Using FileDialogs.Answer(Nothing)
+                 Using MessageBoxes.Answer(DialogResult.Cancel)
                      f.btnStartImport.PerformClick()
-                     Assert.Equal(0, FileDialogs.Answered)
+                     Assert.Empty(MessageBoxes.Texts)
                      f.cmbMandant.SelectedValue = mandant
                      f.btnStartImport.PerformClick()
-                     Assert.Equal(1, FileDialogs.Answered)
+                     Assert.Equal({"Importieren der Vertrags-Produkt-Daten"}, MessageBoxes.Texts)
                  End Using
              End Sub)
         Assert.Equal(1, ImportRows())

@@ -37,6 +37,12 @@ Public Class MessageBoxes
                 ElseIf TypeOf dialog Is FileDialog Then
                     Texts.Add(CType(dialog, FileDialog).Title)
                     If _path IsNot Nothing Then CType(dialog, FileDialog).FileName = _path
+                    If _path IsNot Nothing AndAlso _answer = DialogResult.OK Then   ' OK only through its Open/Save button
+                        Dim hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                        CType(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = _path
+                        GetType(FileDialog).GetMethod("OnClickOpenSaveButton", hidden).Invoke(dialog, {Nothing, EventArgs.Empty})
+                        Continue For
+                    End If
                 End If
                 f.DialogResult = _answer
             End If

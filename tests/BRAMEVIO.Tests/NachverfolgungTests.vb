@@ -98,7 +98,7 @@ Public Class NachverfolgungTests
         Dim frm = Open(geraet1)
         Try
             frm.ToolStripButton5.PerformClick()
-            Using fd = FileDialogs.Answer(xlsx), mb = MessageBoxes.Answer(DialogResult.No)
+            Using MessageBoxes.Answer(DialogResult.OK, xlsx)
                 frm.ToolStripButton11.PerformClick()
             End Using
             Assert.Contains("Datei wurde erstellt! Wollen Sie diese nun öffnen?", MessageBoxes.Texts)

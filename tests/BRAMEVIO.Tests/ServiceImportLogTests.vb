@@ -53,16 +53,16 @@ Public Class ServiceImportLogTests
         Dim xlsx1 = Path.Combine(Path.GetTempPath(), Db.Unique("Importe") & ".xlsx")
         Dim xlsx2 = Path.Combine(Path.GetTempPath(), Db.Unique("Geraete") & ".xlsx")
         Show(Sub(f)
-                 Using fd = FileDialogs.Answer(Nothing), mb = MessageBoxes.Answer(DialogResult.OK)
+                 Using MessageBoxes.Answer(DialogResult.Cancel)
                      f.ToolStripButton2.PerformClick()
                  End Using
-                 Assert.Empty(MessageBoxes.Texts)
-                 Using fd = FileDialogs.Answer(xlsx1), mb = MessageBoxes.Answer(DialogResult.OK)
+                 Assert.Equal({"Excel-Speicherort wählen:"}, MessageBoxes.Texts)
+                 Using MessageBoxes.Answer(DialogResult.OK, xlsx1)
                      f.ToolStripButton2.PerformClick()
                  End Using
                  Assert.Contains("Export nach Excel erfolgreich abgeschlossen!", MessageBoxes.Texts)
                  f.ToolStripButton7.PerformClick()
-                 Using fd = FileDialogs.Answer(xlsx2), mb = MessageBoxes.Answer(DialogResult.OK)
+                 Using MessageBoxes.Answer(DialogResult.OK, xlsx2)
                      f.ToolStripButton8.PerformClick()
                  End Using
              End Sub)
