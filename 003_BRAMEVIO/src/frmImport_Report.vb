@@ -23,7 +23,7 @@ Partial Public Class frmImport_Report
     End Sub
 
     Sub Save_GridLayout_Geraete()
-        Dim _File_Name As Object = ClassHelper.GetSelectionGridName("GridControlGeraetVerfolgung")
+        Dim _File_Name As Object = ClassHelper.GetSelectionGridName("GridControlSilentDevices")
         GridControlSilentDevices.MainView.SaveLayoutToXml(_File_Name)
     End Sub
 
@@ -31,7 +31,7 @@ Partial Public Class frmImport_Report
         Try
             ' The key must match the one in Save_GridLayout_Geraete, or the saved layout is never
             ' found.
-            Dim _File_Name As Object = ClassHelper.GetSelectionGridName("GridControlGeraetVerfolgung")
+            Dim _File_Name As Object = ClassHelper.GetSelectionGridName("GridControlSilentDevices")
             If System.IO.File.Exists(_File_Name) Then
                 Me.GridControlSilentDevices.MainView.RestoreLayoutFromXml(_File_Name)
                 ' The saved filter and selection are cleared after the restore, so the list always

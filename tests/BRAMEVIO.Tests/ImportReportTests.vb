@@ -32,7 +32,7 @@ Public Class ImportReportTests
 
     <Fact>
     Public Sub Seven_tabs_show_their_reports_and_closing_saves_the_layouts()
-        Dim layout = ClassHelper.GetSelectionGridName("GridControlGeraetVerfolgung")
+        Dim layout = ClassHelper.GetSelectionGridName("GridControlSilentDevices")
         File.Delete(layout)
         Global.BRAMEVIO.My.MySettings.Default.VWNotInListDataGridView = ""
         Dim frm = Open()

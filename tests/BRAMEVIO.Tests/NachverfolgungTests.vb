@@ -93,6 +93,18 @@ Public Class NachverfolgungTests
     End Sub
 
     <Fact>
+    Public Sub Device_grid_keeps_its_layout_when_the_result_reports_were_open_meanwhile()
+        Dim frm = Open(geraet1)
+        frm.colMARKT.VisibleIndex = 0
+        frm.Close()
+        Global.BRAMEVIO.My.MyProject.Forms.frmImport_Report.Show()
+        Global.BRAMEVIO.My.MyProject.Forms.frmImport_Report.Close()
+        frm = Open(geraet1)
+        frm.Close()
+        Assert.Equal(0, frm.colMARKT.VisibleIndex)
+    End Sub
+
+    <Fact>
     Public Sub Device_tracking_exports_to_a_file_and_supply_tracking_to_Excel()
         Dim xlsx = Path.Combine(Path.GetTempPath(), Db.Unique("Verfolgung") & ".xlsx")
         Dim frm = Open(geraet1)
