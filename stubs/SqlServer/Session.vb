@@ -183,9 +183,7 @@ Friend Class Session
                     For Each p In params
                         cmd.Parameters.Add(p.Clone())
                     Next
-                    ' Every statement is prepared: a cached prepared statement run again after a plain-text
-                    ' result came back with that result's column names (MariaDB skips its metadata).
-                    cmd.Prepare()    ' values travel bound, never as SQL text
+                    If params.Count > 0 Then cmd.Prepare()    ' values travel bound, never as SQL text
                     Using reader = cmd.ExecuteReader()
                         Do
                             If reader.FieldCount > 0 Then
