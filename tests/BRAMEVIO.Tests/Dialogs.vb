@@ -61,7 +61,13 @@ Public Module Db
         Return prefix & "-" & Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
+    ''' <summary>
+    ''' Each test starts on new stand-in sessions: a statement prepared in an earlier test's session and
+    ''' run again there after a plain-text result can come back with that result's column names
+    ''' (MySqlConnector and MariaDB's metadata skipping in the SQL Server stand-in).
+    ''' </summary>
     Public Sub UseStandIn()
+        SqlClient.SqlConnection.ClearAllPools()
         Global.BRAMEVIO.My.MySettings.Default.ConfigConnectionString = TestDb.ConnectionString
     End Sub
 End Module

@@ -16,10 +16,10 @@ Public Class ImportProdukteTests
         Db.Exec("INSERT INTO TBIMPORT_PRODUKT (VERTRAGSNR, SERIEN_NR, ERFASSTWER, MANDANT_ID) VALUES ('V1', 'SN1', 'test', @p0)", mandant)
     End Sub
 
-    ' As FMMain opens it: the default instance, modal; the steps run while it is shown.
+    ' As FMMain opens it (tsbtn_showImport: the default instance, modal); the steps run while it is shown.
     Private Shared Sub Show(steps As Action(Of frmImport_Produkte))
-        Using New Modal(Of frmImport_Produkte)(steps)
-            Global.BRAMEVIO.My.MyProject.Forms.frmImport_Produkte.ShowDialog()
+        Using w = MainWindow.Open(), m As New Modal(Of frmImport_Produkte)(steps)
+            w.Form.tsbtn_showImport.PerformClick()
         End Using
     End Sub
 

@@ -19,8 +19,9 @@ Public Class ImportReportTests
         Db.Exec("INSERT INTO TBVERTRAG_NOTEXIST (VERTRAGSNR, MARKT, DATEINAME) VALUES (@p0, 'Markt 1', 'report.xml')", vertrag)
     End Sub
 
-    Private Shared Function Open() As frmImport_Report
-        Global.BRAMEVIO.My.MyProject.Forms.frmImport_Report.Show()
+    ' As FMMain opens it: its button ToolStripButton30.
+    Private Shared Function Open(w As MainWindow) As frmImport_Report
+        w.Form.ToolStripButton30.PerformClick()
         Return Global.BRAMEVIO.My.MyProject.Forms.frmImport_Report
     End Function
 
@@ -35,41 +36,45 @@ Public Class ImportReportTests
         Dim layout = ClassHelper.GetSelectionGridName("GridControlSilentDevices")
         File.Delete(layout)
         Global.BRAMEVIO.My.MySettings.Default.VWNotInListDataGridView = ""
-        Dim frm = Open()
-        Try
-            Assert.Contains(serial, Shown(frm.GridControlSilentDevices))
-            Assert.Contains(vertrag, Shown(frm.VWNotInListDataGridView))
-            Assert.Contains(vertrag, Shown(frm.TBVERTRAG_NOTEXISTDataGridView))
-            Assert.Contains(serial, Shown(frm.GridControl1))
-            Assert.Contains(serial, Shown(frm.GridControl2))
-            Assert.Contains(serial, Shown(frm.GridControl3))
-            Assert.Contains(serial, Shown(frm.GridControl4))
-        Finally
-            frm.Close()
-        End Try
+        Using w = MainWindow.Open()
+            Dim frm = Open(w)
+            Try
+                Assert.Contains(serial, Shown(frm.GridControlSilentDevices))
+                Assert.Contains(vertrag, Shown(frm.VWNotInListDataGridView))
+                Assert.Contains(vertrag, Shown(frm.TBVERTRAG_NOTEXISTDataGridView))
+                Assert.Contains(serial, Shown(frm.GridControl1))
+                Assert.Contains(serial, Shown(frm.GridControl2))
+                Assert.Contains(serial, Shown(frm.GridControl3))
+                Assert.Contains(serial, Shown(frm.GridControl4))
+            Finally
+                frm.Close()
+            End Try
+        End Using
         Assert.True(File.Exists(layout))
         Assert.NotEqual("", Global.BRAMEVIO.My.MySettings.Default.VWNotInListDataGridView)
     End Sub
 
     <Fact>
     Public Sub Each_tab_exports_its_report_to_Excel()
-        Dim frm = Open()
-        Try
-            For Each export In {(frm.ToolStripButton24, "SilentDevices", serial),
-                                (frm.tsbExcel_GeraeteNotinList, "Geräte nicht in Liste", vertrag),
-                                (frm.ToolStripButton5, "Vertrag nicht gepflegt", vertrag),
-                                (frm.tsbExcel_Geraetemeldung, "Gerätemeldung fehlt", serial),
-                                (frm.ToolStripButton19, "Supplies ohne ZO", serial),
-                                (frm.ToolStripButton34, "Nicht definierte Supplies", serial),
-                                (frm.ToolStripButton29, "Silent Supplies", serial)}
-                Microsoft.Office.Interop.Excel.Application.LastFile = Nothing
-                export.Item1.PerformClick()
-                Dim csv = Microsoft.Office.Interop.Excel.Application.LastFile
-                Assert.StartsWith(export.Item2, Path.GetFileName(csv))
-                Assert.Contains(export.Item3, File.ReadAllText(csv).Split(";"c, ControlChars.Cr, ControlChars.Lf))
-            Next
-        Finally
-            frm.Close()
-        End Try
+        Using w = MainWindow.Open()
+            Dim frm = Open(w)
+            Try
+                For Each export In {(frm.ToolStripButton24, "SilentDevices", serial),
+                                    (frm.tsbExcel_GeraeteNotinList, "Geräte nicht in Liste", vertrag),
+                                    (frm.ToolStripButton5, "Vertrag nicht gepflegt", vertrag),
+                                    (frm.tsbExcel_Geraetemeldung, "Gerätemeldung fehlt", serial),
+                                    (frm.ToolStripButton19, "Supplies ohne ZO", serial),
+                                    (frm.ToolStripButton34, "Nicht definierte Supplies", serial),
+                                    (frm.ToolStripButton29, "Silent Supplies", serial)}
+                    Microsoft.Office.Interop.Excel.Application.LastFile = Nothing
+                    export.Item1.PerformClick()
+                    Dim csv = Microsoft.Office.Interop.Excel.Application.LastFile
+                    Assert.StartsWith(export.Item2, Path.GetFileName(csv))
+                    Assert.Contains(export.Item3, File.ReadAllText(csv).Split(";"c, ControlChars.Cr, ControlChars.Lf))
+                Next
+            Finally
+                frm.Close()
+            End Try
+        End Using
     End Sub
 End Class

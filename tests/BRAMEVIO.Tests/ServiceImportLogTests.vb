@@ -14,11 +14,10 @@ Public Class ServiceImportLogTests
         Db.Exec("INSERT INTO TBGERAETE_VERFOLGUNG (BEZEICHNUNG, SERIENNR, MARKT, VERTRAG, MELDEDATUM) VALUES ('Modell X', @p0, 'Markt 1', @p1, @p2)", serial, vertrag, Today.ToString("dd.MM.yyyy"))
     End Sub
 
-    ' As FMMain opens it: New and ShowDialog; the steps run while it is shown.
+    ' As FMMain opens it (ToolStripButton10: New and ShowDialog); the steps run while it is shown.
     Private Shared Sub Show(steps As Action(Of frmServiceImportLog))
-        Using New Modal(Of frmServiceImportLog)(steps)
-            Dim frm As New frmServiceImportLog
-            frm.ShowDialog()
+        Using w = MainWindow.Open(), m As New Modal(Of frmServiceImportLog)(steps)
+            w.Form.ToolStripButton10.PerformClick()
         End Using
     End Sub
 
@@ -31,20 +30,21 @@ Public Class ServiceImportLogTests
         Dim layouts = {"frmServiceImportLog_dgv1UserLayout.xml", "frmServiceImportLog_dgv2UserLayout.xml"}.Select(Function(n) Path.Combine(Application.UserAppDataPath, n)).ToList()
         layouts.ForEach(AddressOf File.Delete)
         Dim spaeter = Db.Unique("V")
-        Using MessageBoxes.Answer(DialogResult.OK)
-            Show(Sub(f)
-                     Assert.Contains(vertrag, Values(f.GridView1, "VERTRAG"))
-                     Assert.Equal(0, f.GridView2.RowCount)
-                     Db.Exec("INSERT INTO TBSERVICE_IMP_LOG (VERTRAG, IMPORT_STATE) VALUES (@p0, 'OK')", spaeter)
-                     f.ToolStripButton1.PerformClick()
-                     Assert.Contains(spaeter, Values(f.GridView1, "VERTRAG"))
-                     f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
-                     f.ToolStripButton7.PerformClick()
-                     Assert.Contains(serial, Values(f.GridView2, "SERIENNR"))
-                 End Sub)
+        Using w = MainWindow.Open(), m As New Modal(Of frmServiceImportLog)(
+                Sub(f)
+                    ' A missing layout file on the first opening is no error.
+                    Assert.Empty(MessageBoxes.Texts)
+                    Assert.Contains(vertrag, Values(f.GridView1, "VERTRAG"))
+                    Assert.Equal(0, f.GridView2.RowCount)
+                    Db.Exec("INSERT INTO TBSERVICE_IMP_LOG (VERTRAG, IMPORT_STATE) VALUES (@p0, 'OK')", spaeter)
+                    f.ToolStripButton1.PerformClick()
+                    Assert.Contains(spaeter, Values(f.GridView1, "VERTRAG"))
+                    f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
+                    f.ToolStripButton7.PerformClick()
+                    Assert.Contains(serial, Values(f.GridView2, "SERIENNR"))
+                End Sub), b = MessageBoxes.Answer(DialogResult.OK)
+            w.Form.ToolStripButton10.PerformClick()
         End Using
-        ' A missing layout file on the first opening is no error.
-        Assert.Empty(MessageBoxes.Texts)
         Assert.All(layouts, Sub(l) Assert.True(File.Exists(l)))
     End Sub
 
