@@ -1,52 +1,3 @@
-Imports System.Reflection
-
-''' <summary>
-''' Answers the file dialogs the code shows. Under Mono a FileDialog runs a form of the application
-''' (CommonDialog+DialogForm); a timer types the given file name into it and presses Open/Save,
-''' or Cancel when the name is Nothing.
-''' </summary>
-Public Class FileDialogs
-    Implements IDisposable
-
-    Private Const Hidden = BindingFlags.NonPublic Or BindingFlags.Instance
-    Private ReadOnly _timer As New Timer With {.Interval = 50}
-    Private ReadOnly _file As String
-
-    Private Sub New(file As String)
-        _file = file
-        AddHandler _timer.Tick, AddressOf Fill
-        _timer.Start()
-    End Sub
-
-    ''' <summary>How many file dialogs were answered since the last Answer.</summary>
-    Public Shared Property Answered As Integer
-
-    Public Shared Function Answer(file As String) As FileDialogs
-        Answered = 0
-        Return New FileDialogs(file)
-    End Function
-
-    Private Sub Fill(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name <> "DialogForm" OrElse Not f.Visible Then Continue For
-            Dim dlg = f.GetType().GetField("owner", Hidden).GetValue(f)
-            If Not TypeOf dlg Is FileDialog Then Continue For
-            Answered += 1
-            If _file Is Nothing Then
-                GetType(FileDialog).GetMethod("OnClickCancelButton", Hidden).Invoke(dlg, {Nothing, EventArgs.Empty})
-            Else
-                DirectCast(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dlg), ComboBox).Text = _file
-                GetType(FileDialog).GetMethod("OnClickOpenSaveButton", Hidden).Invoke(dlg, {Nothing, EventArgs.Empty})
-            End If
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        _timer.Stop()
-        _timer.Dispose()
-    End Sub
-End Class
-
 ''' <summary>
 ''' Drives a window the code shows modally (ShowDialog): once a form of type T is shown, a timer runs
 ''' the test's steps on it and closes it; a failure in the steps is raised again by Dispose.
@@ -110,7 +61,13 @@ Public Module Db
         Return prefix & "-" & Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
+    ''' <summary>
+    ''' Each test starts on new stand-in sessions: a statement prepared in an earlier test's session and
+    ''' run again there after a plain-text result can come back with that result's column names
+    ''' (MySqlConnector and MariaDB's metadata skipping in the SQL Server stand-in).
+    ''' </summary>
     Public Sub UseStandIn()
+        SqlClient.SqlConnection.ClearAllPools()
         Global.BRAMEVIO.My.MySettings.Default.ConfigConnectionString = TestDb.ConnectionString
     End Sub
 End Module

@@ -16,10 +16,10 @@ Public Class ImportProdukteTests
         Db.Exec("INSERT INTO TBIMPORT_PRODUKT (VERTRAGSNR, SERIEN_NR, ERFASSTWER, MANDANT_ID) VALUES ('V1', 'SN1', 'test', @p0)", mandant)
     End Sub
 
-    ' As FMMain opens it: the default instance, modal; the steps run while it is shown.
+    ' As FMMain opens it (tsbtn_showImport: the default instance, modal); the steps run while it is shown.
     Private Shared Sub Show(steps As Action(Of frmImport_Produkte))
-        Using New Modal(Of frmImport_Produkte)(steps)
-            Global.BRAMEVIO.My.MyProject.Forms.frmImport_Produkte.ShowDialog()
+        Using w = MainWindow.Open(), m As New Modal(Of frmImport_Produkte)(steps)
+            w.Form.tsbtn_showImport.PerformClick()
         End Using
     End Sub
 
@@ -40,12 +40,12 @@ Public Class ImportProdukteTests
     <Fact>
     Public Sub Import_without_client_or_file_keeps_the_old_import()
         Show(Sub(f)
-                 Using FileDialogs.Answer(Nothing)
+                 Using MessageBoxes.Answer(DialogResult.Cancel)
                      f.btnStartImport.PerformClick()
-                     Assert.Equal(0, FileDialogs.Answered)
+                     Assert.Empty(MessageBoxes.Texts)
                      f.cmbMandant.SelectedValue = mandant
                      f.btnStartImport.PerformClick()
-                     Assert.Equal(1, FileDialogs.Answered)
+                     Assert.Equal({"Importieren der Vertrags-Produkt-Daten"}, MessageBoxes.Texts)
                  End Using
              End Sub)
         Assert.Equal(1, ImportRows())
