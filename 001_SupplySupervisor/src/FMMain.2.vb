@@ -11,7 +11,7 @@ Partial Public Class FMMain
     ''' adapters hold at this point, not My.Settings.ConfigConnectionString. They are also outside
     ''' the Try below, so its message box does not report their failures.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Hinzugefügt, um Daten in die Tabelle "MyDataset.VWGERAET_ORDER" zu laden. Sie können diese bei Bedarf verschieben oder entfernen.
         Me.VWGERAET_ORDERTableAdapter.Fill(Me.MyDataset.VWGERAET_ORDER)
 
@@ -140,13 +140,13 @@ Partial Public Class FMMain
 
     End Sub
 
-    Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         'Variablen des Formstatus übergeben:
         FormLoaded = True
 
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             ' The cursor is not reset here.
             Me.Cursor = Cursors.WaitCursor
@@ -373,6 +373,31 @@ Partial Public Class FMMain
         Me.Cursor = Cursors.Default
     End Sub
 
+    Private Sub tsbGeraeteRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbGeraeteRefresh.Click
+        Refresh_Geraete()
+    End Sub
+
+    Private Sub tsbGeraeteOrderRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbGeraeteOrderRefresh.Click
+        Try
+            Me.Cursor = Cursors.WaitCursor
+
+            Me.VWGERAET_ORDERTableAdapter.Fill(Me.MyDataset.VWGERAET_ORDER)
+            Me.VWSUPPLIES_TO_ORDERTableAdapter.Fill(Me.MyDataset.VWSUPPLIES_TO_ORDER)
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Laden der Bestellungen:")
+        End Try
+        Me.Cursor = Cursors.Default
+
+        ReportViewer1.RefreshReport()
+    End Sub
+
+    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click
+        'Bestellung als Bericht anzeigen:
+        TabControl1.SelectedTab = TabPage3
+        ReportViewer1.RefreshReport()
+    End Sub
+
     Private Sub tsbStatus_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbStatus_Refresh.Click
         Status_Refresh()
     End Sub
@@ -460,6 +485,12 @@ Partial Public Class FMMain
 
     Private Sub btnFolderArchiv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFolderArchiv.Click
         Archiv_Ordner()
+
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        XML_verarbeiten()
+        Refresh_Supplies()
 
     End Sub
 

@@ -133,13 +133,13 @@ Namespace MyDatasetTableAdapters
             tableMapping.ColumnMappings.Add("GUID", "GUID")
             tableMapping.ColumnMappings.Add("GERAETE_ID", "GERAETE_ID")
             tableMapping.ColumnMappings.Add("BEZEICHNUNG", "BEZEICHNUNG")
-            tableMapping.ColumnMappings.Add("MARKT", "MARKT")
-            tableMapping.ColumnMappings.Add("SERIENNR", "SERIENNR")
             tableMapping.ColumnMappings.Add("IP_ADRESSE", "IP_ADRESSE")
+            tableMapping.ColumnMappings.Add("SERIENNR", "SERIENNR")
             tableMapping.ColumnMappings.Add("PAGE_COUNT", "PAGE_COUNT")
-            tableMapping.ColumnMappings.Add("PPM", "PPM")
+            tableMapping.ColumnMappings.Add("MARKT", "MARKT")
             tableMapping.ColumnMappings.Add("DATEINAME", "DATEINAME")
             tableMapping.ColumnMappings.Add("MELDEDATUM", "MELDEDATUM")
+            tableMapping.ColumnMappings.Add("MODEL_NR", "MODEL_NR")
             tableMapping.ColumnMappings.Add("ERFASSTWANN", "ERFASSTWANN")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
@@ -150,21 +150,21 @@ Namespace MyDatasetTableAdapters
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [TBGERAETE_VERFOLGUNG] SET [GERAETE_ID] = @GERAETE_ID, [BEZEICHNUNG] = @B"& _ 
-                "EZEICHNUNG, [MARKT] = @MARKT, [SERIENNR] = @SERIENNR, [IP_ADRESSE] = @IP_ADRESSE"& _ 
-                ", [PAGE_COUNT] = @PAGE_COUNT, [PPM] = @PPM, [DATEINAME] = @DATEINAME, [MELDEDATU"& _ 
-                "M] = @MELDEDATUM WHERE ([GUID] = @Original_GUID);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT GUID, GERAETE_ID, BEZEICHNUNG, MARKT, SERIENNR, IP_ADRESSE, PAGE_COUNT, P"& _ 
-                "PM, DATEINAME, MELDEDATUM, ERFASSTWANN FROM TBGERAETE_VERFOLGUNG WHERE (GUID = @"& _ 
-                "GUID)"
+                "EZEICHNUNG, [IP_ADRESSE] = @IP_ADRESSE, [SERIENNR] = @SERIENNR, [PAGE_COUNT] = @"& _ 
+                "PAGE_COUNT, [MARKT] = @MARKT, [DATEINAME] = @DATEINAME, [MELDEDATUM] = @MELDEDAT"& _ 
+                "UM, [MODEL_NR] = @MODEL_NR WHERE ([GUID] = @Original_GUID);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT GUID, GERAETE_ID, BEZEICHNUNG, IP_ADRESSE, SERIENNR, PAGE_COUNT, MARKT, D"& _ 
+                "ATEINAME, MELDEDATUM, MODEL_NR, ERFASSTWANN FROM TBGERAETE_VERFOLGUNG WHERE (GUI"& _ 
+                "D = @GUID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@GERAETE_ID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "GERAETE_ID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BEZEICHNUNG", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BEZEICHNUNG", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MARKT", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MARKT", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SERIENNR", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SERIENNR", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IP_ADRESSE", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "IP_ADRESSE", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SERIENNR", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SERIENNR", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PAGE_COUNT", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PAGE_COUNT", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PPM", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PPM", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MARKT", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MARKT", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DATEINAME", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DATEINAME", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MELDEDATUM", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MELDEDATUM", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MODEL_NR", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "MODEL_NR", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_GUID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "GUID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@GUID", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "GUID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
@@ -182,8 +182,8 @@ Namespace MyDatasetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT        GUID, GERAETE_ID, BEZEICHNUNG, MARKT, SERIENNR, IP_ADRESSE, PAGE_C"& _ 
-                "OUNT, PPM, DATEINAME, MELDEDATUM, ERFASSTWANN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            TBGERAETE_VERFOLGUNG"
+            Me._commandCollection(0).CommandText = "SELECT        GUID, GERAETE_ID, BEZEICHNUNG, IP_ADRESSE, SERIENNR, PAGE_COUNT, M"& _ 
+                "ARKT, DATEINAME, MELDEDATUM, MODEL_NR, ERFASSTWANN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            TBGERAETE_VERFOLGUNG"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

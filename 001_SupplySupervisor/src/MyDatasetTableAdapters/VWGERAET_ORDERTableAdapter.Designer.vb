@@ -107,8 +107,8 @@ Namespace MyDatasetTableAdapters
             tableMapping.ColumnMappings.Add("SERIENNR", "SERIENNR")
             tableMapping.ColumnMappings.Add("MARKT", "MARKT")
             tableMapping.ColumnMappings.Add("IP_ADRESSE", "IP_ADRESSE")
-            tableMapping.ColumnMappings.Add("MODEL_NR", "MODEL_NR")
             tableMapping.ColumnMappings.Add("PAGE_COUNT", "PAGE_COUNT")
+            tableMapping.ColumnMappings.Add("PPM", "PPM")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -125,8 +125,7 @@ Namespace MyDatasetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT        GERAET_ID, DEVICE, SERIENNR, MARKT, IP_ADRESSE, MODEL_NR, PAGE_COU"& _ 
-                "NT"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            VWGERAET_ORDER"
+            Me._commandCollection(0).CommandText = "SELECT        GERAET_ID, DEVICE, SERIENNR, MARKT, IP_ADRESSE, PAGE_COUNT, PPM"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            VWGERAET_ORDER"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

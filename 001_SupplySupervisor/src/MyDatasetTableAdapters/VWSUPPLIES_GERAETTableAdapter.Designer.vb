@@ -134,7 +134,7 @@ Namespace MyDatasetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT        SUPPLY_ID, MARKT, DEVICE, SUPPLY_BEZ, LEVEL, SCHWELLENWERT, PARTNU"& _ 
                 "MBER, SERIENNR, STATUS_ID, STATUS, ERFASSTWANN, GEAENDERTWER, GEAENDERTWANN, GER"& _ 
-                "AET_ID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            VWSUPPLIES_AKTUELL"
+                "AET_ID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            VWSUPPLIES_GERAET"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
