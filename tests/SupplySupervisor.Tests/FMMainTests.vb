@@ -1,0 +1,241 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports Supply_Supervisor
+
+''' <summary>The jobs of 001's main window, driven through FMMain on the stand-in database.</summary>
+<Collection("UI")>
+Public Class FMMainTests
+
+    Private Shared ReadOnly LayoutOrder As String = Path.Combine(Application.StartupPath, "VWGERAET_ORDERDG.xml")
+    Private Shared ReadOnly LayoutSupplies As String = Path.Combine(Application.StartupPath, "VWSUPPLIES_DG.xml")
+
+    <Fact>
+    Public Sub Start_ShowsUserMachineAndConnection_FillsTheGrids_AndLoadsTheLayouts()
+        Dim device = TestDb.Device("Start-Drucker", "Markt Start")
+        TestDb.Supply(device, "Toner Start", 5, 2)
+        File.WriteAllText(LayoutOrder, "<Layout><Column Field=""DEVICE"" DisplayIndex=""0"" Width=""222"" Visible=""True"" /></Layout>")
+        Settings("TBSTATUSDataGridView") = "0/61$1/62$2/63$3/64$4/65$5/66$6/67$"
+
+        Using boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = Program.Start()
+            Assert.Empty(MessageBoxes.Texts)
+            Assert.Equal(Environment.UserName, f.StatusUser.Text)
+            Assert.StartsWith(My.Computer.Name & " - IP: ", f.Status_Machine.Text)
+            Assert.EndsWith(" mit ConnectionString: " & TestDb.ConnectionString, f.Status_Connection.Text)
+
+            Assert.Contains("Start-Drucker", Column(f.VWGERAET_ORDERDG, "DEVICE"))
+            Assert.Contains("Bestellung erforderlich", Column(f.TBSTATUSDataGridView, "statusBezeichnung"))
+            Assert.Equal(CInt(TestDb.Scalar("SELECT STATUS_BEST FROM TBKONFIGURATION WHERE GUID = 1")), f.ComboBox2.SelectedValue)
+            Assert.Equal(CStr(TestDb.Scalar("SELECT DEF_SW FROM TBKONFIGURATION WHERE GUID = 1")), f.DEF_SWTextBox.Text)
+
+            Assert.Equal(222, f.VWGERAET_ORDERDG.Columns("DEVICE").Width)
+            Assert.Equal(0, f.VWGERAET_ORDERDG.Columns("DEVICE").DisplayIndex)
+            Assert.Equal({61, 62, 63, 64, 65, 66, 67}, f.TBSTATUSDataGridView.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Width))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Close_SavesTheGridLayouts()
+        File.Delete(LayoutOrder)
+        File.Delete(LayoutSupplies)
+        Settings("TBSTATUSDataGridView") = ""
+        Using boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = Program.Start()
+            f.TBSTATUSDataGridView.Columns(1).Width = 123
+            f.VWGERAET_ORDERDG.Columns("SERIENNR").Width = 77
+            f.Close()
+            Assert.Empty(MessageBoxes.Texts)
+        End Using
+
+        Assert.Contains("<Column Field=""SERIENNR"" DisplayIndex=""2"" Width=""77"" Visible=""True"" />", File.ReadAllText(LayoutOrder))
+        Assert.True(File.Exists(LayoutSupplies))
+        Assert.Equal("123", CStr(Settings("TBSTATUSDataGridView")).Split("$"c)(1).Split("/"c)(1))
+        Assert.Equal(14, CStr(Settings("VWSUPPLIES_GERAETDataGridView")).Split("$"c).Length - 1)
+        Assert.Equal(8, CStr(Settings("VWSUPPLIES_TO_ORDERDataGridView")).Split("$"c).Length - 1)
+    End Sub
+
+    <Fact>
+    Public Sub Connect_StoresTheConnectionWhenConfirmed_AndPointsTheAdaptersAtIt()
+        Dim port = If(Environment.GetEnvironmentVariable("SQL_PORT"), "1433")
+        Using boxes = MessageBoxes.Answer(DialogResult.Yes)
+            Dim f = Program.Start()
+            f.TCMain.SelectedTab = f.tpEinstellungen
+            f.txtServer.Text = "127.0.0.1," & port
+            f.txtDatenbank.Text = "MC2_SUPPLYWATCH"
+            f.txtUser.Text = "sa"
+            f.txtPasswort.Text = "standin"
+            f.BtnConnect.PerformClick()
+
+            Assert.Equal({"Die Verbindung wurde erfolgreich aufgebaut!" & vbNewLine & "Möchten Sie diese Verbindung nun in der Anwendung speichern?"}, MessageBoxes.Texts)
+            Dim stored As New SqlConnectionStringBuilder(Settings.ConfigConnectionString)
+            Assert.Equal("127.0.0.1," & port, stored.DataSource)
+            Assert.False(stored.IntegratedSecurity)
+            Assert.Equal(Settings.ConfigConnectionString, f.txtActualConnection.Text)
+            Assert.Equal(Settings.ConfigConnectionString, f.VWGERAET_ORDERTableAdapter.Connection.ConnectionString)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Connect_ReportsAServerThatDoesNotAnswer_AndKeepsTheStoredConnection()
+        Using boxes = MessageBoxes.Answer(DialogResult.Yes)
+            Dim f = Program.Start()
+            f.txtServer.Text = "127.0.0.1,1"
+            f.txtDatenbank.Text = "MC2_SUPPLYWATCH"
+            f.BtnConnect.PerformClick()
+
+            Assert.StartsWith("Fehler beim Verbindungsaufbau: " & vbNewLine, Assert.Single(MessageBoxes.Texts))
+            Assert.Equal(TestDb.ConnectionString, Settings.ConfigConnectionString)
+            Assert.Equal(Cursors.Default, f.Cursor)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveKonfig_WritesTheChangedDefaults()
+        Using boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = Program.Start()
+            Try
+                f.TCMain.SelectedTab = f.tpEinstellungen
+                f.ComboBox1.Focus()
+                f.ComboBox1.SelectedValue = 5
+                f.DEF_SWTextBox.Focus()
+                f.DEF_SWTextBox.Text = "15"
+                f.btnSaveKonfig.Focus()
+                f.btnSaveKonfig.PerformClick()
+
+                Assert.Empty(MessageBoxes.Texts)
+                Assert.Equal(5, CInt(TestDb.Scalar("SELECT STATUS_OK FROM TBKONFIGURATION WHERE GUID = 1")))
+                Assert.Equal(15, CInt(TestDb.Scalar("SELECT DEF_SW FROM TBKONFIGURATION WHERE GUID = 1")))
+                Assert.Equal(Environment.UserName, f.GEAENDERTWERTextBox.Text)
+            Finally
+                TestDb.Scalar("UPDATE TBKONFIGURATION SET STATUS_OK = 1, DEF_SW = 10 WHERE GUID = 1")
+                f.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Status_RefreshShowsTheStoredStati_AndSaveStoresANewOne()
+        Dim outside = "Extern " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim typed = "Neu " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = Program.Start()
+            f.TCMain.SelectedTab = f.tpEinstellungen
+            TestDb.Scalar("INSERT INTO TBSTATUS (BEZEICHNUNG, ERFASSTWER) VALUES (@p0, 'TEST')", outside)
+            f.tsbStatus_Refresh.PerformClick()
+            Assert.Contains(outside, Column(f.TBSTATUSDataGridView, "statusBezeichnung"))
+
+            Dim row = DirectCast(f.TBSTATUSBindingSource.AddNew(), DataRowView)
+            row("BEZEICHNUNG") = typed
+            row("BESCHREIBUNG") = "im Raster erfasst"
+            f.TBSTATUSBindingSource.EndEdit()
+            f.tsbStatus_Save.PerformClick()
+
+            Assert.Equal({"Status-Daten wurden erfolgreich gespeichert!"}, MessageBoxes.Texts)
+            Assert.Equal(Environment.UserName, TestDb.Scalar("SELECT ERFASSTWER FROM TBSTATUS WHERE BEZEICHNUNG = @p0", typed))
+            Assert.True(CInt(row("GUID")) > 0)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SuppliesRefresh_MakesACheckBoxPerStatus_AndShowsTheSuppliesOfTheChosenStatus()
+        Dim device = TestDb.Device("Supply-Drucker", "Markt Supply")
+        Dim ok = TestDb.Supply(device, "Toner voll", 80, 1)
+        Dim low = TestDb.Supply(device, "Toner leer", 2, 2)
+        Using boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = Program.Start()
+            f.TCUebersicht.SelectedTab = f.TabPage2
+            f.tsbSupplies_Refresh.PerformClick()
+
+            Dim boxesShown = f.grbStati.Controls.OfType(Of CheckBox)().Select(Function(c) c.Name).ToList()
+            Assert.Equal(CInt(TestDb.Scalar("SELECT COUNT(*) FROM TBSTATUS")), boxesShown.Count)
+            Assert.Contains("grbBestellung erforderlich", boxesShown)
+
+            f.TBWH_STATUSFILTERBindingSource.Position = f.TBWH_STATUSFILTERBindingSource.Find("GUID", 2)
+            Assert.Contains(low, Column(f.VWSUPPLIES_DG, "SUPPLY_ID"))
+            Assert.DoesNotContain(ok, Column(f.VWSUPPLIES_DG, "SUPPLY_ID"))
+            f.TBWH_STATUSFILTERBindingSource.Position = f.TBWH_STATUSFILTERBindingSource.Find("GUID", 1)
+            Assert.Contains(ok, Column(f.VWSUPPLIES_DG, "SUPPLY_ID"))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GeraeteAbrufen_ListsTheDevices()
+        Using boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = Program.Start()
+            Dim device = TestDb.Device("Geräte-Drucker", "Markt Geräte")
+            f.TCUebersicht.SelectedTab = f.tpGeraete
+            f.tsbGeraeteRefresh.PerformClick()
+
+            Assert.Contains(device, Column(f.TBGERAET_DG, "GUID"))
+            Assert.Contains("Geräte-Drucker", Column(f.TBGERAET_DG, "BEZEICHNUNG"))
+            Assert.Equal(Cursors.Default, f.Cursor)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Orders_ShowEachDeviceWithItsSuppliesToOrder_AndTheOrderReport()
+        Using boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = Program.Start()
+            Dim device = TestDb.Device("Order-Drucker", "Markt Order")
+            Dim toner = TestDb.Supply(device, "Toner fast leer", 3, 2)
+            Dim drum = TestDb.Supply(device, "Trommel fast leer", 4, 2)
+            TestDb.Supply(device, "Toner voll", 90, 1)
+            f.tsbGeraeteOrderRefresh.PerformClick()
+
+            Assert.Contains("Order-Drucker", Column(f.VWGERAET_ORDERDG, "DEVICE"))
+            f.VWGERAET_ORDERBindingSource.Position = f.VWGERAET_ORDERBindingSource.Find("GERAET_ID", device)
+            Assert.Equal({toner, drum}, Column(f.VWSUPPLIES_TO_ORDERDataGridView, "Column1").Cast(Of Integer).OrderBy(Function(i) i))
+
+            f.ToolStripButton10.PerformClick()
+            Assert.Same(f.TabPage3, f.TabControl1.SelectedTab)
+            Dim shown = f.ReportViewer1.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.OfType(Of GroupBox)()).ToDictionary(
+                Function(b) b.Text, Function(b) b.Controls.OfType(Of DataGridView)().Single())
+            Assert.Equal(f.VWGERAET_ORDERBindingSource.Count, shown("Order_Kopf").Rows.Count)
+            Assert.Equal({"Toner fast leer", "Trommel fast leer"}, Column(shown("Order_Pos"), "SUPPLY_BEZ").Cast(Of String).OrderBy(Function(s) s))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FolderButtons_StoreTheChosenFolders_AndCancelKeepsThem()
+        Dim xml = Program.NewFolder("xml-neu")
+        Dim archiv = Program.NewFolder("archiv-neu")
+        Using boxes = MessageBoxes.Answer(DialogResult.OK, xml, archiv, Nothing)
+            Dim f = Program.Start()
+            f.TCMain.SelectedTab = f.tpEinstellungen
+            f.Button1.PerformClick()
+            f.btnFolderArchiv.PerformClick()
+            f.Button1.PerformClick()
+
+            Assert.Equal(xml, f.txtXML_Folder.Text)
+            Assert.Equal(xml, Settings.XML_Folder)
+            Assert.Equal(archiv, f.txtArchiv.Text)
+            Assert.Equal(archiv, Settings.XMLArchiv)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Start_WithoutFolders_AsksForTheXmlAndTheArchiveFolder()
+        Dim xml = Program.NewFolder("xml-start")
+        Dim archiv = Program.NewFolder("archiv-start")
+        Settings.XML_Folder = ""
+        Settings.XMLArchiv = ""
+        Using boxes = MessageBoxes.Answer(DialogResult.OK, xml, archiv)
+            Dim f = Program.Start(withFolders:=False)
+
+            Assert.Equal({"Bitte geben Sie den zu überwachenden XML-Ordner an!",
+                          "Bitte geben Sie den Archivordner für eingelesene XML-Files an!"}, MessageBoxes.Texts)
+            Assert.Same(f.tpEinstellungen, f.TCMain.SelectedTab)
+            Assert.Equal(xml, Settings.XML_Folder)
+            Assert.Equal(archiv, Settings.XMLArchiv)
+            f.Close()
+        End Using
+    End Sub
+End Class
