@@ -84,6 +84,25 @@ Partial Public Class FMMain
 
     End Sub
 
+    ''' <summary>
+    ''' The detail lists (supplies of the chosen status, supplies to order of the chosen device) are
+    ''' binding sources on a relation of another binding source. Mono's BindingSource drops such a
+    ''' DataMember when its DataSource is set and does not follow the parent's current row, so both
+    ''' are set again whenever the parent's list or current row changes. Mono's DataGridView maps its
+    ''' designer columns to the list's properties only when it is bound, so the order grid is bound again.
+    ''' </summary>
+    Private Sub Relationen_aktualisieren(ByVal sender As Object, ByVal e As System.EventArgs) Handles TBWH_STATUSFILTERBindingSource.CurrentChanged, TBWH_STATUSFILTERBindingSource.ListChanged, VWGERAET_ORDERBindingSource.CurrentChanged, VWGERAET_ORDERBindingSource.ListChanged
+        If sender Is TBWH_STATUSFILTERBindingSource Then
+            VWSUPPLIESBindingSource.DataMember = ""
+            VWSUPPLIESBindingSource.DataMember = "TBWH_STATUSFILTER_VWSUPPLIES"
+        Else
+            VWSUPPLIES_TO_ORDERBindingSource.DataMember = ""
+            VWSUPPLIES_TO_ORDERBindingSource.DataMember = "VWGERAET_ORDER_VWSUPPLIES_TO_ORDER"
+            VWSUPPLIES_TO_ORDERDataGridView.DataSource = Nothing
+            VWSUPPLIES_TO_ORDERDataGridView.DataSource = VWSUPPLIES_TO_ORDERBindingSource
+        End If
+    End Sub
+
     Private Sub TextBoxen_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DEF_SWTextBox.GotFocus, txtDatenbank.GotFocus, txtServer.GotFocus, txtUser.GotFocus, txtPasswort.GotFocus
         DirectCast(sender, TextBox).BackColor = Color.Lime
     End Sub
