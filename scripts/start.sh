@@ -12,7 +12,7 @@ dotnet build SupplyMonitor.sln -c Debug -nologo -v q || exit 1
 scripts/services.sh start || exit 1
 # 001 reads its connection strings from My.Settings: the adapters' application setting from
 # SupplySupervisor.exe.config, ConfigConnectionString from the user.config that Mono's settings provider
-# keeps under $XDG_CONFIG_HOME/SupplySupervisor/SupplySupervisor.exe_Url_<sha1 of the exe's file URL>/.
+# keeps under $XDG_DATA_HOME/SupplySupervisor/SupplySupervisor.exe_Url_<sha1 of the exe's file URL>/.
 # Both are pointed at the local stand-in; the other user settings stay as the program saved them.
 if [ "$1" = supplysupervisor ]; then
     python3 - "$(pwd)/$exe" "Data Source=127.0.0.1,${SQL_PORT:-1433};Initial Catalog=MC2_SUPPLYWATCH;User ID=sa;Password=standin" <<'PY' || exit 1
@@ -31,7 +31,7 @@ text = text.replace("<configuration>", "<configuration>\n  <!-- start.sh --><con
 open(cfg, "w", encoding="utf-8").write(text)
 # user.config: ConfigConnectionString
 url = "file://" + os.path.abspath(exe)
-base = os.environ.get("XDG_CONFIG_HOME") or os.path.expanduser("~/.config")
+base = os.environ.get("XDG_DATA_HOME") or os.path.expanduser("~/.local/share")
 path = os.path.join(base, "SupplySupervisor", "SupplySupervisor.exe_Url_" + hashlib.sha1(url.encode()).hexdigest(), "user.config")
 if os.path.exists(path):
     root = ET.parse(path).getroot()
