@@ -15,6 +15,8 @@ cs="Data Source=127.0.0.1,${SQL_PORT:-1433};Initial Catalog=MC2_SUPPLYWATCH;User
 case "$1" in
   bramevio) python3 scripts/settings.py "$exe" BRAMEVIO.My.MySettings \
                 "user:ConfigConnectionString=$cs" "app:BRAMEVIOConnectionString=$cs" || exit 1 ;;
+  supplysupervisor) python3 scripts/settings.py "$exe" Supply_Supervisor.My.MySettings \
+                "user:ConfigConnectionString=$cs" "app:MC2_SUPPLYWATCHConnectionString=$cs" || exit 1 ;;
 esac
 export MONO_IOMAP=all
 if [ -n "${DISPLAY:-}" ]; then
