@@ -1,19 +1,35 @@
 #!/usr/bin/env bash
-# Builds the solution, starts the services the tests need and runs every test project under Mono
-# (net48 xunit console runner) on an Xvfb display. Ends with one line "N passed, N failed".
+# Builds the solution, starts the services the tests need and runs every test class under Mono (net48
+# xunit console runner, one process per class) on one Xvfb display. Ends with one line "N passed, N failed".
+# Mono 6.8's libgdiplus can crash natively when the finalizer thread frees a font while the UI thread
+# draws (a double free in fontconfig); a class whose runner dies that way, without results, runs once more.
 set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build SupplyMonitor.sln -c Debug -nologo -v q || exit 1
 scripts/services.sh start --fresh || exit 1
 export MONO_IOMAP=all
 results=$(mktemp -d)
+if [ -z "${DISPLAY:-}" ]; then
+    Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$results/display" 2>/dev/null &
+    xvfb=$!
+    for _ in $(seq 100); do [ -s "$results/display" ] && break; sleep 0.1; done
+    export DISPLAY=":$(cat "$results/display")"
+fi
 status=0
-for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
-    dir=$(dirname "$dll")
-    name=$(basename "$dll" .dll)
-    (cd "$dir" && timeout 3600 xvfb-run -a -s "-screen 0 1280x1024x24" \
-        mono xunit.console.exe "$name.dll" -parallel none -noshadow -xml "$results/$name.xml") || status=1
+for proj in tests/*/; do
+    name=$(basename "$proj")
+    for class in $(grep -l "<Fact" "$proj"*.vb | xargs sed -n 's/^Public Class \([A-Za-z0-9_]*\).*/\1/p'); do
+        out="$results/$name.$class.xml"
+        for try in 1 2; do
+            (cd "$proj/bin/Debug/net48" && timeout 900 mono xunit.console.exe "$name.dll" -class "$name.$class" \
+                -parallel none -noshadow -nologo -xml "$out") && break
+            [ -s "$out" ] && { status=1; break; }
+            echo "$name.$class: the runner ended without results (try $try)"
+        done
+        [ -s "$out" ] || status=1
+    done
 done
+[ -n "${xvfb:-}" ] && kill "$xvfb"
 python3 - "$results" <<'PY' || status=1
 import sys, glob, xml.etree.ElementTree as ET
 p = f = 0

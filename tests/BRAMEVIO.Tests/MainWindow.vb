@@ -87,6 +87,9 @@ Public NotInheritable Class MainWindow
             WaitUntil(Function() Form.IsDisposed, 5000)
         End Using
         Form.Dispose()
+        ' finalizers of the window's fonts run now, not later beside the next window's drawing (libgdiplus)
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Assert.True(Errors.Count = 0, "unhandled: " & String.Join(vbLf, Errors))
     End Sub
 End Class
