@@ -16,26 +16,28 @@ if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=":$(cat "$results/display")"
 fi
 status=0
+missing=0
 for proj in tests/*/; do
     name=$(basename "$proj")
     for class in $(grep -l "<Fact" "$proj"*.vb | xargs sed -n 's/^Public Class \([A-Za-z0-9_]*\).*/\1/p'); do
         out="$results/$name.$class.xml"
         for try in 1 2; do
-            (cd "$proj/bin/Debug/net48" && timeout 900 mono xunit.console.exe "$name.dll" -class "$name.$class" \
+            (cd "$proj/bin/Debug/net48" && timeout -k 10 900 mono xunit.console.exe "$name.dll" -class "$name.$class" \
                 -parallel none -noshadow -nologo -xml "$out") && break
             [ -s "$out" ] && { status=1; break; }
             echo "$name.$class: the runner ended without results (try $try)"
         done
-        [ -s "$out" ] || status=1
+        [ -s "$out" ] || { status=1; missing=$((missing + 1)); }
     done
 done
 [ -n "${xvfb:-}" ] && kill "$xvfb"
-python3 - "$results" <<'PY' || status=1
+python3 - "$results" "$missing" <<'PY' || status=1
 import sys, glob, xml.etree.ElementTree as ET
 p = f = 0
 for x in glob.glob(sys.argv[1] + "/*.xml"):
     for a in ET.parse(x).getroot().iter("assembly"):
         p += int(a.get("passed", 0)); f += int(a.get("failed", 0)) + int(a.get("errors", 0))
+f += int(sys.argv[2])   # a class whose runner gave no results counts as one failure
 print(f"{p} passed, {f} failed")
 sys.exit(1 if f or not p else 0)
 PY

@@ -71,10 +71,6 @@ Public Class DeviceTests
             Assert.Equal(zweites, BRAMEVIO.My.MySettings.Default.verf_id)
             Assert.Equal({zweites}, Ids(frm.GridViewGeraet, "GUID"))
             frm.Close()
-            ' open_Verfolgung drops a first, never shown instance; its finalizer runs now, while the display is
-            ' there (at unload, Mono's System.Drawing fails in it and the runner ends without its summary)
-            GC.Collect()
-            GC.WaitForPendingFinalizers()
 
             Assert.Empty(MessageBoxes.Texts)
         End Using

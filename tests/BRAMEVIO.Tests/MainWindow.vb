@@ -87,7 +87,15 @@ Public NotInheritable Class MainWindow
             WaitUntil(Function() Form.IsDisposed, 5000)
         End Using
         Form.Dispose()
-        ' finalizers of the window's fonts run now, not later beside the next window's drawing (libgdiplus)
+        ' open_Verfolgung drops a first, never shown frmNachverfolgung undisposed. Mono would dispose its tool
+        ' strips from the finalizer when the test domain unloads, without a display, and the runner would end
+        ' without results; such windows, found through Mono's list of tool strips, are disposed here.
+        Dim strips = CType(GetType(ToolStripManager).GetField("toolstrips", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), List(Of WeakReference))
+        For Each dropped In strips.Select(Function(r) TryCast(r.Target, ToolStrip)?.FindForm()).
+                                   Where(Function(f) f IsNot Nothing AndAlso Not f.Visible AndAlso Not f.IsDisposed).Distinct().ToList()
+            dropped.Dispose()
+        Next
+        ' finalizers of the windows' fonts run now, not later beside the next window's drawing (libgdiplus)
         GC.Collect()
         GC.WaitForPendingFinalizers()
         Assert.True(Errors.Count = 0, "unhandled: " & String.Join(vbLf, Errors))

@@ -28,23 +28,14 @@ Public Class NachverfolgungTests
         If geraet = 0 Then
             w.Form.tsbtnNAchverfolgung.PerformClick()
         Else
-            ' FMMain's device list shows a message on Mono when the devices have supplies (its
-            ' supply grid's SelectionChanged finds no current row); it is answered here.
             Using MessageBoxes.Answer(DialogResult.OK)
                 w.Form.tsbGeraeteRefresh.PerformClick()
             End Using
+            Assert.Empty(MessageBoxes.Texts)
             Dim view = w.Form.GridViewGeraete
             view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).Single(Function(i) CInt(view.GetRowCellValue(i, "GUID")) = geraet)
             w.Form.tsbGeraeteverfolgung_Geraet.PerformClick()
         End If
-        ' open_Verfolgung drops a first instance undisposed. Mono would dispose its tool strips from
-        ' the finalizer when the test run unloads, without System.Drawing, and hang; the test disposes
-        ' it, found through Mono's list of tool strips.
-        Dim strips = CType(GetType(ToolStripManager).GetField("toolstrips", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), List(Of WeakReference))
-        For Each dropped In strips.Select(Function(r) TryCast(TryCast(r.Target, ToolStrip)?.FindForm(), frmNachverfolgung)).
-                                   Where(Function(f) f IsNot Nothing AndAlso Not f.Visible AndAlso Not f.IsDisposed).Distinct().ToList()
-            dropped.Dispose()
-        Next
         Return frmNachverfolgung.Instance
     End Function
 
