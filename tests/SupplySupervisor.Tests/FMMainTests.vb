@@ -251,4 +251,50 @@ Public Class FMMainTests
             f.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DateienVerarbeiten_RecordsTheDevicesAndTheirSupplies_AndArchivesTheFile()
+        Dim name = "K1 - 4711_ALLIN_15.03.2024_" & Guid.NewGuid().ToString("N") & ".xml"
+        Dim serial1 = "X" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim serial2 = "Y" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim sample = Path.Combine(Application.StartupPath, "..", "..", "..", "..", "..", "003_BRAMEVIO", "Samples", "K1 - 4711_ALLIN_15.03.2024_Bericht.xml")
+        Using boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = Program.Start()
+            File.WriteAllText(Path.Combine(Settings.XML_Folder, name), File.ReadAllText(sample).Replace("JPBCK12345", serial1).Replace("PHBBB67890", serial2))
+            f.TCUebersicht.SelectedTab = f.TabPage2
+            Application.DoEvents()
+            f.ToolStripButton1.PerformClick()
+
+            Assert.Empty(MessageBoxes.Texts)
+            Assert.Empty(Directory.GetFiles(Settings.XML_Folder))
+            Assert.True(File.Exists(Path.Combine(Settings.XMLArchiv, name)))
+            Dim device1 = CInt(TestDb.Scalar("SELECT GERAETE_ID FROM TBGERAETE_VERFOLGUNG WHERE DATEINAME = @p0 AND SERIENNR = @p1", name, serial1))
+            Assert.Equal({"Color LaserJet M553", "Filiale 12", "B5L25A", "48211"},
+                         {TestDb.Scalar("SELECT BEZEICHNUNG FROM TBGERAET WHERE GUID = @p0", device1), TestDb.Scalar("SELECT MARKT FROM TBGERAET WHERE GUID = @p0", device1),
+                          TestDb.Scalar("SELECT MODEL_NR FROM TBGERAET WHERE GUID = @p0", device1), CStr(TestDb.Scalar("SELECT PAGE_COUNT FROM TBGERAET WHERE GUID = @p0", device1))})
+            ' the supplies grid after the refresh: the yellow cartridge reports no level
+            Dim shown = f.MyDataset.VWSUPPLIES.Select("GERAET_ID = " & device1).Select(Function(r) r("SUPPLY_BEZ") & " " & r("PARTNUMBER") & " " & r("SERIENNR") & " " & r("LEVEL")).OrderBy(Function(s) s)
+            Assert.Equal({"SupplyBlackCartridge CF360A CB-0001 45", "SupplyCyanCartridge CF361A CC-0002 8", "SupplyMagentaCartridge CF363A CM-0003 62"}, shown)
+            Dim device2 = CInt(TestDb.Scalar("SELECT GUID FROM TBGERAET WHERE SERIENNR = @p0", serial2))
+            ' a product number stands for the missing part number; the fuser kit reports no serial
+            Assert.Equal("SupplyBlackCartridge CF289X 17", Assert.Single(f.MyDataset.VWSUPPLIES.Select("GERAET_ID = " & device2).Select(Function(r) r("SUPPLY_BEZ") & " " & r("PARTNUMBER") & " " & r("LEVEL"))))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DateienVerarbeiten_ReportsAnUnreadableFile_KeepsIt_AndGoesOnWithTheNext()
+        Using boxes = MessageBoxes.Answer(DialogResult.OK)
+            Dim f = Program.Start()
+            File.WriteAllText(Path.Combine(Settings.XML_Folder, "AB-1-kaputt.xml"), "<Geraete><Geraet>")
+            File.WriteAllText(Path.Combine(Settings.XML_Folder, "AB-2-leer.xml"), "<Geraete Markt=""M"" />")
+            f.ToolStripButton1.PerformClick()
+
+            Assert.StartsWith("Datei: AB-1-kaputt.xml" & vbNewLine, Assert.Single(MessageBoxes.Texts))
+            Assert.True(File.Exists(Path.Combine(Settings.XML_Folder, "AB-1-kaputt.xml")))
+            Assert.True(File.Exists(Path.Combine(Settings.XMLArchiv, "AB-2-leer.xml")))
+            Assert.Equal(Cursors.Default, f.Cursor)
+            f.Close()
+        End Using
+    End Sub
 End Class
