@@ -9,6 +9,8 @@ dotnet build SupplyMonitor.sln -c Debug -nologo -v q || exit 1
 scripts/services.sh start --fresh || exit 1
 export MONO_IOMAP=all
 results=$(mktemp -d)
+# the programs' user settings and grid layouts of this run stay in its own folders
+export XDG_CONFIG_HOME="$results/config" XDG_DATA_HOME="$results/data"
 if [ -z "${DISPLAY:-}" ]; then
     Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$results/display" 2>/dev/null &
     xvfb=$!
