@@ -2,13 +2,12 @@
 <Collection("UI")>
 Public Class BestellungTests
 
-    Private ReadOnly markt As String = Db.Unique("Markt")
+    Private ReadOnly markt As String = "Markt-" & Uid()
     Private ReadOnly geraetId, supplyId As Integer
 
     Public Sub New()
-        Db.UseStandIn()
-        geraetId = Db.Insert("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT) VALUES ('Drucker X', @p0, @p1)", Db.Unique("SN"), markt)
-        supplyId = Db.Insert("INSERT INTO TBSUPPLIES (GERAET_ID, BEZEICHNUNG, PARTNUMBER, LEVEL, STATUS_ID) VALUES (@p0, 'Toner schwarz', 'TN-1', 40, 1)", geraetId)
+        geraetId = NewId("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT) VALUES ('Drucker X', @p0, @p1)", "SN-" & Uid(), markt)
+        supplyId = NewId("INSERT INTO TBSUPPLIES (GERAET_ID, BEZEICHNUNG, PARTNUMBER, LEVEL, STATUS_ID) VALUES (@p0, 'Toner schwarz', 'TN-1', 40, 1)", geraetId)
     End Sub
 
     ' As FMMain opens it: its manual-orders button (Load_Bestellungen_Manuell).
@@ -20,7 +19,7 @@ Public Class BestellungTests
     End Function
 
     Private Function Bestellungen(where As String) As Integer
-        Return CInt(Db.Exec("SELECT COUNT(*) FROM TBSUPPLY_BESTELLUNG WHERE MARKT = @p0 AND " & where, markt))
+        Return CInt(Sql("SELECT COUNT(*) FROM TBSUPPLY_BESTELLUNG WHERE MARKT = @p0 AND " & where, markt))
     End Function
 
     <Fact>
@@ -34,7 +33,7 @@ Public Class BestellungTests
                 frm.nudMenge.Value = 2
                 frm.btnBestellen.PerformClick()
                 Assert.Equal(1, Bestellungen("MANUELL = 1 AND MANUELL_BESTELLT = 0 AND MENGE = 2 AND SUPPLY_ID = " & supplyId))
-                Assert.Equal(1, CInt(Db.Exec("SELECT COUNT(*) FROM TBSUPPLIES_2_ORDER_TEMP WHERE MANUALLY = 1 AND SUPPLY_ID = @p0", supplyId)))
+                Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM TBSUPPLIES_2_ORDER_TEMP WHERE MANUALLY = 1 AND SUPPLY_ID = @p0", supplyId)))
                 Assert.Equal(1, frm.TBSUPPLY_BESTELLUNGDataGridView.Rows.Count)
                 Assert.Equal(2, frm.TBSUPPLY_BESTELLUNGDataGridView.Rows(0).Cells(1).Value)
 
@@ -49,7 +48,7 @@ Public Class BestellungTests
                     frm.btnAlsBestellt.PerformClick()
                 End Using
                 Assert.Equal(1, Bestellungen("MANUELL_BESTELLT = 1"))
-                Assert.Equal(0, CInt(Db.Exec("SELECT COUNT(*) FROM TBSUPPLIES_2_ORDER_TEMP WHERE SUPPLY_ID = @p0", supplyId)))
+                Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM TBSUPPLIES_2_ORDER_TEMP WHERE SUPPLY_ID = @p0", supplyId)))
 
                 ' With an order number the order is entered as already placed.
                 frm.txtBestellnr.Text = "B-4711"
@@ -76,7 +75,7 @@ Public Class BestellungTests
                 Assert.Contains("Für dieses Supply gibt es im Markt bereits eine Bestellung ohne Bestellnummer! Trotzdem bestellen?", MessageBoxes.Texts)
                 Assert.Equal(1, Bestellungen("1 = 1"))
 
-                Db.Exec("DELETE FROM TBSUPPLIES WHERE GUID = @p0", supplyId)
+                Sql("DELETE FROM TBSUPPLIES WHERE GUID = @p0", supplyId)
                 frm.cmbMarkt.SelectedIndex = -1
                 frm.cmbMarkt.SelectedValue = markt
                 Using MessageBoxes.Answer(DialogResult.OK)

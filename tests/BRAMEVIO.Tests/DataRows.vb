@@ -1,31 +1,10 @@
-Imports System.Data.SqlClient
-
-''' <summary>Rows the data-layer tests write first, through SqlClient to the stand-in database.</summary>
+''' <summary>Rows the tests write first into the stand-in database, and how they read rows back from tables and grids.</summary>
 Friend Module DataRows
 
     Public Class Geraet
         Public U, Mandant, Kz, VertragsNr, Serial, Markt, Modell As String
         Public MandantId, VertragId, Id As Integer
     End Class
-
-    ''' <summary>Runs one statement with @p0, @p1 … and returns the first value it selects.</summary>
-    Public Function Sql(text As String, ParamArray values() As Object) As Object
-        Using con As New SqlConnection(TestDb.ConnectionString), cmd As New SqlCommand(text, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
-            Next
-            con.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    Public Function NewId(insert As String, ParamArray values() As Object) As Integer
-        Return CInt(Sql(insert & "; SELECT SCOPE_IDENTITY()", values))
-    End Function
-
-    Public Function Uid() As String
-        Return Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
 
     ''' <summary>A client, a contract and a device of both that reported today.</summary>
     Public Function NeuesGeraet(Optional aktiv As Boolean = True) As Geraet
@@ -57,5 +36,25 @@ Friend Module DataRows
 
     Public Function Zeilen(t As DataTable, column As String, value As Object) As List(Of DataRow)
         Return t.Rows.Cast(Of DataRow).Where(Function(r) Object.Equals(r(column), value)).ToList()
+    End Function
+
+    Public Function Werte(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As List(Of Object)
+        Return Enumerable.Range(0, view.RowCount).Select(Function(h) view.GetRowCellValue(h, field)).ToList()
+    End Function
+
+    ''' <summary>The values of a grid column as numbers, in ascending order.</summary>
+    Public Function Ids(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As List(Of Integer)
+        Return Werte(view, field).Select(Function(v) CInt(v)).OrderBy(Function(i) i).ToList()
+    End Function
+
+    ''' <summary>The row handle of the one row whose field holds the value.</summary>
+    Public Function Handle(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String, value As Object) As Integer
+        Return Enumerable.Range(0, view.RowCount).Single(Function(h) value.Equals(view.GetRowCellValue(h, field)))
+    End Function
+
+    ''' <summary>A cell of a grid row as the user edits it (a DevExpress grid of the stand-in hosts a DataGridView).</summary>
+    Public Function Zelle(grid As DevExpress.XtraGrid.GridControl, rowHandle As Integer, field As String) As DataGridViewCell
+        Dim cells = grid.Controls.OfType(Of DataGridView)().Single()
+        Return cells.Rows(rowHandle).Cells.Cast(Of DataGridViewCell)().Single(Function(c) c.OwningColumn.DataPropertyName = field)
     End Function
 End Module

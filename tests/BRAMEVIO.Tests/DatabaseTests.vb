@@ -8,7 +8,7 @@ Imports System.IO
 <Collection("UI")>
 Public Class DatabaseTests
 
-    Private ReadOnly _tag As String = Guid.NewGuid().ToString("N").Substring(0, 10)
+    Private ReadOnly _tag As String = Uid()
 
     Public Sub New()
         Global.BRAMEVIO.My.Settings.ConfigConnectionString = TestDb.ConnectionString

@@ -5,14 +5,6 @@ Imports BRAMEVIO
 <Collection("UI")>
 Public Class DeviceTests
 
-    Private Shared Function Handle(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String, value As Object) As Integer
-        Return Enumerable.Range(0, view.RowCount).Single(Function(h) value.Equals(view.GetRowCellValue(h, field)))
-    End Function
-
-    Private Shared Function Ids(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As List(Of Integer)
-        Return Enumerable.Range(0, view.RowCount).Select(Function(h) CInt(view.GetRowCellValue(h, field))).OrderBy(Function(i) i).ToList()
-    End Function
-
     <Fact>
     Public Sub J8_devices_of_a_client_active_or_not_focus_loads_supplies_and_change_log_on_hold_and_tracking()
         Dim g = NeuesGeraet()
@@ -20,7 +12,7 @@ Public Class DeviceTests
         Dim inaktiv = NeuesGeraetZu(g, "SN" & Uid(), False)
         Dim toner = NeuerSupply(g, "Toner", 50, 1)
         Dim trommel = NeuerSupply(g, "Trommel", 60, 1)
-        MainWindow.Sql("UPDATE TBGERAET SET MARKT = @p0 WHERE GUID = @p1", g.Markt & " Ost", g.Id)
+        Sql("UPDATE TBGERAET SET MARKT = @p0 WHERE GUID = @p1", g.Markt & " Ost", g.Id)
         Using w = MainWindow.Open(), boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = w.Form
             Dim view = f.GridViewGeraete
@@ -60,7 +52,7 @@ Public Class DeviceTests
             For Each expected In {True, False}
                 view.FocusedRowHandle = Handle(view, "GUID", g.Id)
                 f.tsbtnONHOLD.PerformClick()
-                Assert.Equal(expected, MainWindow.Sql("SELECT ONHOLD FROM TBGERAET WHERE GUID = @p0", g.Id))
+                Assert.Equal(expected, Sql("SELECT ONHOLD FROM TBGERAET WHERE GUID = @p0", g.Id))
                 Assert.Equal(expected, view.GetRowCellValue(Handle(view, "GUID", g.Id), "ONHOLD"))
             Next
 
@@ -81,7 +73,7 @@ Public Class DeviceTests
         Dim g = NeuesGeraet()
         Dim toner = NeuerSupply(g, "Toner", 50, 1)
         Dim trommel = NeuerSupply(g, "Trommel", 10, 2)
-        MainWindow.Sql("UPDATE TBSUPPLIES SET MARKER = 'Kartusche klemmt', STATUS_ID = 5 WHERE GUID = @p0", trommel)
+        Sql("UPDATE TBSUPPLIES SET MARKER = 'Kartusche klemmt', STATUS_ID = 5 WHERE GUID = @p0", trommel)
         Using w = MainWindow.Open(), boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = w.Form
             f.cmbMandanten.SelectedItem = g.Mandant
@@ -100,16 +92,16 @@ Public Class DeviceTests
             For Each expected In {True, False}
                 grid.CurrentCell = grid(0, row(toner))
                 f.tsbtnSuppliesSetStatusOnHold.PerformClick()
-                Assert.Equal(expected, MainWindow.Sql("SELECT ON_HOLD FROM TBSUPPLIES WHERE GUID = @p0", toner))
+                Assert.Equal(expected, Sql("SELECT ON_HOLD FROM TBSUPPLIES WHERE GUID = @p0", toner))
                 Assert.Equal(expected, grid("VWSUPPLIES_AKTUELLDataGridViewOnHold", row(toner)).Value)
             Next
-            Assert.Equal(Environment.UserName, MainWindow.Sql("SELECT GEAENDERTWER FROM TBSUPPLIES WHERE GUID = @p0", toner))
+            Assert.Equal(Environment.UserName, Sql("SELECT GEAENDERTWER FROM TBSUPPLIES WHERE GUID = @p0", toner))
 
             ' ordered by hand
             grid.CurrentCell = grid(0, row(trommel))
             f.tsbtnChangebestellt.PerformClick()
-            Assert.Equal(4, MainWindow.Sql("SELECT STATUS_ID FROM TBSUPPLIES WHERE GUID = @p0", trommel))
-            Assert.Equal("BESTELL_STATUS durch User per Oberfläche", MainWindow.Sql("SELECT MARKER FROM TBSUPPLIES WHERE GUID = @p0", trommel))
+            Assert.Equal(4, Sql("SELECT STATUS_ID FROM TBSUPPLIES WHERE GUID = @p0", trommel))
+            Assert.Equal("BESTELL_STATUS durch User per Oberfläche", Sql("SELECT MARKER FROM TBSUPPLIES WHERE GUID = @p0", trommel))
             Assert.Equal("Bestellt", Zeilen(f.MyDataset.VWSUPPLIES_AKTUELL, "SUPPLY_ID", trommel).Single()("STATUS"))
             Assert.Empty(MessageBoxes.Texts)
         End Using
@@ -126,7 +118,7 @@ Public Class DeviceTests
             f.TCUebersicht.SelectedIndex = 1
             f.tsbSupplies_Refresh.PerformClick()
             Dim view = f.GridViewVWSupplies
-            Assert.Equal(MainWindow.Sql("SELECT COUNT(*) FROM TBSUPPLIES"), view.RowCount)
+            Assert.Equal(Sql("SELECT COUNT(*) FROM TBSUPPLIES"), view.RowCount)
 
             f.chbFilterStatus.Checked = True
             Assert.True(f.TBWH_STATUSFILTERDataGridView.Visible)
@@ -142,11 +134,10 @@ Public Class DeviceTests
             ' a threshold edited in the grid is written when the row is left
             Dim h = Handle(view, "SUPPLY_ID", ok)
             view.FocusedRowHandle = h
-            Dim cells = f.GridControlVWSupplies.Controls.OfType(Of DataGridView)().Single()
-            cells.Rows(h).Cells.Cast(Of DataGridViewCell)().Single(Function(c) c.OwningColumn.DataPropertyName = "SCHWELLENWERT").Value = 33
+            Zelle(f.GridControlVWSupplies, h, "SCHWELLENWERT").Value = 33
             view.FocusedRowHandle = If(h = 0, 1, 0)
-            Assert.Equal(33, MainWindow.Sql("SELECT SCHWELLENWERT FROM TBSUPPLIES WHERE GUID = @p0", ok))
-            Assert.Equal(Environment.UserName, MainWindow.Sql("SELECT GEAENDERTWER FROM TBSUPPLIES WHERE GUID = @p0", ok))
+            Assert.Equal(33, Sql("SELECT SCHWELLENWERT FROM TBSUPPLIES WHERE GUID = @p0", ok))
+            Assert.Equal(Environment.UserName, Sql("SELECT GEAENDERTWER FROM TBSUPPLIES WHERE GUID = @p0", ok))
             Assert.Null(f.MyDataset.VWSUPPLIES.GetChanges())
             Assert.Empty(MessageBoxes.Texts)
         End Using

@@ -5,15 +5,14 @@
 <Collection("UI")>
 Public Class ImportProdukteTests
 
-    Private ReadOnly mandantName As String = Db.Unique("Mandant")
+    Private ReadOnly mandantName As String = "Mandant-" & Uid()
     Private ReadOnly mandant As Integer
-    Private ReadOnly erfasser As String = Db.Unique("user")
+    Private ReadOnly erfasser As String = "user-" & Uid()
 
     Public Sub New()
-        Db.UseStandIn()
-        mandant = Db.Insert("INSERT INTO TBMANDANTEN (NAME) VALUES (@p0)", mandantName)
-        Db.Exec("INSERT INTO TBREFLISTE_HISTORY (MANDANT_ID, ERFASSTWER) VALUES (@p0, @p1)", mandant, erfasser)
-        Db.Exec("INSERT INTO TBIMPORT_PRODUKT (VERTRAGSNR, SERIEN_NR, ERFASSTWER, MANDANT_ID) VALUES ('V1', 'SN1', 'test', @p0)", mandant)
+        mandant = NewId("INSERT INTO TBMANDANTEN (NAME) VALUES (@p0)", mandantName)
+        Sql("INSERT INTO TBREFLISTE_HISTORY (MANDANT_ID, ERFASSTWER) VALUES (@p0, @p1)", mandant, erfasser)
+        Sql("INSERT INTO TBIMPORT_PRODUKT (VERTRAGSNR, SERIEN_NR, ERFASSTWER, MANDANT_ID) VALUES ('V1', 'SN1', 'test', @p0)", mandant)
     End Sub
 
     ' As FMMain opens it (tsbtn_showImport: the default instance, modal); the steps run while it is shown.
@@ -24,7 +23,7 @@ Public Class ImportProdukteTests
     End Sub
 
     Private Function ImportRows() As Integer
-        Return CInt(Db.Exec("SELECT COUNT(*) FROM TBIMPORT_PRODUKT WHERE MANDANT_ID = @p0", mandant))
+        Return CInt(Sql("SELECT COUNT(*) FROM TBIMPORT_PRODUKT WHERE MANDANT_ID = @p0", mandant))
     End Function
 
     <Fact>

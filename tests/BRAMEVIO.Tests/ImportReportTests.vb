@@ -4,19 +4,18 @@ Imports System.IO
 <Collection("UI")>
 Public Class ImportReportTests
 
-    Private ReadOnly vertrag As String = Db.Unique("V")
-    Private ReadOnly serial As String = Db.Unique("SN")
+    Private ReadOnly vertrag As String = "V-" & Uid()
+    Private ReadOnly serial As String = "SN-" & Uid()
 
     ' One device of the active reference list, silent for five days, with one supply that has no
     ' assignment, a device of its contract not in the list and a contract that is not kept.
     Public Sub New()
-        Db.UseStandIn()
-        Dim vid = Db.Insert("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) VALUES (@p0, 'test')", vertrag)
-        Db.Exec("INSERT INTO TBPRODUKT_VERTRAG (VERTRAG_ID, SERIEN_NR, PRODUKT_NR, MODELL_NAME, ERFASSTWER) VALUES (@p0, @p1, 'P1', 'Modell X', 'test')", vid, serial)
-        Dim gid = Db.Insert("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT, VERTRAG_ID, MELDEDATUM) VALUES ('Modell X', @p0, 'Markt 1', @p1, @p2)", serial, vid, Today.AddDays(-5))
-        Db.Exec("INSERT INTO TBSUPPLY_VERFOLGUNG (BEZEICHNUNG, SERIENNR, GERAET_ID, LEVEL, PARTNUMBER, MELDEDATUM, ERFASSTWER) VALUES ('Toner', 'TS1', @p0, 50, 'TN-X', @p1, 'test')", gid, Today.AddDays(-5).ToString("dd.MM.yyyy"))
-        Db.Exec("INSERT INTO TBGERAETE_NOTINLIST (VERTRAG_ID, MODELL_NAME, MARKT, ERFASSTWER) VALUES (@p0, 'Modell Y', 'Markt 1', 'test')", vid)
-        Db.Exec("INSERT INTO TBVERTRAG_NOTEXIST (VERTRAGSNR, MARKT, DATEINAME) VALUES (@p0, 'Markt 1', 'report.xml')", vertrag)
+        Dim vid = NewId("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) VALUES (@p0, 'test')", vertrag)
+        Sql("INSERT INTO TBPRODUKT_VERTRAG (VERTRAG_ID, SERIEN_NR, PRODUKT_NR, MODELL_NAME, ERFASSTWER) VALUES (@p0, @p1, 'P1', 'Modell X', 'test')", vid, serial)
+        Dim gid = NewId("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT, VERTRAG_ID, MELDEDATUM) VALUES ('Modell X', @p0, 'Markt 1', @p1, @p2)", serial, vid, Today.AddDays(-5))
+        Sql("INSERT INTO TBSUPPLY_VERFOLGUNG (BEZEICHNUNG, SERIENNR, GERAET_ID, LEVEL, PARTNUMBER, MELDEDATUM, ERFASSTWER) VALUES ('Toner', 'TS1', @p0, 50, 'TN-X', @p1, 'test')", gid, Today.AddDays(-5).ToString("dd.MM.yyyy"))
+        Sql("INSERT INTO TBGERAETE_NOTINLIST (VERTRAG_ID, MODELL_NAME, MARKT, ERFASSTWER) VALUES (@p0, 'Modell Y', 'Markt 1', 'test')", vid)
+        Sql("INSERT INTO TBVERTRAG_NOTEXIST (VERTRAGSNR, MARKT, DATEINAME) VALUES (@p0, 'Markt 1', 'report.xml')", vertrag)
     End Sub
 
     ' As FMMain opens it: its button ToolStripButton30.

@@ -8,25 +8,21 @@ Public Class ImportTests
 
     Private ReadOnly _ordner As String = Path.Combine(Path.GetTempPath(), "bramevio_xml_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly _datum As String = Date.Today.ToString("dd.MM.yyyy")
-    Private ReadOnly _kz As String = "K" & Kurz()
-    Private ReadOnly _vertrag As String = Kurz()
-    Private ReadOnly _markt As String = "Markt " & Kurz()
+    Private ReadOnly _kz As String = "K" & Uid()
+    Private ReadOnly _vertrag As String = Uid()
+    Private ReadOnly _markt As String = "Markt " & Uid()
     Private ReadOnly _vertragId As Integer
 
     ' A client with SupplyWatch, a contract whose reference list holds one serial, the import folder
     ' with its archive.
     Public Sub New()
-        Db.UseStandIn()
+        Global.BRAMEVIO.My.MySettings.Default.ConfigConnectionString = TestDb.ConnectionString
         Directory.CreateDirectory(Path.Combine(_ordner, "Archiv"))
-        Db.Exec("UPDATE TBKONFIGURATION SET IMPORT_XML = @p0, IMPORT_XMLARCHIV = @p1, IMPORT_BESTELLUNGEN = @p2 WHERE GUID = 1",
+        Sql("UPDATE TBKONFIGURATION SET IMPORT_XML = @p0, IMPORT_XMLARCHIV = @p1, IMPORT_BESTELLUNGEN = @p2 WHERE GUID = 1",
                 _ordner, _ordner & "\Archiv", Path.Combine(_ordner, "Bestellungen"))
-        Db.Exec("INSERT INTO TBMANDANTEN (NAME, KENNZEICHEN, SUPPLYWATCH) VALUES (@p0, @p1, 1)", "Mandant " & _kz, _kz)
-        _vertragId = Db.Insert("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) VALUES (@p0, 'test')", _vertrag)
+        Sql("INSERT INTO TBMANDANTEN (NAME, KENNZEICHEN, SUPPLYWATCH) VALUES (@p0, @p1, 1)", "Mandant " & _kz, _kz)
+        _vertragId = NewId("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) VALUES (@p0, 'test')", _vertrag)
     End Sub
-
-    Private Shared Function Kurz() As String
-        Return Guid.NewGuid().ToString("N").Substring(0, 10).ToUpper()
-    End Function
 
     ''' <summary>A report as the README describes it: devices (name, serial) with three supplies each.</summary>
     Private Function Bericht(vertrag As String, nr As Integer, ParamArray geraete As String()) As String
@@ -56,26 +52,22 @@ Public Class ImportTests
         Dim worker = CType(GetType(FMMain).GetField(workerName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main), ComponentModel.BackgroundWorker)
         klick()
         If abbrechen Then main.tsbtnAbbrechen.PerformClick()
-        Dim ende = Date.Now.AddSeconds(60)
-        Do While (worker.IsBusy OrElse main.tsProgressBar.Available) AndAlso Date.Now < ende
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        MainWindow.WaitUntil(Function() Not worker.IsBusy AndAlso Not main.tsProgressBar.Available, 60000)
         Assert.False(worker.IsBusy, "import did not end")
     End Sub
 
     Private Shared Function Zahl(sql As String, ParamArray werte As Object()) As Integer
-        Return CInt(Db.Exec(sql, werte))
+        Return CInt(TestDb.Sql(sql, werte))
     End Function
 
     <Fact>
     Public Sub Two_reports_one_for_an_unknown_contract_are_imported_archived_and_rejected()
-        Dim a = "SN" & Kurz()
-        Dim b = "SN" & Kurz()
-        Dim fremd = Kurz()
-        Db.Exec("INSERT INTO TBPRODUKT_VERTRAG (VERTRAG_ID, SERIEN_NR, MODELL_NAME, ERFASSTWER) VALUES (@p0, @p1, @p2, 'test')", _vertragId, a, "Modell " & a)
+        Dim a = "SN" & Uid()
+        Dim b = "SN" & Uid()
+        Dim fremd = Uid()
+        Sql("INSERT INTO TBPRODUKT_VERTRAG (VERTRAG_ID, SERIEN_NR, MODELL_NAME, ERFASSTWER) VALUES (@p0, @p1, @p2, 'test')", _vertragId, a, "Modell " & a)
         Dim gut = Bericht(_vertrag, 1, a, b)
-        Dim schlecht = Bericht(fremd, 2, "SN" & Kurz(), "SN" & Kurz())
+        Dim schlecht = Bericht(fremd, 2, "SN" & Uid(), "SN" & Uid())
 
         Using boxen = MessageBoxes.Answer(DialogResult.OK), main As New FMMain()
             main.Show()
@@ -105,8 +97,8 @@ Public Class ImportTests
     Public Sub The_sample_report_imports()
         Dim beispiel = "K1 - 4711_ALLIN_15.03.2024_Bericht.xml"
         File.Copy(Path.GetFullPath(Path.Combine(My.Application.Info.DirectoryPath, "..", "..", "..", "..", "..", "003_BRAMEVIO", "Samples", beispiel)), Path.Combine(_ordner, beispiel))
-        Db.Exec("INSERT INTO TBMANDANTEN (NAME, KENNZEICHEN, SUPPLYWATCH) SELECT 'Mandant K1', 'K1', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM TBMANDANTEN WHERE KENNZEICHEN = 'K1')")
-        Db.Exec("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) SELECT '4711', 'test' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM TBVERTRAEGE WHERE VERTRAGSNR = '4711')")
+        Sql("INSERT INTO TBMANDANTEN (NAME, KENNZEICHEN, SUPPLYWATCH) SELECT 'Mandant K1', 'K1', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM TBMANDANTEN WHERE KENNZEICHEN = 'K1')")
+        Sql("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) SELECT '4711', 'test' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM TBVERTRAEGE WHERE VERTRAGSNR = '4711')")
         Dim zeilen = "SELECT COUNT(*) FROM TBSUPPLY_VERFOLGUNG WHERE SERIENNR IN ('CB-0001', 'CC-0002', 'CM-0003', 'CY-0004', 'CB-0101', '4711Serial') AND MELDEDATUM = '15.03.2024'"
         Dim vorher = Zahl(zeilen)
 
@@ -128,7 +120,7 @@ Public Class ImportTests
             Importieren(main, main.tsbImport1)
             Assert.Contains("Keine Dateien zum Verarbeiten vorhanden!" & vbNewLine & "Überwachter Ordner: " & vbNewLine & _ordner, MessageBoxes.Texts)
 
-            Dim name = Bericht(_vertrag, 1, "SN" & Kurz())
+            Dim name = Bericht(_vertrag, 1, "SN" & Uid())
             Importieren(main, main.tsbImport2, abbrechen:=True)
             Assert.Contains("Der Importvorgang wurde abgebrochen.", MessageBoxes.Texts)
             Assert.True(File.Exists(Path.Combine(_ordner, name)))
@@ -138,12 +130,12 @@ Public Class ImportTests
 
     <Fact>
     Public Sub Unreadable_file_and_failing_device_go_to_Fehler_and_without_SupplyWatch_no_supplies_are_tracked()
-        Dim ohneSW = "K" & Kurz()
-        Db.Exec("INSERT INTO TBMANDANTEN (NAME, KENNZEICHEN, SUPPLYWATCH) VALUES (@p0, @p0, 0)", ohneSW)
+        Dim ohneSW = "K" & Uid()
+        Sql("INSERT INTO TBMANDANTEN (NAME, KENNZEICHEN, SUPPLYWATCH) VALUES (@p0, @p0, 0)", ohneSW)
         Dim kaputt = _kz & " - " & _vertrag & "_ALLIN_" & _datum & "_1.xml"
         File.WriteAllText(Path.Combine(_ordner, kaputt), "<Geraete><Geraet>")
-        Dim falsch = Bericht(_kz, _vertrag, 2, {"SN" & Kurz()}, a4duplex:="viele")
-        Dim c = "SN" & Kurz()
+        Dim falsch = Bericht(_kz, _vertrag, 2, {"SN" & Uid()}, a4duplex:="viele")
+        Dim c = "SN" & Uid()
         Dim ohne = Bericht(ohneSW, _vertrag, 3, {c})
 
         Using boxen = MessageBoxes.Answer(DialogResult.OK), main As New FMMain()

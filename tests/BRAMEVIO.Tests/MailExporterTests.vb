@@ -58,14 +58,7 @@ Public Class MailExporterTests
     Public Sub Profile_menu_item_opens_the_profile_editor_with_the_stored_profiles()
         Profil_anlegen("Menue", "SELECT 1", False)
         Dim gelistet As String() = Nothing
-        Using w = MainWindow.Open(), t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   Dim frm = Application.OpenForms.OfType(Of frmBGExportProfileigenschaften)().FirstOrDefault(Function(f) f.Visible)
-                                   If frm Is Nothing Then Exit Sub
-                                   gelistet = frm.lstProfile.Items.Cast(Of String).ToArray()
-                                   frm.Close()
-                               End Sub
-            t.Start()
+        Using w = MainWindow.Open(), m As New Modal(Of frmBGExportProfileigenschaften)(Sub(frm) gelistet = frm.lstProfile.Items.Cast(Of String).ToArray())
             w.Form.ProfileMailExporterToolStripMenuItem.PerformClick()
         End Using
         Assert.Equal({"Menue"}, gelistet)
@@ -73,7 +66,7 @@ Public Class MailExporterTests
 
     <Fact>
     Public Sub Exporter_writes_the_file_mails_it_and_moves_lastExport()
-        Dim name = "Mail_" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim name = "Mail_" & Uid()
         Profil_anlegen(name, "SELECT 1 AS Nr, 'eins; zwei' AS Wert", True)
 
         Assert.Contains("Mail-Exporter beendet: 1 Profil(e) exportiert.", Exporter_starten())
@@ -89,7 +82,7 @@ Public Class MailExporterTests
 
     <Fact>
     Public Sub Failing_SQL_is_logged_profile_not_due_is_skipped_and_the_others_still_run()
-        Dim sqlFehler = "SELECT * FROM TBGIBTESNICHT_" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim sqlFehler = "SELECT * FROM TBGIBTESNICHT_" & Uid()
         Profil_anlegen("Fehler", sqlFehler, False)
         Dim nichtFaellig = Profil_anlegen("NichtFaellig", "SELECT 1 AS Nr", False)
         nichtFaellig.lastExport = _heute

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Reflection
 Imports BRAMEVIO
 
@@ -13,7 +12,6 @@ Imports BRAMEVIO
 ''' The dialogs that Load and Shown show are answered with Open's answer and path (folder dialogs get the
 ''' path); their texts are in MessageBoxes.Texts afterwards. Dialogs later on: Using MessageBoxes.Answer(…).
 ''' An exception that reaches the message loop is kept in Errors and fails the test when the window closes.
-''' MainWindow.Sql(…) arranges and reads test data on the stand-in, with @p0, @p1 … for the values.
 ''' </summary>
 Public NotInheritable Class MainWindow
     Implements IDisposable
@@ -69,17 +67,6 @@ Public NotInheritable Class MainWindow
         Dim method = target.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
         method.Invoke(target, {If(e, EventArgs.Empty)})
     End Sub
-
-    ''' <summary>Runs SQL on the stand-in and returns the first value of the first row.</summary>
-    Public Shared Function Sql(statement As String, ParamArray values As Object()) As Object
-        Using con As New SqlConnection(TestDb.ConnectionString), cmd As New SqlCommand(statement, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            con.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Using MessageBoxes.Answer(DialogResult.OK)

@@ -11,12 +11,8 @@ Public Class MasterDataTests
 
     Private Shared ReadOnly Port As String = If(Environment.GetEnvironmentVariable("SQL_PORT"), "1433")
 
-    Private Shared Function Unique(prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
     Private Shared Function NewFolder() As String
-        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Unique("bramevio_"))).FullName
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "bramevio_" & Uid())).FullName
     End Function
 
     Private Shared Function Current(source As BindingSource) As DataRowView
@@ -25,8 +21,8 @@ Public Class MasterDataTests
 
     ''' <summary>Refresh_Mandanten selects the first client, so the database needs one.</summary>
     Private Shared Function NewClient() As String
-        Dim name = Unique("Mandant ")
-        MainWindow.Sql("INSERT INTO TBMANDANTEN (NAME, KENNZEICHEN, ERSTELLLTWER) VALUES (@p0, @p1, 'TEST')", name, Unique("K"))
+        Dim name = "Mandant " & Uid()
+        Sql("INSERT INTO TBMANDANTEN (NAME, KENNZEICHEN, ERSTELLLTWER) VALUES (@p0, @p1, 'TEST')", name, "K" & Uid())
         Return name
     End Function
 
@@ -62,7 +58,7 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub J3_empty_import_folders_are_asked_for_at_start_and_saved()
-        MainWindow.Sql("UPDATE TBKONFIGURATION SET IMPORT_XML = '', IMPORT_XMLARCHIV = '', IMPORT_BESTELLUNGEN = ''")
+        Sql("UPDATE TBKONFIGURATION SET IMPORT_XML = '', IMPORT_XMLARCHIV = '', IMPORT_BESTELLUNGEN = ''")
         Dim folder = NewFolder()
         Using w = MainWindow.Open(answer:=DialogResult.OK, path:=folder)
             Assert.Contains("Bitte geben Sie den zu überwachenden XML-Ordner an!", MessageBoxes.Texts)
@@ -70,9 +66,9 @@ Public Class MasterDataTests
             Assert.Contains("Konfiguration wurde erfolgreich gespeichert!", MessageBoxes.Texts)
         End Using
         For Each column In {"IMPORT_XML", "IMPORT_XMLARCHIV", "IMPORT_BESTELLUNGEN"}
-            Assert.Equal(folder, MainWindow.Sql("SELECT " & column & " FROM TBKONFIGURATION WHERE GUID = 1"))
+            Assert.Equal(folder, Sql("SELECT " & column & " FROM TBKONFIGURATION WHERE GUID = 1"))
         Next
-        Assert.Equal(Environment.UserName, MainWindow.Sql("SELECT GEAENDERTWER FROM TBKONFIGURATION WHERE GUID = 1"))
+        Assert.Equal(Environment.UserName, Sql("SELECT GEAENDERTWER FROM TBKONFIGURATION WHERE GUID = 1"))
     End Sub
 
     <Fact>
@@ -80,19 +76,19 @@ Public Class MasterDataTests
         Using w = MainWindow.Open()
             w.Form.TCMain.SelectedIndex = 1
             w.Form.TabControlEinstellungen.SelectedIndex = 0
-            Dim before = MainWindow.Sql("SELECT IMPORT_XMLARCHIV FROM TBKONFIGURATION WHERE GUID = 1")
+            Dim before = Sql("SELECT IMPORT_XMLARCHIV FROM TBKONFIGURATION WHERE GUID = 1")
             Using MessageBoxes.Answer(DialogResult.Cancel)
                 w.Form.btnFolderArchiv.PerformClick()
             End Using
             Assert.Equal({"Archiv-Ordner für eingelesene Dateien wählen:"}, MessageBoxes.Texts)
-            Assert.Equal(before, MainWindow.Sql("SELECT IMPORT_XMLARCHIV FROM TBKONFIGURATION WHERE GUID = 1"))
+            Assert.Equal(before, Sql("SELECT IMPORT_XMLARCHIV FROM TBKONFIGURATION WHERE GUID = 1"))
 
             Dim archive = NewFolder()
             Using MessageBoxes.Answer(DialogResult.OK, archive)
                 w.Form.btnFolderArchiv.PerformClick()
             End Using
             Assert.Contains("Konfiguration wurde erfolgreich gespeichert!", MessageBoxes.Texts)
-            Assert.Equal(archive, MainWindow.Sql("SELECT IMPORT_XMLARCHIV FROM TBKONFIGURATION WHERE GUID = 1"))
+            Assert.Equal(archive, Sql("SELECT IMPORT_XMLARCHIV FROM TBKONFIGURATION WHERE GUID = 1"))
 
             ' a folder typed into the box is saved with "Pfade speichern"
             Dim orders = NewFolder()
@@ -102,7 +98,7 @@ Public Class MasterDataTests
                 w.Form.btnsavePath.PerformClick()
             End Using
             Assert.False(w.Form.btnsavePath.Visible)
-            Assert.Equal(orders, MainWindow.Sql("SELECT IMPORT_BESTELLUNGEN FROM TBKONFIGURATION WHERE GUID = 1"))
+            Assert.Equal(orders, Sql("SELECT IMPORT_BESTELLUNGEN FROM TBKONFIGURATION WHERE GUID = 1"))
         End Using
     End Sub
 
@@ -114,17 +110,17 @@ Public Class MasterDataTests
             w.Form.MyDataset.TBSTATUS.Clear()
             w.Form.MyDataset.TBWH_STATUSFILTER.Clear()
             w.Form.tsbStatus_Refresh.PerformClick()
-            Assert.Equal(MainWindow.Sql("SELECT COUNT(*) FROM TBSTATUS"), w.Form.TBSTATUSBindingSource.Count)
+            Assert.Equal(Sql("SELECT COUNT(*) FROM TBSTATUS"), w.Form.TBSTATUSBindingSource.Count)
             Assert.Equal(w.Form.TBSTATUSBindingSource.Count, w.Form.MyDataset.TBWH_STATUSFILTER.Rows.Count)
 
-            Dim text = Unique("Status unklar ")
+            Dim text = "Status unklar " & Uid()
             w.Form.TBSTATUSBindingSource.Position = w.Form.TBSTATUSBindingSource.Find("GUID", 5)
             Current(w.Form.TBSTATUSBindingSource)("BESCHREIBUNG") = text
             Using MessageBoxes.Answer(DialogResult.OK)
                 w.Form.tsbStatus_Save.PerformClick()
             End Using
             Assert.Equal({"Status-Daten wurden erfolgreich gespeichert!"}, MessageBoxes.Texts)
-            Assert.Equal(text, MainWindow.Sql("SELECT BESCHREIBUNG FROM TBSTATUS WHERE GUID = 5"))
+            Assert.Equal(text, Sql("SELECT BESCHREIBUNG FROM TBSTATUS WHERE GUID = 5"))
 
             ' nothing changed: nothing is saved
             Using MessageBoxes.Answer(DialogResult.OK)
@@ -143,22 +139,22 @@ Public Class MasterDataTests
             Assert.Contains(name, items)
             Assert.Equal(1, w.Form.cmbMandanten.SelectedIndex)
             w.Form.cmbMandanten.SelectedItem = name
-            Assert.Equal(CStr(MainWindow.Sql("SELECT GUID FROM TBMANDANTEN WHERE NAME = @p0", name)), BRAMEVIO.My.MySettings.Default.Mandant_ID)
+            Assert.Equal(CStr(Sql("SELECT GUID FROM TBMANDANTEN WHERE NAME = @p0", name)), BRAMEVIO.My.MySettings.Default.Mandant_ID)
 
             w.Form.TCMain.SelectedIndex = 1
             w.Form.TabControlEinstellungen.SelectedIndex = 1
             w.Form.BindingNavigatorAddNewItem.PerformClick()
             ' Mono's BindingSource.AddNew leaves the position where it was: the user selects the new last row
             w.Form.TBMANDANTENBindingSource.Position = w.Form.TBMANDANTENBindingSource.Count - 1
-            Dim newName = Unique("Neuer Mandant ")
+            Dim newName = "Neuer Mandant " & Uid()
             w.Form.NAMETextBox.Text = newName
-            w.Form.KENNZEICHENTextBox.Text = Unique("N")
+            w.Form.KENNZEICHENTextBox.Text = "N" & Uid()
             Using MessageBoxes.Answer(DialogResult.OK)
                 w.Form.ToolStripButton1.PerformClick()
             End Using
             Assert.Equal({"Änderungen wurden erfolgreich gespeichert!"}, MessageBoxes.Texts)
-            Assert.Equal(Environment.UserName, MainWindow.Sql("SELECT ERSTELLLTWER FROM TBMANDANTEN WHERE NAME = @p0", newName))
-            Assert.Equal(Environment.UserName, MainWindow.Sql("SELECT GEAENDERTWER FROM TBMANDANTEN WHERE NAME = @p0", newName))
+            Assert.Equal(Environment.UserName, Sql("SELECT ERSTELLLTWER FROM TBMANDANTEN WHERE NAME = @p0", newName))
+            Assert.Equal(Environment.UserName, Sql("SELECT GEAENDERTWER FROM TBMANDANTEN WHERE NAME = @p0", newName))
 
             ' nothing changed: nothing is saved
             Using MessageBoxes.Answer(DialogResult.OK)
@@ -175,18 +171,18 @@ Public Class MasterDataTests
             w.Form.TabControlEinstellungen.SelectedIndex = 0
             w.Form.ToolStripButton21.PerformClick()
             Dim count = w.Form.TBSUPPLY_DEFINITIONBindingSource.Count
-            Assert.Equal(MainWindow.Sql("SELECT COUNT(*) FROM TBSUPPLY_DEFINITION"), count)
+            Assert.Equal(Sql("SELECT COUNT(*) FROM TBSUPPLY_DEFINITION"), count)
 
             w.Form.ToolStripButton27.PerformClick()
             Assert.Equal(count + 1, w.Form.TBSUPPLY_DEFINITIONBindingSource.Count)
             w.Form.TBSUPPLY_DEFINITIONBindingSource.Position = count   ' the new last row (see J5)
-            Dim name = Unique("Toner ")
+            Dim name = "Toner " & Uid()
             Current(w.Form.TBSUPPLY_DEFINITIONBindingSource)("SUPPLY_BEZ") = name
             Using MessageBoxes.Answer(DialogResult.OK)
                 w.Form.ToolStripButton22.PerformClick()
             End Using
             Assert.Equal({"Die Supply-Typen wurden erfolgreich gespeichert!"}, MessageBoxes.Texts)
-            Assert.Equal(Environment.UserName, MainWindow.Sql("SELECT ERFASSTWER FROM TBSUPPLY_DEFINITION WHERE SUPPLY_BEZ = @p0", name))
+            Assert.Equal(Environment.UserName, Sql("SELECT ERFASSTWER FROM TBSUPPLY_DEFINITION WHERE SUPPLY_BEZ = @p0", name))
 
             Using MessageBoxes.Answer(DialogResult.OK)
                 w.Form.ToolStripButton22.PerformClick()
@@ -197,12 +193,11 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub J19_model_supply_assignment_is_added_its_threshold_changed_and_deleted()
-        Dim model = Unique("Modell ")
-        MainWindow.Sql("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT) VALUES (@p0, @p1, 'Markt 1')", model, Unique("S"))
-        Dim supply = Unique("Toner ")
-        MainWindow.Sql("INSERT INTO TBSUPPLY_DEFINITION (SUPPLY_BEZ, ERFASSTWER) VALUES (@p0, 'TEST')", supply)
-        Dim supplyId = MainWindow.Sql("SELECT GUID FROM TBSUPPLY_DEFINITION WHERE SUPPLY_BEZ = @p0", supply)
-        Dim assigned = Function() CInt(MainWindow.Sql("SELECT COUNT(*) FROM TBGERAET_SUPPLY_ZUORDNUNG WHERE GERAET_BEZ = @p0", model))
+        Dim model = "Modell " & Uid()
+        Sql("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT) VALUES (@p0, @p1, 'Markt 1')", model, "S" & Uid())
+        Dim supply = "Toner " & Uid()
+        Dim supplyId = NewId("INSERT INTO TBSUPPLY_DEFINITION (SUPPLY_BEZ, ERFASSTWER) VALUES (@p0, 'TEST')", supply)
+        Dim assigned = Function() CInt(Sql("SELECT COUNT(*) FROM TBGERAET_SUPPLY_ZUORDNUNG WHERE GERAET_BEZ = @p0", model))
 
         Using w = MainWindow.Open()
             w.Form.TCMain.SelectedIndex = 2
@@ -225,20 +220,19 @@ Public Class MasterDataTests
                 Assert.Empty(MessageBoxes.Texts)
             Next
             Assert.Equal(2, assigned())
-            Assert.Equal(Environment.UserName, MainWindow.Sql("SELECT ERFASSTWER FROM TBGERAET_SUPPLY_ZUORDNUNG WHERE PARTNUMBER = 'PN-A' AND GERAET_BEZ = @p0", model))
+            Assert.Equal(Environment.UserName, Sql("SELECT ERFASSTWER FROM TBGERAET_SUPPLY_ZUORDNUNG WHERE PARTNUMBER = 'PN-A' AND GERAET_BEZ = @p0", model))
             Dim view = w.Form.GridViewSupplyZuordnung
             Assert.Equal(2, view.RowCount)
 
             ' a threshold edited in the grid is written when the row is left
             view.FocusedRowHandle = 0
             Dim id = view.GetFocusedRowCellValue("GUID")
-            Dim cells = w.Form.GridControlSupplyZuordnung.Controls.OfType(Of DataGridView)().Single()
-            cells.Rows(0).Cells.Cast(Of DataGridViewCell)().Single(Function(c) c.OwningColumn.DataPropertyName = "SCHWELLENWERT").Value = 25
+            Zelle(w.Form.GridControlSupplyZuordnung, 0, "SCHWELLENWERT").Value = 25
             view.FocusedRowHandle = 1
-            Assert.Equal(25, MainWindow.Sql("SELECT SCHWELLENWERT FROM TBGERAET_SUPPLY_ZUORDNUNG WHERE GUID = @p0", id))
+            Assert.Equal(25, Sql("SELECT SCHWELLENWERT FROM TBGERAET_SUPPLY_ZUORDNUNG WHERE GUID = @p0", id))
 
             ' delete the focused assignment (the grid now lists all models)
-            view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).Single(Function(h) id.Equals(view.GetRowCellValue(h, "GUID")))
+            view.FocusedRowHandle = Handle(view, "GUID", id)
             w.Form.ToolStripButton29.PerformClick()
             Assert.Equal(1, assigned())
         End Using
@@ -246,11 +240,10 @@ Public Class MasterDataTests
 
     <Fact>
     Public Sub J20_contracts_and_the_product_list_are_refreshed()
-        Dim contract = Unique("V")
-        MainWindow.Sql("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) VALUES (@p0, 'TEST')", contract)
-        Dim contractId = MainWindow.Sql("SELECT GUID FROM TBVERTRAEGE WHERE VERTRAGSNR = @p0", contract)
-        Dim serial = Unique("SN")
-        MainWindow.Sql("INSERT INTO TBPRODUKT_VERTRAG (VERTRAG_ID, SERIEN_NR, PRODUKT_NR, MODELL_NAME, ERFASSTWER) VALUES (@p0, @p1, 'P1', 'M1', 'TEST')", contractId, serial)
+        Dim contract = "V" & Uid()
+        Dim contractId = NewId("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) VALUES (@p0, 'TEST')", contract)
+        Dim serial = "SN" & Uid()
+        Sql("INSERT INTO TBPRODUKT_VERTRAG (VERTRAG_ID, SERIEN_NR, PRODUKT_NR, MODELL_NAME, ERFASSTWER) VALUES (@p0, @p1, 'P1', 'M1', 'TEST')", contractId, serial)
         Using w = MainWindow.Open()
             w.Form.TCMain.SelectedIndex = 2
             w.Form.tsbn_refresh_Vertraege.PerformClick()

@@ -4,20 +4,19 @@ Imports System.IO
 <Collection("UI")>
 Public Class NachverfolgungTests
 
-    Private ReadOnly mandantName As String = Db.Unique("Mandant")
+    Private ReadOnly mandantName As String = "Mandant-" & Uid()
     Private ReadOnly geraet1, geraet2 As Integer
-    Private ReadOnly serial As String = Db.Unique("SN")
+    Private ReadOnly serial As String = "SN-" & Uid()
 
     ' A client with two devices; the first reported ten days and one day ago, with a supply each time.
     Public Sub New()
-        Db.UseStandIn()
-        Dim mandant = Db.Insert("INSERT INTO TBMANDANTEN (NAME) VALUES (@p0)", mandantName)
-        geraet1 = Db.Insert("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT, MANDANT_ID) VALUES ('Modell X', @p0, 'Markt 1', @p1)", serial, mandant)
-        geraet2 = Db.Insert("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT, MANDANT_ID) VALUES ('Modell X', @p0, 'Markt 1', @p1)", Db.Unique("SN"), mandant)
+        Dim mandant = NewId("INSERT INTO TBMANDANTEN (NAME) VALUES (@p0)", mandantName)
+        geraet1 = NewId("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT, MANDANT_ID) VALUES ('Modell X', @p0, 'Markt 1', @p1)", serial, mandant)
+        geraet2 = NewId("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT, MANDANT_ID) VALUES ('Modell X', @p0, 'Markt 1', @p1)", "SN-" & Uid(), mandant)
         For Each tage In {10, 1}
             Dim datum = Today.AddDays(-tage).ToString("dd.MM.yyyy")
-            Db.Exec("INSERT INTO TBGERAETE_VERFOLGUNG (GERAETE_ID, BEZEICHNUNG, SERIENNR, MARKT, PAGE_COUNT, MELDEDATUM) VALUES (@p0, 'Modell X', @p1, 'Markt 1', 100, @p2)", geraet1, serial, datum)
-            Db.Exec("INSERT INTO TBSUPPLY_VERFOLGUNG (BEZEICHNUNG, SERIENNR, GERAET_ID, LEVEL, PARTNUMBER, MELDEDATUM, ERFASSTWER) VALUES ('Toner', 'TS1', @p0, @p1, 'TN-X', @p2, 'test')", geraet1, 50 - tage, datum)
+            Sql("INSERT INTO TBGERAETE_VERFOLGUNG (GERAETE_ID, BEZEICHNUNG, SERIENNR, MARKT, PAGE_COUNT, MELDEDATUM) VALUES (@p0, 'Modell X', @p1, 'Markt 1', 100, @p2)", geraet1, serial, datum)
+            Sql("INSERT INTO TBSUPPLY_VERFOLGUNG (BEZEICHNUNG, SERIENNR, GERAET_ID, LEVEL, PARTNUMBER, MELDEDATUM, ERFASSTWER) VALUES ('Toner', 'TS1', @p0, @p1, 'TN-X', @p2, 'test')", geraet1, 50 - tage, datum)
         Next
     End Sub
 
@@ -33,7 +32,7 @@ Public Class NachverfolgungTests
             End Using
             Assert.Empty(MessageBoxes.Texts)
             Dim view = w.Form.GridViewGeraete
-            view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).Single(Function(i) CInt(view.GetRowCellValue(i, "GUID")) = geraet)
+            view.FocusedRowHandle = Handle(view, "GUID", geraet)
             w.Form.tsbGeraeteverfolgung_Geraet.PerformClick()
         End If
         Return frmNachverfolgung.Instance
@@ -116,7 +115,7 @@ Public Class NachverfolgungTests
 
     <Fact>
     Public Sub Device_tracking_exports_to_a_file_and_supply_tracking_to_Excel()
-        Dim xlsx = Path.Combine(Path.GetTempPath(), Db.Unique("Verfolgung") & ".xlsx")
+        Dim xlsx = Path.Combine(Path.GetTempPath(), "Verfolgung-" & Uid() & ".xlsx")
         Using w = MainWindow.Open()
             Dim frm = Open(w, geraet1)
             Try

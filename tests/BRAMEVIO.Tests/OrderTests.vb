@@ -1,5 +1,4 @@
 Imports BRAMEVIO
-Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>
 ''' Orders in the main window: supplies to order (J11), the order report (J12), orders sent (J13) and the
@@ -7,14 +6,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' </summary>
 <Collection("UI")>
 Public Class OrderTests
-
-    Private Shared Function Handle(view As GridView, field As String, value As Object) As Integer
-        Return Enumerable.Range(0, view.RowCount).Single(Function(h) value.Equals(view.GetRowCellValue(h, field)))
-    End Function
-
-    Private Shared Function Ids(view As GridView, field As String) As List(Of Integer)
-        Return Enumerable.Range(0, view.RowCount).Select(Function(h) CInt(view.GetRowCellValue(h, field))).OrderBy(Function(i) i).ToList()
-    End Function
 
     ''' <summary>Ticks the check box of a row as the user does and leaves the row, so the grid posts it.</summary>
     Private Shared Sub Ankreuzen(f As FMMain, supplyId As Integer, Optional bestellId As Object = Nothing)
@@ -25,11 +16,6 @@ Public Class OrderTests
         Zelle(f.GridControlSupplies2Order, h, "GUI_SELECTED").Value = True
         view.FocusedRowHandle = If(h = 0, 1, 0)
     End Sub
-
-    Private Shared Function Zelle(grid As DevExpress.XtraGrid.GridControl, rowHandle As Integer, field As String) As DataGridViewCell
-        Dim cells = grid.Controls.OfType(Of DataGridView)().Single()
-        Return cells.Rows(rowHandle).Cells.Cast(Of DataGridViewCell)().Single(Function(c) c.OwningColumn.DataPropertyName = field)
-    End Function
 
     ''' <summary>A manual order of a supply; open ones go on the to-order list.</summary>
     Private Shared Function Bestellung(g As Geraet, supply As Integer, Optional gesendet As Boolean = False, Optional wer As String = "test") As Integer

@@ -12,7 +12,7 @@ Public Class ProfileEditorTests
 
     <Fact>
     Public Sub Profile_added_in_the_editor_is_listed_after_reopening_saved_and_deleted()
-        Dim name = "Editor_" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim name = "Editor_" & Uid()
         Dim frm = Oeffnen()
         frm.tsbNeu.PerformClick()
         frm.txtProfilname.Text = name

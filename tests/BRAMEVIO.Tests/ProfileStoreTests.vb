@@ -8,7 +8,7 @@ Public Class ProfileStoreTests
     Public Sub Profile_added_is_saved_loaded_found_and_deleted()
         ClassBWProfileExport.Init()
         Dim xmlFile = ClassBWProfileExport.xmlConfigFile
-        Dim name = "Test_" & Guid.NewGuid().ToString("N")
+        Dim name = "Test_" & Uid()
 
         Using MessageBoxes.Answer(DialogResult.OK)
             ClassBWProfileExport.Add(name, "SELECT 1", "7", "CSV", "/tmp", True, "a@b.test", "Betreff", "Text", "von@b.test", "Absender", "127.0.0.1", "user", "pw", "0")

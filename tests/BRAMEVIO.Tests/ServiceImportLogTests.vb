@@ -4,14 +4,13 @@ Imports System.IO
 <Collection("UI")>
 Public Class ServiceImportLogTests
 
-    Private ReadOnly vertrag As String = Db.Unique("V")
-    Private ReadOnly serial As String = Db.Unique("SN")
+    Private ReadOnly vertrag As String = "V-" & Uid()
+    Private ReadOnly serial As String = "SN-" & Uid()
 
     ' Today's import of one file, and one device it reported.
     Public Sub New()
-        Db.UseStandIn()
-        Db.Exec("INSERT INTO TBSERVICE_IMP_LOG (VERTRAG, MELDEDATUM, IMPORT_STATE, DATEI) VALUES (@p0, @p1, 'OK', 'report.xml')", vertrag, Today.ToString("dd.MM.yyyy"))
-        Db.Exec("INSERT INTO TBGERAETE_VERFOLGUNG (BEZEICHNUNG, SERIENNR, MARKT, VERTRAG, MELDEDATUM) VALUES ('Modell X', @p0, 'Markt 1', @p1, @p2)", serial, vertrag, Today.ToString("dd.MM.yyyy"))
+        Sql("INSERT INTO TBSERVICE_IMP_LOG (VERTRAG, MELDEDATUM, IMPORT_STATE, DATEI) VALUES (@p0, @p1, 'OK', 'report.xml')", vertrag, Today.ToString("dd.MM.yyyy"))
+        Sql("INSERT INTO TBGERAETE_VERFOLGUNG (BEZEICHNUNG, SERIENNR, MARKT, VERTRAG, MELDEDATUM) VALUES ('Modell X', @p0, 'Markt 1', @p1, @p2)", serial, vertrag, Today.ToString("dd.MM.yyyy"))
     End Sub
 
     ' As FMMain opens it (ToolStripButton10: New and ShowDialog); the steps run while it is shown.
@@ -21,27 +20,23 @@ Public Class ServiceImportLogTests
         End Using
     End Sub
 
-    Private Shared Function Values(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String) As List(Of Object)
-        Return Enumerable.Range(0, view.RowCount).Select(Function(i) view.GetRowCellValue(i, field)).ToList()
-    End Function
-
     <Fact>
     Public Sub Both_tabs_fill_and_refresh_and_layouts_are_saved_on_close()
         Dim layouts = {"frmServiceImportLog_dgv1UserLayout.xml", "frmServiceImportLog_dgv2UserLayout.xml"}.Select(Function(n) Path.Combine(Application.UserAppDataPath, n)).ToList()
         layouts.ForEach(AddressOf File.Delete)
-        Dim spaeter = Db.Unique("V")
+        Dim spaeter = "V-" & Uid()
         Using w = MainWindow.Open(), m As New Modal(Of frmServiceImportLog)(
                 Sub(f)
                     ' A missing layout file on the first opening is no error.
                     Assert.Empty(MessageBoxes.Texts)
-                    Assert.Contains(vertrag, Values(f.GridView1, "VERTRAG"))
+                    Assert.Contains(vertrag, Werte(f.GridView1, "VERTRAG"))
                     Assert.Equal(0, f.GridView2.RowCount)
-                    Db.Exec("INSERT INTO TBSERVICE_IMP_LOG (VERTRAG, IMPORT_STATE) VALUES (@p0, 'OK')", spaeter)
+                    Sql("INSERT INTO TBSERVICE_IMP_LOG (VERTRAG, IMPORT_STATE) VALUES (@p0, 'OK')", spaeter)
                     f.ToolStripButton1.PerformClick()
-                    Assert.Contains(spaeter, Values(f.GridView1, "VERTRAG"))
+                    Assert.Contains(spaeter, Werte(f.GridView1, "VERTRAG"))
                     f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
                     f.ToolStripButton7.PerformClick()
-                    Assert.Contains(serial, Values(f.GridView2, "SERIENNR"))
+                    Assert.Contains(serial, Werte(f.GridView2, "SERIENNR"))
                 End Sub), b = MessageBoxes.Answer(DialogResult.OK)
             w.Form.ToolStripButton10.PerformClick()
         End Using
@@ -50,8 +45,8 @@ Public Class ServiceImportLogTests
 
     <Fact>
     Public Sub Both_tabs_export_to_Excel_files()
-        Dim xlsx1 = Path.Combine(Path.GetTempPath(), Db.Unique("Importe") & ".xlsx")
-        Dim xlsx2 = Path.Combine(Path.GetTempPath(), Db.Unique("Geraete") & ".xlsx")
+        Dim xlsx1 = Path.Combine(Path.GetTempPath(), "Importe-" & Uid() & ".xlsx")
+        Dim xlsx2 = Path.Combine(Path.GetTempPath(), "Geraete-" & Uid() & ".xlsx")
         Show(Sub(f)
                  Using MessageBoxes.Answer(DialogResult.Cancel)
                      f.ToolStripButton2.PerformClick()

@@ -15,8 +15,7 @@ Public Class ToolWindowTests
             Assert.Contains(vertrag, Werte(report.DS_Reporting.TBVERTRAG_NOTEXIST, "VERTRAGSNR"))
             report.Close()
 
-            Using New Modal(Of frmServiceImportLog)(
-                Sub(log) Assert.Contains(vertrag, Enumerable.Range(0, log.GridView1.RowCount).Select(Function(h) Convert.ToString(log.GridView1.GetRowCellValue(h, "VERTRAG")))))
+            Using New Modal(Of frmServiceImportLog)(Sub(log) Assert.Contains(vertrag, Werte(log.GridView1, "VERTRAG")))
                 w.Form.ToolStripButton10.PerformClick()
             End Using
             Assert.Empty(MessageBoxes.Texts)

@@ -11,8 +11,8 @@ Public Class FMMainTests
 
     <Fact>
     Public Sub Start_ShowsUserMachineAndConnection_FillsTheGrids_AndLoadsTheLayouts()
-        Dim device = TestDb.Device("Start-Drucker", "Markt Start")
-        TestDb.Supply(device, "Toner Start", 5, 2)
+        Dim device = Program.Device("Start-Drucker", "Markt Start")
+        Program.Supply(device, "Toner Start", 5, 2)
         File.WriteAllText(LayoutOrder, "<Layout><Column Field=""DEVICE"" DisplayIndex=""0"" Width=""222"" Visible=""True"" /></Layout>")
         Settings("TBSTATUSDataGridView") = "0/61$1/62$2/63$3/64$4/65$5/66$6/67$"
 
@@ -27,8 +27,8 @@ Public Class FMMainTests
             f.TCMain.SelectedTab = f.tpEinstellungen
             Application.DoEvents()
             Assert.Contains("Bestellung erforderlich", Column(f.TBSTATUSDataGridView, "statusBezeichnung"))
-            Assert.Equal(CInt(TestDb.Scalar("SELECT STATUS_BEST FROM TBKONFIGURATION WHERE GUID = 1")), f.ComboBox2.SelectedValue)
-            Assert.Equal(CStr(TestDb.Scalar("SELECT DEF_SW FROM TBKONFIGURATION WHERE GUID = 1")), f.DEF_SWTextBox.Text)
+            Assert.Equal(CInt(Sql("SELECT STATUS_BEST FROM TBKONFIGURATION WHERE GUID = 1")), f.ComboBox2.SelectedValue)
+            Assert.Equal(CStr(Sql("SELECT DEF_SW FROM TBKONFIGURATION WHERE GUID = 1")), f.DEF_SWTextBox.Text)
 
             Assert.Equal(222, f.VWGERAET_ORDERDG.Columns("DEVICE").Width)
             Assert.Equal({61, 62, 63, 64, 65, 66, 67}, f.TBSTATUSDataGridView.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Width))
@@ -110,11 +110,11 @@ Public Class FMMainTests
                 f.btnSaveKonfig.PerformClick()
 
                 Assert.Empty(MessageBoxes.Texts)
-                Assert.Equal(5, CInt(TestDb.Scalar("SELECT STATUS_OK FROM TBKONFIGURATION WHERE GUID = 1")))
-                Assert.Equal(15, CInt(TestDb.Scalar("SELECT DEF_SW FROM TBKONFIGURATION WHERE GUID = 1")))
+                Assert.Equal(5, CInt(Sql("SELECT STATUS_OK FROM TBKONFIGURATION WHERE GUID = 1")))
+                Assert.Equal(15, CInt(Sql("SELECT DEF_SW FROM TBKONFIGURATION WHERE GUID = 1")))
                 Assert.Equal(Environment.UserName, f.GEAENDERTWERTextBox.Text)
             Finally
-                TestDb.Scalar("UPDATE TBKONFIGURATION SET STATUS_OK = 1, DEF_SW = 10 WHERE GUID = 1")
+                Sql("UPDATE TBKONFIGURATION SET STATUS_OK = 1, DEF_SW = 10 WHERE GUID = 1")
                 f.Close()
             End Try
         End Using
@@ -122,8 +122,8 @@ Public Class FMMainTests
 
     <Fact>
     Public Sub Status_SaveStoresANewStatus_AndRefreshReadsTheStoredOnes()
-        Dim typed = "Neu " & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim outside = "Extern " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim typed = "Neu " & Uid()
+        Dim outside = "Extern " & Uid()
         Using boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = Program.Start()
             f.TCMain.SelectedTab = f.tpEinstellungen
@@ -137,9 +137,9 @@ Public Class FMMainTests
             f.tsbStatus_Save.PerformClick()
 
             Assert.Equal({"Status-Daten wurden erfolgreich gespeichert!"}, MessageBoxes.Texts)
-            Assert.Equal(Environment.UserName, TestDb.Scalar("SELECT ERFASSTWER FROM TBSTATUS WHERE BEZEICHNUNG = @p0", typed))
+            Assert.Equal(Environment.UserName, Sql("SELECT ERFASSTWER FROM TBSTATUS WHERE BEZEICHNUNG = @p0", typed))
 
-            TestDb.Scalar("INSERT INTO TBSTATUS (BEZEICHNUNG, ERFASSTWER) VALUES (@p0, 'TEST')", outside)
+            Sql("INSERT INTO TBSTATUS (BEZEICHNUNG, ERFASSTWER) VALUES (@p0, 'TEST')", outside)
             f.tsbStatus_Refresh.PerformClick()
             ' Mono's DataGridView loses the rows of a refilled list while its new-row line is open, so
             ' the refreshed statuses are read from the binding source the grid shows.
@@ -152,9 +152,9 @@ Public Class FMMainTests
 
     <Fact>
     Public Sub SuppliesRefresh_MakesACheckBoxPerStatus_AndShowsTheSuppliesOfTheChosenStatus()
-        Dim device = TestDb.Device("Supply-Drucker", "Markt Supply")
-        Dim ok = TestDb.Supply(device, "Toner voll", 80, 1)
-        Dim low = TestDb.Supply(device, "Toner leer", 2, 2)
+        Dim device = Program.Device("Supply-Drucker", "Markt Supply")
+        Dim ok = Program.Supply(device, "Toner voll", 80, 1)
+        Dim low = Program.Supply(device, "Toner leer", 2, 2)
         Using boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = Program.Start()
             f.TCUebersicht.SelectedTab = f.TabPage2
@@ -162,7 +162,7 @@ Public Class FMMainTests
             f.tsbSupplies_Refresh.PerformClick()
 
             Dim boxesShown = f.grbStati.Controls.OfType(Of CheckBox)().Select(Function(c) c.Name).ToList()
-            Assert.Equal(CInt(TestDb.Scalar("SELECT COUNT(*) FROM TBSTATUS")), boxesShown.Count)
+            Assert.Equal(CInt(Sql("SELECT COUNT(*) FROM TBSTATUS")), boxesShown.Count)
             Assert.Contains("grbBestellung erforderlich", boxesShown)
 
             f.TBWH_STATUSFILTERBindingSource.Position = f.TBWH_STATUSFILTERBindingSource.Find("GUID", 2)
@@ -178,7 +178,7 @@ Public Class FMMainTests
     Public Sub GeraeteAbrufen_ListsTheDevices()
         Using boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = Program.Start()
-            Dim device = TestDb.Device("Geräte-Drucker", "Markt Geräte")
+            Dim device = Program.Device("Geräte-Drucker", "Markt Geräte")
             f.TCUebersicht.SelectedTab = f.tpGeraete
             Application.DoEvents()
             f.tsbGeraeteRefresh.PerformClick()
@@ -194,10 +194,10 @@ Public Class FMMainTests
     Public Sub Orders_ShowEachDeviceWithItsSuppliesToOrder_AndTheOrderReport()
         Using boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = Program.Start()
-            Dim device = TestDb.Device("Order-Drucker", "Markt Order")
-            Dim toner = TestDb.Supply(device, "Toner fast leer", 3, 2)
-            Dim drum = TestDb.Supply(device, "Trommel fast leer", 4, 2)
-            TestDb.Supply(device, "Toner voll", 90, 1)
+            Dim device = Program.Device("Order-Drucker", "Markt Order")
+            Dim toner = Program.Supply(device, "Toner fast leer", 3, 2)
+            Dim drum = Program.Supply(device, "Trommel fast leer", 4, 2)
+            Program.Supply(device, "Toner voll", 90, 1)
             f.tsbGeraeteOrderRefresh.PerformClick()
 
             Assert.Contains("Order-Drucker", Column(f.VWGERAET_ORDERDG, "DEVICE"))
@@ -254,9 +254,9 @@ Public Class FMMainTests
 
     <Fact>
     Public Sub DateienVerarbeiten_RecordsTheDevicesAndTheirSupplies_AndArchivesTheFile()
-        Dim name = "K1 - 4711_ALLIN_15.03.2024_" & Guid.NewGuid().ToString("N") & ".xml"
-        Dim serial1 = "X" & Guid.NewGuid().ToString("N").Substring(0, 12)
-        Dim serial2 = "Y" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim name = "K1 - 4711_ALLIN_15.03.2024_" & Uid() & ".xml"
+        Dim serial1 = "X" & Uid()
+        Dim serial2 = "Y" & Uid()
         Dim sample = Path.Combine(Application.StartupPath, "..", "..", "..", "..", "..", "003_BRAMEVIO", "Samples", "K1 - 4711_ALLIN_15.03.2024_Bericht.xml")
         Using boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = Program.Start()
@@ -268,14 +268,14 @@ Public Class FMMainTests
             Assert.Empty(MessageBoxes.Texts)
             Assert.Empty(Directory.GetFiles(Settings.XML_Folder))
             Assert.True(File.Exists(Path.Combine(Settings.XMLArchiv, name)))
-            Dim device1 = CInt(TestDb.Scalar("SELECT GERAETE_ID FROM TBGERAETE_VERFOLGUNG WHERE DATEINAME = @p0 AND SERIENNR = @p1", name, serial1))
+            Dim device1 = CInt(Sql("SELECT GERAETE_ID FROM TBGERAETE_VERFOLGUNG WHERE DATEINAME = @p0 AND SERIENNR = @p1", name, serial1))
             Assert.Equal({"Color LaserJet M553", "Filiale 12", "B5L25A", "48211"},
-                         {TestDb.Scalar("SELECT BEZEICHNUNG FROM TBGERAET WHERE GUID = @p0", device1), TestDb.Scalar("SELECT MARKT FROM TBGERAET WHERE GUID = @p0", device1),
-                          TestDb.Scalar("SELECT MODEL_NR FROM TBGERAET WHERE GUID = @p0", device1), CStr(TestDb.Scalar("SELECT PAGE_COUNT FROM TBGERAET WHERE GUID = @p0", device1))})
+                         {Sql("SELECT BEZEICHNUNG FROM TBGERAET WHERE GUID = @p0", device1), Sql("SELECT MARKT FROM TBGERAET WHERE GUID = @p0", device1),
+                          Sql("SELECT MODEL_NR FROM TBGERAET WHERE GUID = @p0", device1), CStr(Sql("SELECT PAGE_COUNT FROM TBGERAET WHERE GUID = @p0", device1))})
             ' the supplies grid after the refresh: the yellow cartridge reports no level
             Dim shown = f.MyDataset.VWSUPPLIES.Select("GERAET_ID = " & device1).Select(Function(r) r("SUPPLY_BEZ") & " " & r("PARTNUMBER") & " " & r("SERIENNR") & " " & r("LEVEL")).OrderBy(Function(s) s)
             Assert.Equal({"SupplyBlackCartridge CF360A CB-0001 45", "SupplyCyanCartridge CF361A CC-0002 8", "SupplyMagentaCartridge CF363A CM-0003 62"}, shown)
-            Dim device2 = CInt(TestDb.Scalar("SELECT GUID FROM TBGERAET WHERE SERIENNR = @p0", serial2))
+            Dim device2 = CInt(Sql("SELECT GUID FROM TBGERAET WHERE SERIENNR = @p0", serial2))
             ' a product number stands for the missing part number; the fuser kit reports no serial
             Assert.Equal("SupplyBlackCartridge CF289X 17", Assert.Single(f.MyDataset.VWSUPPLIES.Select("GERAET_ID = " & device2).Select(Function(r) r("SUPPLY_BEZ") & " " & r("PARTNUMBER") & " " & r("LEVEL"))))
             f.Close()

@@ -1,7 +1,10 @@
 Imports System.IO
 Imports Supply_Supervisor
 
-''' <summary>FMMain as the program builds it, pointed at the stand-in through the program's own settings.</summary>
+''' <summary>
+''' FMMain as the program builds it, pointed at the stand-in through the program's own settings, and the
+''' rows a test puts there before it drives the program.
+''' </summary>
 Friend Module Program
     Friend ReadOnly Property Settings As Global.Supply_Supervisor.My.MySettings
         Get
@@ -31,6 +34,18 @@ Friend Module Program
         form.Show()
         Application.DoEvents()
         Return form
+    End Function
+
+    ''' <summary>A device (TBGERAET) with a serial number no other test uses; returns its GUID.</summary>
+    Friend Function Device(name As String, markt As String) As Integer
+        Return NewId("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT, IP_ADRESSE, PAGE_COUNT) VALUES (@p0, @p1, @p2, '10.0.0.1', 1000)",
+                     name, "T" & Uid(), markt)
+    End Function
+
+    ''' <summary>A current supply (TBSUPPLIES) of a device in the given status; returns its GUID.</summary>
+    Friend Function Supply(geraetId As Integer, name As String, level As Integer, statusId As Integer) As Integer
+        Return NewId("INSERT INTO TBSUPPLIES (GERAET_ID, BEZEICHNUNG, SERIENNR, PARTNUMBER, LEVEL, SCHWELLENWERT, STATUS_ID, ERFASSTWER) " &
+                     "VALUES (@p0, @p1, @p2, @p3, @p4, 10, @p5, 'TEST')", geraetId, name, "S-" & name, "P-" & name, level, statusId)
     End Function
 
     ''' <summary>The values of one column of a grid, as it shows them.</summary>
