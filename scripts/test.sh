@@ -24,7 +24,7 @@ for proj in tests/*/; do
     for class in $(grep -l "<Fact" "$proj"*.vb | xargs sed -n 's/^Public Class \([A-Za-z0-9_]*\).*/\1/p'); do
         out="$results/$name.$class.xml"
         for try in 1 2; do
-            (cd "$proj/bin/Debug/net48" && timeout -k 10 900 mono xunit.console.exe "$name.dll" -class "$name.$class" \
+            (cd "$proj/bin/Debug/net48" && timeout -k 10 300 mono xunit.console.exe "$name.dll" -class "$name.$class" \
                 -parallel none -noshadow -nologo -xml "$out") && break
             [ -s "$out" ] && { status=1; break; }
             echo "$name.$class: the runner ended without results (try $try)"
