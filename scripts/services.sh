@@ -74,7 +74,6 @@ case "${1:-start}" in
   stop)
     stop_pid "$data/sqlserver.pid"
     stop_pid "$data/smtp.pid"
-    [ -f "$data/mariadb.pid" ] && kill "$(cat "$data/mariadb.pid")" 2>/dev/null
-    rm -f "$data/mariadb.pid"; true ;;
+    stop_pid "$data/mariadb.pid" ;;
   *) echo "usage: $0 start [--fresh] | stop"; exit 2 ;;
 esac
