@@ -385,6 +385,7 @@ Partial Public Class FMMain
             Me.Cursor = Cursors.WaitCursor
 
             Me.TBGERAETTableAdapter.Fill(Me.MyDataset.TBGERAET)
+            Me.VWSUPPLIES_GERAETTableAdapter.Fill(Me.MyDataset.VWSUPPLIES_GERAET)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler bei Laden der Gerätedaten:")
@@ -427,6 +428,7 @@ Partial Public Class FMMain
 
 
     Private Sub Timer_Uhrzeit_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Uhrzeit.Tick
+        Status_Clock.Text = My.Computer.Clock.LocalTime
     End Sub
 
     Private Sub tsbSupplies_Refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSupplies_Refresh.Click

@@ -2,6 +2,7 @@
 ' registry here serves. Only the members 001_SupplySupervisor's FMMain uses: a WinForms DataGridView that
 ' shows the rows of its DataSource/DataMember, LoadLayout/SaveLayout of column order, width and
 ' visibility to an XML file, and the designer-set options as plain properties.
+Imports System.ComponentModel
 Imports System.Drawing
 Imports System.IO
 Imports System.Windows.Forms
@@ -27,7 +28,7 @@ Namespace C1.Win.C1TrueDBGrid
     Public Class C1TrueDBGrid
         Inherits DataGridView
 
-        ' Layout read by LoadLayout before the grid had its columns; applied once they are bound.
+        ' Layout read by LoadLayout before the grid had the columns it names; applied once they are bound.
         Private pendingLayout As XmlDocument
 
         Public Sub New()
@@ -55,26 +56,31 @@ Namespace C1.Win.C1TrueDBGrid
             End Set
         End Property
 
+        ' Mono's DataGridView draws no text in a row lower than its font needs (font height + 6).
         Public Property RowHeight As Integer
             Get
                 Return RowTemplate.Height
             End Get
             Set(value As Integer)
-                RowTemplate.Height = value
+                RowTemplate.Height = Math.Max(value, Font.Height + 6)
             End Set
         End Property
 
-        ' Writes one <Column> per grid column: data field, display position, width, visibility.
+        ' Writes one <Column> per data column (a field of the bound list): data field, display position,
+        ' width, visibility. A grid without data columns yet (under Mono one on a tab never shown has
+        ' columns of its binding source's own properties) leaves the file as it is.
         Public Sub SaveLayout(filename As String)
+            Dim fields = ListBindingHelper.GetListItemProperties(ListBindingHelper.GetList(DataSource, DataMember)).Cast(Of PropertyDescriptor)().Select(Function(p) p.Name).ToList()
             Dim doc As New XmlDocument()
             Dim root As XmlElement = doc.AppendChild(doc.CreateElement("Layout"))
-            For Each c As DataGridViewColumn In Columns
+            For Each c As DataGridViewColumn In Columns.Cast(Of DataGridViewColumn)().Where(Function(col) fields.Contains(FieldOf(col)))
                 Dim el As XmlElement = root.AppendChild(doc.CreateElement("Column"))
                 el.SetAttribute("Field", FieldOf(c))
                 el.SetAttribute("DisplayIndex", c.DisplayIndex.ToString())
                 el.SetAttribute("Width", c.Width.ToString())
                 el.SetAttribute("Visible", c.Visible.ToString())
             Next
+            If Not root.HasChildNodes Then Return
             Using s As Stream = File.Create(filename)
                 doc.Save(s)
             End Using
@@ -96,10 +102,12 @@ Namespace C1.Win.C1TrueDBGrid
             If pendingLayout IsNot Nothing AndAlso Columns.Count > 0 Then ApplyLayout()
         End Sub
 
-        ' Columns are moved behind all others in the saved order, so they end up in that order.
+        ' Columns are moved behind all others in the saved order, so they end up in that order. The layout
+        ' waits until the grid has the columns it names.
         Private Sub ApplyLayout()
             Dim entries = pendingLayout.DocumentElement.SelectNodes("Column").Cast(Of XmlElement)() _
                 .OrderBy(Function(el) Integer.Parse(el.GetAttribute("DisplayIndex"))).ToList()
+            If Not entries.Any(Function(el) Columns.Cast(Of DataGridViewColumn)().Any(Function(c) FieldOf(c) = el.GetAttribute("Field"))) Then Return
             pendingLayout = Nothing
             For Each el In entries
                 For Each c As DataGridViewColumn In Columns

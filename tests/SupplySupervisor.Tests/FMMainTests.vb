@@ -10,7 +10,7 @@ Public Class FMMainTests
     Private Shared ReadOnly LayoutSupplies As String = Path.Combine(Application.StartupPath, "VWSUPPLIES_DG.xml")
 
     <Fact>
-    Public Sub Start_ShowsUserMachineAndConnection_FillsTheGrids_AndLoadsTheLayouts()
+    Public Sub Start_ShowsUserMachineConnectionAndClock_FillsTheGrids_AndLoadsTheLayouts()
         Dim device = Program.Device("Start-Drucker", "Markt Start")
         Program.Supply(device, "Toner Start", 5, 2)
         File.WriteAllText(LayoutOrder, "<Layout><Column Field=""DEVICE"" DisplayIndex=""0"" Width=""222"" Visible=""True"" /></Layout>")
@@ -22,6 +22,11 @@ Public Class FMMainTests
             Assert.Equal(Environment.UserName, f.StatusUser.Text)
             Assert.StartsWith(My.Computer.Name & " - IP: ", f.Status_Machine.Text)
             Assert.EndsWith(" mit ConnectionString: " & TestDb.ConnectionString, f.Status_Connection.Text)
+            Dim tick = Now.AddSeconds(2)
+            Do While Now < tick AndAlso f.Status_Clock.Text = "ToolStripStatusLabel1"
+                Application.DoEvents()
+            Loop
+            Assert.InRange(CDate(f.Status_Clock.Text), Now.AddSeconds(-3), Now)
 
             Assert.Contains("Start-Drucker", Column(f.VWGERAET_ORDERDG, "DEVICE"))
             f.TCMain.SelectedTab = f.tpEinstellungen
@@ -45,12 +50,21 @@ Public Class FMMainTests
             Dim f = Program.Start()
             f.TBSTATUSDataGridView.Columns(1).Width = 123
             f.VWGERAET_ORDERDG.Columns("SERIENNR").Width = 77
+            f.TCUebersicht.SelectedTab = f.TabPage2
+            Application.DoEvents()
+            f.VWSUPPLIES_DG.Columns("LEVEL").Width = 88
+            f.Close()
+            ' a session that never shows the supplies keeps their layout for the next
+            Program.Start().Close()
+            f = Program.Start()
+            f.TCUebersicht.SelectedTab = f.TabPage2
+            Application.DoEvents()
+            Assert.Equal(88, f.VWSUPPLIES_DG.Columns("LEVEL").Width)
             f.Close()
             Assert.Empty(MessageBoxes.Texts)
         End Using
 
         Assert.Contains("<Column Field=""SERIENNR"" DisplayIndex=""2"" Width=""77"" Visible=""True"" />", File.ReadAllText(LayoutOrder))
-        Assert.True(File.Exists(LayoutSupplies))
         Assert.Equal("123", CStr(Settings("TBSTATUSDataGridView")).Split("$"c)(1).Split("/"c)(1))
         Assert.Equal(14, CStr(Settings("VWSUPPLIES_GERAETDataGridView")).Split("$"c).Length - 1)
         Assert.Equal(8, CStr(Settings("VWSUPPLIES_TO_ORDERDataGridView")).Split("$"c).Length - 1)
@@ -175,16 +189,18 @@ Public Class FMMainTests
     End Sub
 
     <Fact>
-    Public Sub GeraeteAbrufen_ListsTheDevices()
+    Public Sub GeraeteAbrufen_ListsTheDevicesAndTheirSupplies()
         Using boxes = MessageBoxes.Answer(DialogResult.OK)
             Dim f = Program.Start()
             Dim device = Program.Device("Geräte-Drucker", "Markt Geräte")
+            Dim toner = Program.Supply(device, "Toner Geräte", 50, 1)
             f.TCUebersicht.SelectedTab = f.tpGeraete
             Application.DoEvents()
             f.tsbGeraeteRefresh.PerformClick()
 
             Assert.Contains(device, Column(f.TBGERAET_DG, "GUID"))
             Assert.Contains("Geräte-Drucker", Column(f.TBGERAET_DG, "BEZEICHNUNG"))
+            Assert.Contains(toner, Column(f.VWSUPPLIES_GERAETDataGridView, "DataGridViewTextBoxColumn2"))
             Assert.Equal(Cursors.Default, f.Cursor)
             f.Close()
         End Using
