@@ -57,4 +57,13 @@ Friend Module DataRows
         Dim cells = grid.Controls.OfType(Of DataGridView)().Single()
         Return cells.Rows(rowHandle).Cells.Cast(Of DataGridViewCell)().Single(Function(c) c.OwningColumn.DataPropertyName = field)
     End Function
+
+    ''' <summary>A mouse click on a cell (down and up), then the messages it leaves are handled.</summary>
+    Public Sub Klicken(cell As DataGridViewCell)
+        Dim r = cell.DataGridView.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0)
+        MainWindow.Raise(cell.DataGridView, "MouseDown", e)
+        MainWindow.Raise(cell.DataGridView, "MouseUp", e)
+        Application.DoEvents()
+    End Sub
 End Module

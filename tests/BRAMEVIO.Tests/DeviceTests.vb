@@ -135,7 +135,7 @@ Public Class DeviceTests
             Dim h = Handle(view, "SUPPLY_ID", ok)
             view.FocusedRowHandle = h
             Zelle(f.GridControlVWSupplies, h, "SCHWELLENWERT").Value = 33
-            view.FocusedRowHandle = If(h = 0, 1, 0)
+            Klicken(Zelle(f.GridControlVWSupplies, If(h = 0, 1, 0), "SCHWELLENWERT"))
             Assert.Equal(33, Sql("SELECT SCHWELLENWERT FROM TBSUPPLIES WHERE GUID = @p0", ok))
             Assert.Equal(Environment.UserName, Sql("SELECT GEAENDERTWER FROM TBSUPPLIES WHERE GUID = @p0", ok))
             Assert.Null(f.MyDataset.VWSUPPLIES.GetChanges())

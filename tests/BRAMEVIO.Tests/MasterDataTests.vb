@@ -228,7 +228,7 @@ Public Class MasterDataTests
             view.FocusedRowHandle = 0
             Dim id = view.GetFocusedRowCellValue("GUID")
             Zelle(w.Form.GridControlSupplyZuordnung, 0, "SCHWELLENWERT").Value = 25
-            view.FocusedRowHandle = 1
+            Klicken(Zelle(w.Form.GridControlSupplyZuordnung, 1, "SCHWELLENWERT"))
             Assert.Equal(25, Sql("SELECT SCHWELLENWERT FROM TBGERAET_SUPPLY_ZUORDNUNG WHERE GUID = @p0", id))
 
             ' delete the focused assignment (the grid now lists all models)

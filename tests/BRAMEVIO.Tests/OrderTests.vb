@@ -234,7 +234,7 @@ Public Class OrderTests
             Dim h = Handle(view, "GUID", heute)
             view.FocusedRowHandle = h
             Zelle(f.GridControlBestellungen, h, "BESTELLNR").Value = "B-4711"
-            view.FocusedRowHandle = Handle(view, "GUID", alt)
+            Klicken(Zelle(f.GridControlBestellungen, Handle(view, "GUID", alt), "BESTELLNR"))
             Assert.Equal("B-4711", Sql("SELECT BESTELLNR FROM TBSUPPLY_BESTELLUNG WHERE GUID = @p0", heute))
             Assert.Equal(Environment.UserName, Sql("SELECT BESTELLT_WER FROM TBSUPPLY_BESTELLUNG WHERE GUID = @p0", heute))
             Assert.Equal("B-4711", view.GetRowCellValue(Handle(view, "GUID", heute), "BESTELLNR"))

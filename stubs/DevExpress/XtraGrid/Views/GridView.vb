@@ -58,6 +58,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private _list As IBindingList
         Private _focusRow As Integer = Invalid
         Private _editedRow As Integer = Invalid
+        Private _leftRow As Object
         Private _focusColumn As GridColumn
         Private _building As Boolean
 
@@ -92,6 +93,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Set(value As Integer)
                 If _cm Is Nothing OrElse value < 0 OrElse value >= _cm.Count Then Return
                 _cm.Position = value
+                PostRow()
                 SyncFocus()
             End Set
         End Property
@@ -149,20 +151,28 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub SyncFocus()
             Dim position = If(_cm Is Nothing OrElse _cm.Count = 0 OrElse _cm.Position < 0, Invalid, _cm.Position)
-            If position = _focusRow Then Return
+            If position = _focusRow OrElse _leftRow IsNot Nothing Then Return
             If _editedRow = _focusRow AndAlso _focusRow <> Invalid Then
-                ' The row left was edited: post it, then tell while it is still the focused row.
+                ' The row left was edited: post it, then tell while it is still the focused row, once the
+                ' DataGridView has moved its current cell (handlers may reload the grid).
                 _editedRow = Invalid
-                Dim row = RowObject(_focusRow)
-                TryCast(row, IEditableObject)?.EndEdit()
-                RaiseEvent RowUpdated(Me, New RowObjectEventArgs(_focusRow, row))
-                SyncFocus()
+                _leftRow = RowObject(_focusRow)
+                TryCast(_leftRow, IEditableObject)?.EndEdit()
+                GridControl.BeginInvoke(New Action(AddressOf PostRow))
                 Return
             End If
             _editedRow = Invalid
             Dim previous = _focusRow
             _focusRow = position
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(previous, position))
+        End Sub
+
+        Private Sub PostRow()
+            Dim row = _leftRow
+            If row Is Nothing Then Return
+            _leftRow = Nothing
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(_focusRow, row))
+            SyncFocus()
         End Sub
 
 #End Region
