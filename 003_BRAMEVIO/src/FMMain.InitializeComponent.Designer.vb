@@ -1455,6 +1455,7 @@ Partial Class FMMain
         '
         Me.TBCHANGE_LOG_GERAETDataGridView.AllowUserToAddRows = False
         Me.TBCHANGE_LOG_GERAETDataGridView.AllowUserToDeleteRows = False
+        Me.TBCHANGE_LOG_GERAETDataGridView.AutoGenerateColumns = False
         Me.TBCHANGE_LOG_GERAETDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TBCHANGE_LOG_GERAETDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn4, Me.ERFASSTWANN})
         Me.TBCHANGE_LOG_GERAETDataGridView.DataSource = Me.TBCHANGE_LOG_GERAETBindingSource
@@ -1567,6 +1568,7 @@ Partial Class FMMain
         '
         Me.VWSUPPLIES_AKTUELLDataGridView.AllowUserToAddRows = False
         Me.VWSUPPLIES_AKTUELLDataGridView.AllowUserToDeleteRows = False
+        Me.VWSUPPLIES_AKTUELLDataGridView.AutoGenerateColumns = False
         Me.VWSUPPLIES_AKTUELLDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.VWSUPPLIES_AKTUELLDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.VWSUPPLIES_AKTUELLDataGridViewSupplyID, Me.DataGridViewTextBoxColumn38, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn50, Me.DataGridViewTextBoxColumn49, Me.VWSUPPLIES_AKTUELLDataGridViewOnHold, Me.DataGridViewTextBoxColumn51, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47})
         Me.VWSUPPLIES_AKTUELLDataGridView.DataSource = Me.VWSUPPLIES_GERAETBindingSource
@@ -1761,6 +1763,7 @@ Partial Class FMMain
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.MeldedatumDataGridViewTextBoxColumn, Me.StatusDataGridViewTextBoxColumn, Me.MarkerDataGridViewTextBoxColumn, Me.ErfasstWannDataGridViewTextBoxColumn})
         Me.DataGridView1.DataSource = Me.ViewSUPPLY_STATUS_VERFOLGUNGBindingSource
@@ -2058,6 +2061,7 @@ Partial Class FMMain
         '
         Me.TBWH_STATUSFILTERDataGridView.AllowUserToAddRows = False
         Me.TBWH_STATUSFILTERDataGridView.AllowUserToDeleteRows = False
+        Me.TBWH_STATUSFILTERDataGridView.AutoGenerateColumns = False
         Me.TBWH_STATUSFILTERDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TBWH_STATUSFILTERDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3})
         Me.TBWH_STATUSFILTERDataGridView.DataSource = Me.TBWH_STATUSFILTERBindingSource
@@ -2388,6 +2392,7 @@ Partial Class FMMain
         '
         Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.AllowUserToDeleteRows = False
+        Me.DataGridView3.AutoGenerateColumns = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.MELDEDATUMDataGridViewTextBoxColumn1, Me.SUPPLYLEVELDataGridViewTextBoxColumn, Me.STATUSDataGridViewTextBoxColumn1, Me.ERFASSTWANNDataGridViewTextBoxColumn1})
         Me.DataGridView3.DataSource = Me.VWSUPPLY_VERFOLGUNGBindingSource
@@ -2996,6 +3001,7 @@ Partial Class FMMain
         '
         Me.DGTBWH_Markt_Bestellungen.AllowUserToAddRows = False
         Me.DGTBWH_Markt_Bestellungen.AllowUserToDeleteRows = False
+        Me.DGTBWH_Markt_Bestellungen.AutoGenerateColumns = False
         Me.DGTBWH_Markt_Bestellungen.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DGTBWH_Markt_Bestellungen.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn15})
         Me.DGTBWH_Markt_Bestellungen.DataSource = Me.TBWH_MARKTBindingSource
@@ -3322,6 +3328,7 @@ Partial Class FMMain
         '
         Me.DGVTBWH_MARKT_VF.AllowUserToAddRows = False
         Me.DGVTBWH_MARKT_VF.AllowUserToDeleteRows = False
+        Me.DGVTBWH_MARKT_VF.AutoGenerateColumns = False
         Me.DGVTBWH_MARKT_VF.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DGVTBWH_MARKT_VF.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.clmMarkt})
         Me.DGVTBWH_MARKT_VF.DataSource = Me.TBWH_MARKTBindingSource
@@ -3506,6 +3513,7 @@ Partial Class FMMain
         'TBSTATUSDataGridView
         '
         Me.TBSTATUSDataGridView.AllowUserToAddRows = False
+        Me.TBSTATUSDataGridView.AutoGenerateColumns = False
         Me.TBSTATUSDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TBSTATUSDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.statusBezeichnung, Me.StatusBeschreibung, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.Statusgeaendertwer, Me.DataGridViewTextBoxColumn8})
         Me.TBSTATUSDataGridView.DataSource = Me.TBSTATUSBindingSource
@@ -3650,6 +3658,7 @@ Partial Class FMMain
         'TBSUPPLY_DEFINITIONDataGridView
         '
         Me.TBSUPPLY_DEFINITIONDataGridView.AllowUserToAddRows = False
+        Me.TBSUPPLY_DEFINITIONDataGridView.AutoGenerateColumns = False
         Me.TBSUPPLY_DEFINITIONDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TBSUPPLY_DEFINITIONDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn26, Me.SUPPLY_NAME_DATEI, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32})
         Me.TBSUPPLY_DEFINITIONDataGridView.DataSource = Me.TBSUPPLY_DEFINITIONBindingSource
@@ -4032,6 +4041,7 @@ Partial Class FMMain
         '
         Me.TBMANDANTENDataGridView.AllowUserToAddRows = False
         Me.TBMANDANTENDataGridView.AllowUserToDeleteRows = False
+        Me.TBMANDANTENDataGridView.AutoGenerateColumns = False
         Me.TBMANDANTENDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TBMANDANTENDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewCheckBoxColumn2, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25})
         Me.TBMANDANTENDataGridView.DataSource = Me.TBMANDANTENBindingSource

@@ -123,9 +123,12 @@ Public Class DeviceTests
             f.chbFilterStatus.Checked = True
             Assert.True(f.TBWH_STATUSFILTERDataGridView.Visible)
             Dim filter = f.TBWH_STATUSFILTERDataGridView
-            filter.CurrentCell = filter.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = "Bestellung erforderlich").Cells(0)
-            Assert.Contains(leer, Ids(view, "SUPPLY_ID"))
-            Assert.DoesNotContain(ok, Ids(view, "SUPPLY_ID"))
+            ' a click on any cell of a status filters by its name
+            For Each cell As DataGridViewCell In filter.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = "Bestellung erforderlich").Cells
+                Klicken(cell)
+                Assert.Contains(leer, Ids(view, "SUPPLY_ID"))
+                Assert.DoesNotContain(ok, Ids(view, "SUPPLY_ID"))
+            Next
             Assert.All(Werte(f.MyDataset.VWSUPPLIES, "STATUS"), Sub(s) Assert.Equal("Bestellung erforderlich", s))
             f.chbFilterStatus.Checked = False
             Assert.False(filter.Visible)
