@@ -29,11 +29,11 @@ Public Class ImportTests
         Return Bericht(_kz, vertrag, nr, geraete)
     End Function
 
-    Private Function Bericht(kz As String, vertrag As String, nr As Integer, geraete As String(), Optional a4duplex As String = "10") As String
+    Private Function Bericht(kz As String, vertrag As String, nr As Integer, geraete As String(), Optional a4duplex As String = "10", Optional modell As String = Nothing) As String
         Dim name = kz & " - " & vertrag & "_ALLIN_" & _datum & "_" & nr & ".xml"
         Dim xml = New XElement("Geraete", New XAttribute("Markt", _markt),
             geraete.Select(Function(g) New XElement("Geraet",
-                New XElement("displayname", "Modell " & g), New XElement("ipv4address", "10.0.0.1"),
+                New XElement("displayname", If(modell, "Modell " & g)), New XElement("ipv4address", "10.0.0.1"),
                 New XElement("serialnumber", g), New XElement("devicemodelnumber", "M1"), New XElement("pagecount", "1200"), New XElement("printsheetusage.isoandjisa4.duplexsheets", a4duplex),
                 {"Black", "Cyan", "Magenta"}.SelectMany(Function(f) {
                     New XElement("Supply" & f & "Cartridge.PartNumber", "P-" & f),
@@ -91,6 +91,23 @@ Public Class ImportTests
         Assert.True(File.Exists(Path.Combine(_ordner, "Archiv", gut)))
         Assert.True(File.Exists(Path.Combine(_ordner, "Fehler", schlecht)))
         Assert.Empty(Directory.GetFiles(_ordner))
+    End Sub
+
+    <Fact>
+    Public Sub Two_devices_of_one_model_not_in_the_list_are_reported_once_each()
+        Dim a = "SN" & Uid()
+        Dim b = "SN" & Uid()
+        Bericht(_kz, _vertrag, 1, {a, b}, modell:="Modell Z")
+        Using boxen = MessageBoxes.Answer(DialogResult.OK), main As New FMMain()
+            main.Show()
+            Importieren(main, main.tsbImport)
+            main.ToolStripButton30.PerformClick()
+            Dim grid = Global.BRAMEVIO.My.MyProject.Forms.frmImport_Report.VWNotInListDataGridView
+            Assert.Equal({a, b}.OrderBy(Function(s) s), grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) _vertrag.Equals(r.Cells(0).Value)).
+                                                         Select(Function(r) CStr(r.Cells("SERIENNR").Value)).OrderBy(Function(s) s))
+            grid.FindForm().Close()
+            main.Close()
+        End Using
     End Sub
 
     <Fact>
