@@ -486,6 +486,7 @@ Partial Public Class FMMain
 
     Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
         Me.TBMANDANTENBindingSource.AddNew()
+        Me.TBMANDANTENBindingSource.Position = Me.TBMANDANTENBindingSource.Count - 1
     End Sub
 
     Private Sub TBMANDANTENBindingSource_AddingNew(sender As Object, e As AddingNewEventArgs) Handles TBMANDANTENBindingSource.AddingNew

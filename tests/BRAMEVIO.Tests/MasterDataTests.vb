@@ -144,8 +144,7 @@ Public Class MasterDataTests
             w.Form.TCMain.SelectedIndex = 1
             w.Form.TabControlEinstellungen.SelectedIndex = 1
             w.Form.BindingNavigatorAddNewItem.PerformClick()
-            ' Mono's BindingSource.AddNew leaves the position where it was: the user selects the new last row
-            w.Form.TBMANDANTENBindingSource.Position = w.Form.TBMANDANTENBindingSource.Count - 1
+            Assert.Equal("", w.Form.NAMETextBox.Text)      ' the new client is the current one
             Dim newName = "Neuer Mandant " & Uid()
             w.Form.NAMETextBox.Text = newName
             w.Form.KENNZEICHENTextBox.Text = "N" & Uid()
@@ -175,7 +174,7 @@ Public Class MasterDataTests
 
             w.Form.ToolStripButton27.PerformClick()
             Assert.Equal(count + 1, w.Form.TBSUPPLY_DEFINITIONBindingSource.Count)
-            w.Form.TBSUPPLY_DEFINITIONBindingSource.Position = count   ' the new last row (see J5)
+            w.Form.TBSUPPLY_DEFINITIONBindingSource.Position = count   ' Mono's AddNew leaves the position: the new last row
             Dim name = "Toner " & Uid()
             Current(w.Form.TBSUPPLY_DEFINITIONBindingSource)("SUPPLY_BEZ") = name
             Using MessageBoxes.Answer(DialogResult.OK)
