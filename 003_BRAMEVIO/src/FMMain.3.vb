@@ -418,7 +418,7 @@ Partial Public Class FMMain
                 Dim swaktiv As Boolean = False
                 Dim arrVertrag() As String
 
-                If bwXMLverarbeiten.CancellationPending Then e.Cancel = True : Exit For
+                If bwXMLverarbeiten.CancellationPending Then e.Cancel = True : Exit Sub
                 If File.Name.EndsWith(".xml") Then
                     Anzahl_Dateien += 1
                     p = p + 25

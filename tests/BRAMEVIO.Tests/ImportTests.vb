@@ -138,8 +138,9 @@ Public Class ImportTests
             Assert.Contains("Keine Dateien zum Verarbeiten vorhanden!" & vbNewLine & "Überwachter Ordner: " & vbNewLine & _ordner, MessageBoxes.Texts)
 
             Dim name = Bericht(_vertrag, 1, "SN" & Uid())
+            MessageBoxes.Texts.Clear()
             Importieren(main, main.tsbImport2, abbrechen:=True)
-            Assert.Contains("Der Importvorgang wurde abgebrochen.", MessageBoxes.Texts)
+            Assert.Equal({"Der Importvorgang wurde abgebrochen."}, MessageBoxes.Texts)
             Assert.True(File.Exists(Path.Combine(_ordner, name)))
             main.Close()
         End Using
