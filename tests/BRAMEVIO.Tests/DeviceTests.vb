@@ -123,9 +123,12 @@ Public Class DeviceTests
             f.chbFilterStatus.Checked = True
             Assert.True(f.TBWH_STATUSFILTERDataGridView.Visible)
             Dim filter = f.TBWH_STATUSFILTERDataGridView
-            filter.CurrentCell = filter.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = "Bestellung erforderlich").Cells(0)
-            Assert.Contains(leer, Ids(view, "SUPPLY_ID"))
-            Assert.DoesNotContain(ok, Ids(view, "SUPPLY_ID"))
+            ' a click on any cell of a status filters by its name
+            For Each cell As DataGridViewCell In filter.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = "Bestellung erforderlich").Cells
+                Klicken(cell)
+                Assert.Contains(leer, Ids(view, "SUPPLY_ID"))
+                Assert.DoesNotContain(ok, Ids(view, "SUPPLY_ID"))
+            Next
             Assert.All(Werte(f.MyDataset.VWSUPPLIES, "STATUS"), Sub(s) Assert.Equal("Bestellung erforderlich", s))
             f.chbFilterStatus.Checked = False
             Assert.False(filter.Visible)
@@ -135,7 +138,7 @@ Public Class DeviceTests
             Dim h = Handle(view, "SUPPLY_ID", ok)
             view.FocusedRowHandle = h
             Zelle(f.GridControlVWSupplies, h, "SCHWELLENWERT").Value = 33
-            view.FocusedRowHandle = If(h = 0, 1, 0)
+            Klicken(Zelle(f.GridControlVWSupplies, If(h = 0, 1, 0), "SCHWELLENWERT"))
             Assert.Equal(33, Sql("SELECT SCHWELLENWERT FROM TBSUPPLIES WHERE GUID = @p0", ok))
             Assert.Equal(Environment.UserName, Sql("SELECT GEAENDERTWER FROM TBSUPPLIES WHERE GUID = @p0", ok))
             Assert.Null(f.MyDataset.VWSUPPLIES.GetChanges())
