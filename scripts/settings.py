@@ -4,12 +4,14 @@
 GROUP is the settings class (e.g. BRAMEVIO.My.MySettings).
 user: values go into the local user.config, which Mono reads last:
       $XDG_DATA_HOME (~/.local/share)/<company>/<exe name>_Url_<sha1 of file://EXE>/user.config.
-      Mono saves roaming settings (SettingsManageability.Roaming) to ~/.config/... but does not read them
-      back, so the saved roaming values (all but empty ones) are copied into the local file first and
-      survive a restart.
+      Mono saves a default it did not read from a file as an empty value and reads that back as "", so
+      every user setting without a value gets its compiled default here (read from EXE through Mono's
+      csharp), which Mono then saves as it is. Roaming values (~/.config/..., saved by builds with roaming
+      settings, which Mono does not read back) are copied into the local file, and that file is removed:
+      beside it Mono would drop the local file's section declaration on the next save.
 app:  values go into EXE.config (applicationSettings, and connectionStrings for connection strings).
 The company folder is the assembly's company, which the SDK sets to the assembly name."""
-import hashlib, os, sys
+import hashlib, os, subprocess, sys
 from xml.dom import minidom
 
 exe, group, pairs = os.path.abspath(sys.argv[1]), sys.argv[2], sys.argv[3:]
@@ -70,15 +72,22 @@ def text_of(node):
     return "".join(t.data for t in values[0].childNodes if t.nodeType == t.TEXT_NODE).strip() if values else ""
 
 
+DEFAULTS = """foreach (var p in System.Reflection.Assembly.LoadFrom(@"%s").GetType("%s").GetProperties()) {
+    var d = (System.Configuration.DefaultSettingValueAttribute) System.Attribute.GetCustomAttribute(p, typeof(System.Configuration.DefaultSettingValueAttribute));
+    if (d != null && System.Attribute.IsDefined(p, typeof(System.Configuration.UserScopedSettingAttribute))) System.Console.Write(p.Name + "\\0" + d.Value + "\\0"); }"""
+defaults = subprocess.run(["csharp", "-e", DEFAULTS % (exe, group)], capture_output=True, text=True, check=True).stdout.split("\0")
+
 local = load(local_path)
 user = section(local, "userSettings", "UserSettingsGroup")
-for node in user.getElementsByTagName("setting"):
-    if not text_of(node):   # Mono also saves the untouched defaults it read, as empty values: those stay defaults
-        user.removeChild(node)
-for roaming in load(os.path.join(conf, company, folder, "user.config")).getElementsByTagName(group):
+roaming_path = os.path.join(conf, company, folder, "user.config")
+for roaming in load(roaming_path).getElementsByTagName(group):
     for node in roaming.getElementsByTagName("setting"):
         if text_of(node):
             put(user, node.getAttribute("name"), text_of(node))
+have = {node.getAttribute("name") for node in user.getElementsByTagName("setting") if text_of(node)}
+for key, value in zip(defaults[0::2], defaults[1::2]):
+    if key not in have:
+        put(user, key, value)
 
 exe_config = load(exe + ".config")
 app = None
@@ -93,5 +102,7 @@ for pair in pairs:
         child(child(exe_config.documentElement, "connectionStrings"), "add", name="%s.%s" % (group, key)) \
             .setAttribute("connectionString", value)
 save(local, local_path)
+if os.path.exists(roaming_path):
+    os.remove(roaming_path)
 if app is not None:
     save(exe_config, exe + ".config")

@@ -9,8 +9,6 @@ dotnet build SupplyMonitor.sln -c Debug -nologo -v q || exit 1
 scripts/services.sh start --fresh || exit 1
 export MONO_IOMAP=all
 results=$(mktemp -d)
-# the programs' user settings and grid layouts of this run stay in its own folders
-export XDG_CONFIG_HOME="$results/config" XDG_DATA_HOME="$results/data"
 if [ -z "${DISPLAY:-}" ]; then
     Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$results/display" 2>/dev/null &
     xvfb=$!
@@ -23,6 +21,8 @@ for proj in tests/*/; do
     name=$(basename "$proj")
     for class in $(grep -l "<Fact" "$proj"*.vb | xargs sed -n 's/^Public Class \([A-Za-z0-9_]*\).*/\1/p'); do
         out="$results/$name.$class.xml"
+        # each class starts as on a new machine: what an earlier class saved is not read
+        export XDG_CONFIG_HOME="$results/$name.$class/config" XDG_DATA_HOME="$results/$name.$class/data"
         for try in 1 2; do
             (cd "$proj/bin/Debug/net48" && timeout -k 10 300 mono xunit.console.exe "$name.dll" -class "$name.$class" \
                 -parallel none -noshadow -nologo -xml "$out") && break

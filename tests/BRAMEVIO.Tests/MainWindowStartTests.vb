@@ -12,6 +12,7 @@ Public Class MainWindowStartTests
             Assert.Equal(Environment.UserName, w.Form.StatusUser.Text)
             Assert.StartsWith(My.Computer.Name & " - IP: ", w.Form.Status_Machine.Text)
             Assert.Equal(0, w.Form.tscmbaktiv.SelectedIndex)
+            Assert.Equal(TestDb.ConnectionString, w.Form.txtActualConnection.Text)
             Assert.True(MainWindow.WaitUntil(Function() w.Form.Status_Clock.Text <> "Status_Clock", 5000), "clock not ticking")
             Assert.Equal(My.Computer.Clock.LocalTime.ToString("dd.MM.yyyy"), Date.Parse(w.Form.Status_Clock.Text).ToString("dd.MM.yyyy"))
             w.Form.TBSTATUSDataGridView.Columns(1).Width = 123

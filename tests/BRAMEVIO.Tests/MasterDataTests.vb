@@ -27,8 +27,9 @@ Public Class MasterDataTests
     End Function
 
     <Fact>
-    Public Sub J2_database_list_comes_from_sp_databases_and_the_connection_is_saved()
+    Public Sub J2_database_list_comes_from_sp_databases_and_the_connection_is_saved_for_the_next_start()
         NewClient()
+        Dim cs = "Server=127.0.0.1," & Port & ";Database=MC2_SUPPLYWATCH;User Id=sa;Password=standin;"
         Using w = MainWindow.Open("")
             w.Form.txtServer.Text = "127.0.0.1," & Port
             w.Form.txtUser.Text = "sa"
@@ -41,7 +42,6 @@ Public Class MasterDataTests
                 w.Form.BtnConnect.PerformClick()
             End Using
             Assert.StartsWith("Die Verbindung wurde erfolgreich aufgebaut!", MessageBoxes.Texts(0))
-            Dim cs = "Server=127.0.0.1," & Port & ";Database=MC2_SUPPLYWATCH;User Id=sa;Password=standin;"
             Assert.Equal(cs, BRAMEVIO.My.MySettings.Default.ConfigConnectionString)
             Assert.Equal(7, w.Form.MyDataset.TBSTATUS.Rows.Count)
             Assert.NotEmpty(w.Form.cmbMandanten.Items)
@@ -53,7 +53,18 @@ Public Class MasterDataTests
             End Using
             Assert.StartsWith("Fehler beim Verbindungsaufbau", MessageBoxes.Texts.Single())
             Assert.Equal(cs, BRAMEVIO.My.MySettings.Default.ConfigConnectionString)
+
+            ' "Geräteverfolgung" saves the settings again each time before it opens the tracking window
+            For i = 1 To 2
+                w.Form.tsbGeraeteverfolgung_Geraet.PerformClick()
+                Assert.True(frmNachverfolgung.Instance.Visible)
+                frmNachverfolgung.Instance.Close()
+            Next
         End Using
+        ' saved as the program does when it ends, read back as on the next start
+        BRAMEVIO.My.MySettings.Default.Save()
+        BRAMEVIO.My.MySettings.Default.Reload()
+        Assert.Equal(cs, BRAMEVIO.My.MySettings.Default.ConfigConnectionString)
     End Sub
 
     <Fact>
