@@ -88,6 +88,10 @@ Public Class ClassBWExportEmail
             End If
             ClassLogger.Add("ACHTUNG_ FEHLERAUSNAHME", "Fehler in Send_EMail.", ex)
             Return False
+        Finally
+            'Nachricht (inkl. Anlagen) und Client freigeben
+            Message.Dispose()
+            Smtp.Dispose()
         End Try
     End Function
 
