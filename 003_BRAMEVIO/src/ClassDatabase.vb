@@ -13,16 +13,17 @@ Public Class ClassDatabase
     ''' </summary>
     Public Shared Function Return_Datatable(ByVal Select_anweisung As String, Optional ByVal userInput As Boolean = False)
         Try
-            Dim con As New SqlClient.SqlConnection
-            con.ConnectionString = My.Settings.ConfigConnectionString
-            con.Open()
-            Dim cmd As SqlClient.SqlCommand = con.CreateCommand
-            cmd.CommandText = Select_anweisung
-            Dim adap As New SqlClient.SqlDataAdapter(cmd)
-            Dim tab As New DataTable
-            adap.Fill(tab)
-            con.Close()
-            Return tab
+            Using con As New SqlClient.SqlConnection
+                con.ConnectionString = My.Settings.ConfigConnectionString
+                con.Open()
+                Dim cmd As SqlClient.SqlCommand = con.CreateCommand
+                cmd.CommandText = Select_anweisung
+                Dim adap As New SqlClient.SqlDataAdapter(cmd)
+                Dim tab As New DataTable
+                adap.Fill(tab)
+                con.Close()
+                Return tab
+            End Using
         Catch ex As Exception
             If userInput Then
                 MsgBox("Error in Return Datatable - Error-Message:" & vbNewLine & _
@@ -44,16 +45,17 @@ Public Class ClassDatabase
     ''' </summary>
     Public Shared Function Return_Datatable_CS(ByVal Select_anweisung As String, ByVal ConString As String, Optional ByVal userInput As Boolean = False)
         Try
-            Dim con As New SqlClient.SqlConnection
-            con.ConnectionString = ConString
-            con.Open()
-            Dim cmd As SqlClient.SqlCommand = con.CreateCommand
-            cmd.CommandText = Select_anweisung
-            Dim adap As New SqlClient.SqlDataAdapter(cmd)
-            Dim tab As New DataTable
-            adap.Fill(tab)
-            con.Close()
-            Return tab
+            Using con As New SqlClient.SqlConnection
+                con.ConnectionString = ConString
+                con.Open()
+                Dim cmd As SqlClient.SqlCommand = con.CreateCommand
+                cmd.CommandText = Select_anweisung
+                Dim adap As New SqlClient.SqlDataAdapter(cmd)
+                Dim tab As New DataTable
+                adap.Fill(tab)
+                con.Close()
+                Return tab
+            End Using
         Catch ex As Exception
             If userInput Then
                 MsgBox("Error in Return_Datatable_CS - Error-Message:" & vbNewLine & _
@@ -73,15 +75,16 @@ Public Class ClassDatabase
     ''' </summary>
     Public Shared Function Execute_non_Query(ByVal ExecuteCMD As String, Optional ByVal userInput As Boolean = False)
         Try
-            Dim con As New SqlClient.SqlConnection
-            con.ConnectionString = My.Settings.ConfigConnectionString
-            con.Open()
-            Dim cmd As SqlClient.SqlCommand = con.CreateCommand
-            cmd.CommandText = ExecuteCMD
-            cmd.ExecuteNonQuery()
-            cmd.Dispose()
-            con.Close()
-            Return True
+            Using con As New SqlClient.SqlConnection
+                con.ConnectionString = My.Settings.ConfigConnectionString
+                con.Open()
+                Dim cmd As SqlClient.SqlCommand = con.CreateCommand
+                cmd.CommandText = ExecuteCMD
+                cmd.ExecuteNonQuery()
+                cmd.Dispose()
+                con.Close()
+                Return True
+            End Using
         Catch ex As Exception
             If userInput Then
                 MsgBox("Error in Execute non query - Error-Message:" & vbNewLine & _
@@ -103,15 +106,16 @@ Public Class ClassDatabase
     Public Shared Function Execute_Scalar(ByVal cmdscalar As String, Optional ByVal userInput As Boolean = False)
         Try
             Dim scalar
-            Dim con As New SqlClient.SqlConnection
-            con.ConnectionString = My.Settings.ConfigConnectionString
-            con.Open()
-            Dim cmd As SqlClient.SqlCommand = con.CreateCommand
-            cmd.CommandText = cmdscalar
-            scalar = cmd.ExecuteScalar
-            cmd.Dispose()
-            con.Close()
-            Return scalar
+            Using con As New SqlClient.SqlConnection
+                con.ConnectionString = My.Settings.ConfigConnectionString
+                con.Open()
+                Dim cmd As SqlClient.SqlCommand = con.CreateCommand
+                cmd.CommandText = cmdscalar
+                scalar = cmd.ExecuteScalar
+                cmd.Dispose()
+                con.Close()
+                Return scalar
+            End Using
         Catch ex As Exception
             If userInput Then
                 MsgBox("Error in Execute Scalar - Error-Message:" & vbNewLine & _
