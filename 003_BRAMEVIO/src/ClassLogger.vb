@@ -76,6 +76,7 @@ Public Class ClassLogger
                 CloseFile()
             Catch ex As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -90,6 +91,7 @@ Public Class ClassLogger
                 CloseFile()
             Catch ex As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -104,6 +106,7 @@ Public Class ClassLogger
                 CloseFile()
             Catch ex2 As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -118,6 +121,7 @@ Public Class ClassLogger
                 CloseFile()
             Catch ex2 As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -132,6 +136,7 @@ Public Class ClassLogger
                 CloseFile()
             Catch ex2 As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -160,8 +165,8 @@ Public Class ClassLogger
     End Function
     Private Shared Function OpenFile(ByVal DateiSpeicherort As String, ByVal DateiPrefix As String)
         Try
-            If Not DateiSpeicherort = Nothing And CheckIsLogWritable() Then
-                Dim CurrentLogFilename As String = Dateiname
+            If Not DateiSpeicherort = Nothing Then
+                Dim CurrentLogFilename As String = DateiSpeicherort & "\" & DateiPrefix & Date.Now.ToString("yyyy_MM_dd") & ".txt"
                 My.Computer.FileSystem.WriteAllText(CurrentLogFilename, String.Empty, True) ' Wenn Datei nicht existiert, anlegen.
                 StreamWriter = New System.IO.StreamWriter(CurrentLogFilename, True, System.Text.Encoding.UTF8)
             End If
@@ -174,6 +179,15 @@ Public Class ClassLogger
             Return False
         End Try
     End Function
+
+    Private Shared Sub CloseFileQuietly()
+        Try
+            CloseFile()
+        Catch
+        Finally
+            StreamWriter = Nothing
+        End Try
+    End Sub
 
     Private Shared Sub CloseFile()
         If StreamWriter IsNot Nothing Then
