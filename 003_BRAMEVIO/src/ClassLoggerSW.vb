@@ -97,6 +97,7 @@ Public Class ClassLoggerSW
                 CloseFile()
             Catch ex As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -113,6 +114,7 @@ Public Class ClassLoggerSW
                 CloseFile()
             Catch ex As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -129,6 +131,7 @@ Public Class ClassLoggerSW
                 CloseFile()
             Catch exLogging As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -145,6 +148,7 @@ Public Class ClassLoggerSW
                 CloseFile()
             Catch exLogging As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -160,6 +164,7 @@ Public Class ClassLoggerSW
                 CloseFile()
             Catch exLogging As Exception
                 ShowErrorMessage()
+                CloseFileQuietly()
             End Try
         Else
             ShowErrorMessage()
@@ -188,15 +193,13 @@ Public Class ClassLoggerSW
 
 
     ''' <summary>
-    ''' These parameters hide the shared fields inside this function, but the file name still
-    ''' comes from the shared Dateiname.
+    ''' These parameters hide the shared fields inside this function, so the file name comes
+    ''' from the given folder and prefix.
     ''' </summary>
     Private Shared Function OpenFile(DateiSpeicherort As String, DateiPrefix As String)
         Try
-            ' And evaluates both sides, so CheckIsLogWritable runs even when the path is
-            ' empty.
-            If (DateiSpeicherort <> Nothing And CheckIsLogWritable()) Then
-                Dim _Dateiname = Dateiname
+            If (DateiSpeicherort <> Nothing) Then
+                Dim _Dateiname = DateiSpeicherort & "\" & DateiPrefix & System.DateTime.Now.ToString("yyyy_MM_dd") & ".txt"
                 My.Computer.FileSystem.WriteAllText(_Dateiname, String.Empty, True)
 
                 StreamWriter = New IO.StreamWriter(_Dateiname, True, Encoding.UTF8)
@@ -209,6 +212,16 @@ Public Class ClassLoggerSW
             Return False
         End Try
     End Function
+
+
+    Private Shared Sub CloseFileQuietly()
+        Try
+            CloseFile()
+        Catch
+        Finally
+            StreamWriter = Nothing
+        End Try
+    End Sub
 
 
     Private Shared Sub CloseFile()
