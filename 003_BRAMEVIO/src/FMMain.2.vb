@@ -179,9 +179,9 @@ Partial Public Class FMMain
 
             Try
                 ' The archive folder for orders is created beside the configured order folder
-                ' whenever the configuration is loaded.
+                ' whenever the configuration is loaded and an order folder is set.
                 Dim tmpDirInfo As New DirectoryInfo(pathBestellungen + "\Archiv")
-                If tmpDirInfo.Exists = False Then
+                If pathBestellungen <> String.Empty AndAlso tmpDirInfo.Exists = False Then
                     Directory.CreateDirectory(pathBestellungen + "\Archiv")
                 End If
             Catch a As Exception
@@ -272,9 +272,9 @@ Partial Public Class FMMain
 
             Dim layout_columns() As String = My.Settings.Item(_settings_String).Split("$"c)
 
-            ' The saved string must hold at least one entry per current column. A grid with more
-            ' columns than the saved layout makes layout_columns(i) run past the end.
-            For i = 0 To _Datagrid.Columns.Count - 1
+            ' Only columns with a saved entry are restored. A grid with more columns than the
+            ' saved layout keeps the current layout of the extra columns.
+            For i = 0 To Math.Min(_Datagrid.Columns.Count, layout_columns.Length - 1) - 1
                 Dim layout_columnprops() As String = layout_columns(i).Split(CType("/", Char))
                 _Datagrid.Columns(i).DisplayIndex = CType(layout_columnprops(0), Int32)
                 _Datagrid.Columns(i).Width = CType(layout_columnprops(1), Int32)
@@ -368,6 +368,7 @@ Partial Public Class FMMain
             Dim sqlCon As New SqlConnection(cs)
             Me.Cursor = Cursors.WaitCursor
             sqlCon.Open()
+            sqlCon.Dispose()
             Me.Cursor = Cursors.Default
 
             Dim tmpresult As MsgBoxResult

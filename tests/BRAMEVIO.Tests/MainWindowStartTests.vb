@@ -25,6 +25,13 @@ Public Class MainWindowStartTests
             Assert.Equal(123, w.Form.TBSTATUSDataGridView.Columns(1).Width)
             Assert.Equal(111, w.Form.colBEZEICHNUNG.Width)
         End Using
+
+        ' a layout saved when the grid had fewer columns: the columns it names are restored, and so are the later grids
+        BRAMEVIO.My.MySettings.Default.TBSTATUSDataGridView = "0/77$"
+        Using w = MainWindow.Open()
+            Assert.Equal(77, w.Form.TBSTATUSDataGridView.Columns(0).Width)
+            Assert.Equal(111, w.Form.colBEZEICHNUNG.Width)
+        End Using
     End Sub
 
     <Fact>
