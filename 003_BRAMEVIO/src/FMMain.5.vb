@@ -51,8 +51,8 @@ Partial Public Class FMMain
                     marker &= vbCrLf & "Ordner \Fehler angelegt"
                 End If
 
-                ' The Fehler folder is created when missing; the Archiv folder never is, so a
-                ' missing one makes File.Move throw.
+                ' The Fehler folder is created when missing; the Archiv folder is created below
+                ' in the same way.
                 destination = _folderFehler & "\Fehler" & "\" & dateiname
             Else
                 marker &= vbCrLf & "Die XML-File in" & _folderFehler & "\Archiv verschieben"
@@ -64,6 +64,12 @@ Partial Public Class FMMain
                     destination = _folderArchiv & "\" & dateiname
                 Else
                     destination = _folderArchiv & "\Archiv" & "\" & dateiname
+                End If
+
+                Dim archiv As String = destination.Substring(0, destination.LastIndexOf("\"))
+                If Not IO.Directory.Exists(archiv) Then
+                    IO.Directory.CreateDirectory(archiv)
+                    marker &= vbCrLf & "Ordner \Archiv angelegt"
                 End If
             End If
 
@@ -345,20 +351,24 @@ Partial Public Class FMMain
         ' The dialog result is not checked; Cancel leaves FileName empty and nothing is exported.
         If SaveFileDialog.FileName <> "" Then
             Me.Cursor = Cursors.WaitCursor
+            Try
 
-            ' Only a name ending in "xlsx" gives the xlsx format; any other name is written as
-            ' xls.
-            If SaveFileDialog.FileName.EndsWith("xlsx") Then
-                GridViewGeraete.ExportToXlsx(SaveFileDialog.FileName)
-            Else
-                GridViewGeraete.ExportToXls(SaveFileDialog.FileName)
-            End If
+                ' Only a name ending in "xlsx" gives the xlsx format; any other name is written as
+                ' xls.
+                If SaveFileDialog.FileName.EndsWith("xlsx") Then
+                    GridViewGeraete.ExportToXlsx(SaveFileDialog.FileName)
+                Else
+                    GridViewGeraete.ExportToXls(SaveFileDialog.FileName)
+                End If
 
-            Dim result As MsgBoxResult = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                Dim result As MsgBoxResult = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-            If result = MsgBoxResult.Yes Then
-                Process.Start(SaveFileDialog.FileName)
-            End If
+                If result = MsgBoxResult.Yes Then
+                    Process.Start(SaveFileDialog.FileName)
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Export:")
+            End Try
         End If
         Me.Cursor = Cursors.Default
 
@@ -395,6 +405,7 @@ Partial Public Class FMMain
                 App_XLSImport.Range("A2").Offset(i, 0).Resize(1, col).Value = oDataTable.Rows(i).ItemArray
             Next
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Export nach Excel:")
 
         Finally
 
@@ -407,8 +418,10 @@ Partial Public Class FMMain
             .Range("A1").AutoFormat(Excel.XlRangeAutoFormat.xlRangeAutoFormatSimple)
         End With
 
-        ' Only the reference is released; Excel stays open for the user.
+        ' Only the references are released; Excel stays open for the user.
         App_XLSImport = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
 
     End Sub
 
@@ -439,6 +452,7 @@ Partial Public Class FMMain
                 App_XLSImport.Range("A2").Offset(i, 0).Resize(1, col).Value = oDataTable.Rows(i).ItemArray
             Next
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Export nach Excel:")
 
         Finally
 
@@ -452,6 +466,8 @@ Partial Public Class FMMain
         End With
 
         App_XLSImport = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     Private Sub tsbExcel_Supplies_Click(sender As Object, e As EventArgs) Handles tsbExcel_Supplies.Click
@@ -462,20 +478,24 @@ Partial Public Class FMMain
 
         If SaveFileDialog.FileName <> "" Then
             Me.Cursor = Cursors.WaitCursor
+            Try
 
 
-            If SaveFileDialog.FileName.EndsWith("xlsx") Then
-                GridViewVWSupplies.ExportToXlsx(SaveFileDialog.FileName)
-            Else
-                GridViewVWSupplies.ExportToXls(SaveFileDialog.FileName)
-            End If
+                If SaveFileDialog.FileName.EndsWith("xlsx") Then
+                    GridViewVWSupplies.ExportToXlsx(SaveFileDialog.FileName)
+                Else
+                    GridViewVWSupplies.ExportToXls(SaveFileDialog.FileName)
+                End If
 
 
-            Dim result As MsgBoxResult = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                Dim result As MsgBoxResult = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-            If result = MsgBoxResult.Yes Then
-                Process.Start(SaveFileDialog.FileName)
-            End If
+                If result = MsgBoxResult.Yes Then
+                    Process.Start(SaveFileDialog.FileName)
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Export:")
+            End Try
         End If
         Me.Cursor = Cursors.Default
 
@@ -489,18 +509,22 @@ Partial Public Class FMMain
 
         If SaveFileDialog.FileName <> "" Then
             Me.Cursor = Cursors.WaitCursor
+            Try
 
-            If SaveFileDialog.FileName.EndsWith("xlsx") Then
-                GridViewBestellUebersicht.ExportToXlsx(SaveFileDialog.FileName)
-            Else
-                GridViewBestellUebersicht.ExportToXls(SaveFileDialog.FileName)
-            End If
+                If SaveFileDialog.FileName.EndsWith("xlsx") Then
+                    GridViewBestellUebersicht.ExportToXlsx(SaveFileDialog.FileName)
+                Else
+                    GridViewBestellUebersicht.ExportToXls(SaveFileDialog.FileName)
+                End If
 
-            Dim result As MsgBoxResult = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                Dim result As MsgBoxResult = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-            If result = MsgBoxResult.Yes Then
-                Process.Start(SaveFileDialog.FileName)
-            End If
+                If result = MsgBoxResult.Yes Then
+                    Process.Start(SaveFileDialog.FileName)
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Export:")
+            End Try
         End If
         Me.Cursor = Cursors.Default
     End Sub

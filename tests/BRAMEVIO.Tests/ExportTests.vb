@@ -62,10 +62,12 @@ Public Class ExportTests
             f.TCMain.SelectedIndex = 0              ' a start without import folders shows the settings
             f.TCUebersicht.SelectedIndex = 3
 
-            ' the export before any query shows only the placeholder
+            ' the export before any query shows only the placeholder, and says that it failed
             Microsoft.Office.Interop.Excel.Application.LastFile = Nothing
             f.ToolStripButton36.PerformClick()
             Assert.Equal({"Exportiere Daten aus Datenbank...."}, File.ReadAllLines(Microsoft.Office.Interop.Excel.Application.LastFile).Where(Function(l) l <> ""))
+            Assert.Single(MessageBoxes.Texts)
+            MessageBoxes.Texts.Clear()
 
             f.chbFilterMarktNV.Checked = True
             Assert.True(f.DGVTBWH_MARKT_VF.Visible)

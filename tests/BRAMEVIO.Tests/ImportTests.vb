@@ -118,6 +118,7 @@ Public Class ImportTests
         Sql("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) SELECT '4711', 'test' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM TBVERTRAEGE WHERE VERTRAGSNR = '4711')")
         Dim zeilen = "SELECT COUNT(*) FROM TBSUPPLY_VERFOLGUNG WHERE SERIENNR IN ('CB-0001', 'CC-0002', 'CM-0003', 'CY-0004', 'CB-0101', '4711Serial') AND MELDEDATUM = '15.03.2024'"
         Dim vorher = Zahl(zeilen)
+        Directory.Delete(Path.Combine(_ordner, "Archiv"))    ' a first import: the archive folder is made then
 
         Using boxen = MessageBoxes.Answer(DialogResult.OK), main As New FMMain()
             main.Show()
