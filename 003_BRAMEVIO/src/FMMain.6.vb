@@ -330,23 +330,25 @@ Partial Public Class FMMain
             ConStr.UserID = txtUser.Text
             ConStr.Password = txtPasswort.Text
 
-            Dim Verbindung As New System.Data.SqlClient.SqlConnection(ConStr.ConnectionString)
-            Verbindung.Open()
+            Using Verbindung As New System.Data.SqlClient.SqlConnection(ConStr.ConnectionString)
+                Verbindung.Open()
 
-            Dim cmdDatenbankcheck As SqlClient.SqlCommand
-            ' sp_databases lists the databases on the server, and the combo box is filled from
-            ' them.
-            cmdDatenbankcheck = New SqlClient.SqlCommand("sp_databases", Verbindung)
-            cmdDatenbankcheck.CommandType = CommandType.StoredProcedure
+                Dim cmdDatenbankcheck As SqlClient.SqlCommand
+                ' sp_databases lists the databases on the server, and the combo box is filled from
+                ' them.
+                cmdDatenbankcheck = New SqlClient.SqlCommand("sp_databases", Verbindung)
+                cmdDatenbankcheck.CommandType = CommandType.StoredProcedure
 
-            Dim Datenbank_name As SqlClient.SqlDataReader = cmdDatenbankcheck.ExecuteReader()
-            If Datenbank_name.HasRows Then
-                While Datenbank_name.Read
-                    cmbDatenbank.Items.Add(Datenbank_name("Database_Name"))
-                End While
-                cmbDatenbank.DroppedDown = True
-            End If
-            Verbindung.Close()
+                Dim Datenbank_name As SqlClient.SqlDataReader = cmdDatenbankcheck.ExecuteReader()
+                If Datenbank_name.HasRows Then
+                    cmbDatenbank.Items.Clear()
+                    While Datenbank_name.Read
+                        cmbDatenbank.Items.Add(Datenbank_name("Database_Name"))
+                    End While
+                    cmbDatenbank.DroppedDown = True
+                End If
+                Verbindung.Close()
+            End Using
         Catch ex As Exception
 
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler bei Datenbank-Connect:")
@@ -363,36 +365,37 @@ Partial Public Class FMMain
         Me.Cursor = Cursors.WaitCursor
 
         Try
-            Dim con As New SqlClient.SqlConnection(My.Settings.ConfigConnectionString)
+            Using con As New SqlClient.SqlConnection(My.Settings.ConfigConnectionString)
 
-            Dim cmdString As String = My.Settings.selectATR ' siehe projekteinstellungen 
-            ' The stored query quotes its placeholders as text literals; dropping the quotes turns
-            ' them into real parameters, so "MARKT = '@MARKT'" becomes "MARKT = @MARKT" and the
-            ' value is bound, not spliced in.
-            cmdString = cmdString.Replace("'@MARKT'", "@MARKT")
-            cmdString = cmdString.Replace("'@DATE_VON'", "@DATE_VON")
-            cmdString = cmdString.Replace("'@DATE_BIS'", "@DATE_BIS")
-            Dim cmd As New SqlClient.SqlCommand(cmdString, con)
-            ' A Nothing market is sent as DBNull so the parameter still exists when the query
-            ' runs.
-            cmd.Parameters.AddWithValue("@MARKT", If(CObj(markt), DBNull.Value))
-            cmd.Parameters.AddWithValue("@DATE_VON", datevon)
-            cmd.Parameters.AddWithValue("@DATE_BIS", datebis)
+                Dim cmdString As String = My.Settings.selectATR ' siehe projekteinstellungen 
+                ' The stored query quotes its placeholders as text literals; dropping the quotes turns
+                ' them into real parameters, so "MARKT = '@MARKT'" becomes "MARKT = @MARKT" and the
+                ' value is bound, not spliced in.
+                cmdString = cmdString.Replace("'@MARKT'", "@MARKT")
+                cmdString = cmdString.Replace("'@DATE_VON'", "@DATE_VON")
+                cmdString = cmdString.Replace("'@DATE_BIS'", "@DATE_BIS")
+                Dim cmd As New SqlClient.SqlCommand(cmdString, con)
+                ' A Nothing market is sent as DBNull so the parameter still exists when the query
+                ' runs.
+                cmd.Parameters.AddWithValue("@MARKT", If(CObj(markt), DBNull.Value))
+                cmd.Parameters.AddWithValue("@DATE_VON", datevon)
+                cmd.Parameters.AddWithValue("@DATE_BIS", datebis)
 
-            ' The timeout is in seconds and is read from the text box; non-numeric text throws
-            ' here and ends in the message below.
-            cmd.CommandTimeout = txtTimeout.Text
+                ' The timeout is in seconds and is read from the text box; non-numeric text throws
+                ' here and ends in the message below.
+                cmd.CommandTimeout = txtTimeout.Text
 
-            con.Open()
-            Dim da As New SqlClient.SqlDataAdapter
-            Dim ds As New DataSet
-            da.SelectCommand = cmd
-            da.Fill(ds, "DATA")
-            ' Kept so the ATR export button can reuse the last loaded result without querying
-            ' again.
-            ATRDATATABLE = ds.Tables(0)
-            VWMarkt_VerfolgungBindingSource.DataSource = ds.Tables(0)
-            GridControlATR.DataSource = VWMarkt_VerfolgungBindingSource
+                con.Open()
+                Dim da As New SqlClient.SqlDataAdapter
+                Dim ds As New DataSet
+                da.SelectCommand = cmd
+                da.Fill(ds, "DATA")
+                ' Kept so the ATR export button can reuse the last loaded result without querying
+                ' again.
+                ATRDATATABLE = ds.Tables(0)
+                VWMarkt_VerfolgungBindingSource.DataSource = ds.Tables(0)
+                GridControlATR.DataSource = VWMarkt_VerfolgungBindingSource
+            End Using
 
         Catch ex As Exception
 

@@ -35,7 +35,8 @@ Public Class MasterDataTests
             w.Form.txtUser.Text = "sa"
             w.Form.txtPasswort.Text = "standin"
             MainWindow.Raise(w.Form.cmbDatenbank, "Click")
-            Assert.Contains("MC2_SUPPLYWATCH", w.Form.cmbDatenbank.Items.Cast(Of Object).Select(Function(i) CStr(i)))
+            MainWindow.Raise(w.Form.cmbDatenbank, "Click")      ' a second click lists each database once again
+            Assert.Single(w.Form.cmbDatenbank.Items.Cast(Of Object).Where(Function(i) CStr(i) = "MC2_SUPPLYWATCH"))
             w.Form.cmbDatenbank.Text = "MC2_SUPPLYWATCH"
 
             Using MessageBoxes.Answer(DialogResult.Yes)
