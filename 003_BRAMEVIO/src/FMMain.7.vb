@@ -330,19 +330,24 @@ Partial Public Class FMMain
         ' The dialog result is not checked. A cancelled dialog leaves FileName empty, and that is
         ' what stops the export.
         If SDSaveFileDialog.FileName = "" Then Return
-        Cursor = Cursors.WaitCursor
-        ' The check is case-sensitive. Any name not ending in lowercase xlsx is written in the
-        ' older xls format.
-        If SDSaveFileDialog.FileName.EndsWith("xlsx") = True Then
-            Me.GridViewBestellungen_Gesendet.ExportToXlsx(SDSaveFileDialog.FileName)
-        Else
-            GridViewBestellungen_Gesendet.ExportToXls(SDSaveFileDialog.FileName)
-        End If
-        Dim res As MsgBoxResult = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If res = MsgBoxResult.Yes Then
-            Process.Start(SDSaveFileDialog.FileName)
-        End If
-        Cursor = Cursors.Default
+        Try
+            Cursor = Cursors.WaitCursor
+            ' The check is case-sensitive. Any name not ending in lowercase xlsx is written in the
+            ' older xls format.
+            If SDSaveFileDialog.FileName.EndsWith("xlsx") = True Then
+                Me.GridViewBestellungen_Gesendet.ExportToXlsx(SDSaveFileDialog.FileName)
+            Else
+                GridViewBestellungen_Gesendet.ExportToXls(SDSaveFileDialog.FileName)
+            End If
+            Dim res As MsgBoxResult = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            If res = MsgBoxResult.Yes Then
+                Process.Start(SDSaveFileDialog.FileName)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Export:")
+        Finally
+            Cursor = Cursors.Default
+        End Try
     End Sub
 
     ''' <summary>
