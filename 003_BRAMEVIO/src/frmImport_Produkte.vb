@@ -56,12 +56,6 @@ Public Class frmImport_Produkte
                     Call ClassLoggerSW.Add("==> User: " & Environment.UserName, False)
                     Call ClassLoggerSW.Add("", False)
 
-                    ' The previous import rows of the selected client are deleted before the sheet
-                    ' is opened. If the sheet cannot be read, this client is left with no import
-                    ' rows.
-                    TBIMPORT_PRODUKTTableAdapter.cmddelete(Me.cmbMandant.SelectedValue)
-                    Call ClassLoggerSW.Add("==> ALTE Import-Daten gelöscht", False)
-
                     myCon = Nothing
                     myCon = New System.Data.OleDb.OleDbConnection _
                         ("Provider=Microsoft.Jet.OLEDB.4.0; Data Source='" & FileName & " '; Extended Properties=Excel 8.0;")
@@ -71,10 +65,21 @@ Public Class frmImport_Produkte
 
                     ''' Einlesen der Daten in dataset myds
                     myDs = New DataSet
-                    myDa.Fill(myDs)
+                    Try
+                        myDa.Fill(myDs)
+                    Catch ex As Exception
+                        Me.Cursor = Cursors.Default
+                        MsgBox("Fehlerbeschreibung: " & ex.Message.ToString, MsgBoxStyle.Critical, "Fehler beim Einlesen der Exceldatei:")
+                        Exit Sub
+                    End Try
 
                     DsNormal = myDs
                     TabelleNormal = DsNormal.Tables(0)
+
+                    ' The previous import rows of the selected client are deleted only after the
+                    ' sheet has been read.
+                    TBIMPORT_PRODUKTTableAdapter.cmddelete(Me.cmbMandant.SelectedValue)
+                    Call ClassLoggerSW.Add("==> ALTE Import-Daten gelöscht", False)
 
                     For Each Datenreihe In TabelleNormal.Rows
 
@@ -109,7 +114,7 @@ Public Class frmImport_Produkte
                         ' number or service start is empty.
                         If Not ProduktID = String.Empty And Not SerialNr = String.Empty And Not Modellnummer = String.Empty And Not Wartung_Von = String.Empty Then
                             '' Trägt die Daten in die Tabelle ein
-                            TBIMPORT_PRODUKTTableAdapter.CmdInsert(VertragsID, SerialNr, Modellnummer, Attribute, ServiceTag, _
+                            TBIMPORT_PRODUKTTableAdapter.CmdInsert(ProduktID, SerialNr, Modellnummer, Attribute, ServiceTag, _
                                                                    Environment.UserName, bolPremiumSupport, bolOSS_LIZENZ, _
                                                                    Me.cmbMandant.SelectedValue, Premier_Support, VertragsID, _
                                                                    AuftragsID, AuftragslinieID, _
