@@ -149,10 +149,10 @@ Partial Public Class frmImport_Report
                 Next
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Export nach Excel:")
             Finally
                 ' This runs even when writing fails, so the Excel window the user keeps is never
-                ' left frozen. A write error is swallowed, and the rows written up to that point
+                ' left frozen. A write error is reported, and the rows written up to that point
                 ' stay in the sheet.
                 .ScreenUpdating = True
             End Try
@@ -163,8 +163,10 @@ Partial Public Class frmImport_Report
             .AutoFilter()
             .AutoFormat(Excel.XlRangeAutoFormat.xlRangeAutoFormatSimple)
         End With
-        ' Excel stays open and visible for the user, so only the reference is dropped here.
+        ' Excel stays open and visible for the user, so only the references are dropped here.
         xls = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
@@ -190,9 +192,9 @@ Partial Public Class frmImport_Report
             ' The stored string holds one "DisplayIndex/Width$" entry per column, matched by
             ' position. For example, "1/120$0/80$" puts column 0 second at 120 px wide and column
             ' 1 first at 80 px wide. The trailing "$" leaves an empty last element, which is never
-            ' read. The string needs an entry for every current column.
+            ' read. Columns without an entry keep their current layout.
             Dim _Spalten As String() = My.Settings.Item(_settings_String).Split("$"c)
-            For _i = 0 To _Datagrid.Columns.Count - 1
+            For _i = 0 To Math.Min(_Datagrid.Columns.Count, _Spalten.Length - 1) - 1
                 Dim _Spalten_View As String() = _Spalten(_i).Split("/"c)
                 _Datagrid.Columns(_i).DisplayIndex = _Spalten_View(0)
                 _Datagrid.Columns(_i).Width = _Spalten_View(1)
