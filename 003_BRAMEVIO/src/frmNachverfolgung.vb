@@ -181,15 +181,19 @@ Public Class frmNachverfolgung
 
     Public Sub Refresh_Geraeteverfolgung()
         Me.Cursor = Cursors.WaitCursor
-        ' The GUID of the focused device row selects whose history is loaded.
-        Dim ID = Me.GridViewGeraet.GetFocusedRowCellValue(Me.GridViewGeraet.Columns("GUID"))
-        If chkbDatumfilter.Checked = True Then
-            ' The range is passed as the pickers' displayed short-date text.
-            Me.VWGERAETE_VERFOLGUNGTableAdapter.FillByDate(Me.MyDataset.VWGERAETE_VERFOLGUNG, ID, dtpVerfolgung_von.Text, dtpVerfolgung_bis.Text)
-        Else
-            Me.VWGERAETE_VERFOLGUNGTableAdapter.Fill(Me.MyDataset.VWGERAETE_VERFOLGUNG, ID)
-        End If
-        Me.GridViewGeraeteVerfolgung.ViewCaption = "Geräteverfolgung für Geräte-ID: " & ID
+        Try
+            ' The GUID of the focused device row selects whose history is loaded.
+            Dim ID = Me.GridViewGeraet.GetFocusedRowCellValue(Me.GridViewGeraet.Columns("GUID"))
+            If chkbDatumfilter.Checked = True Then
+                ' The range is passed as the pickers' displayed short-date text.
+                Me.VWGERAETE_VERFOLGUNGTableAdapter.FillByDate(Me.MyDataset.VWGERAETE_VERFOLGUNG, ID, dtpVerfolgung_von.Text, dtpVerfolgung_bis.Text)
+            Else
+                Me.VWGERAETE_VERFOLGUNGTableAdapter.Fill(Me.MyDataset.VWGERAETE_VERFOLGUNG, ID)
+            End If
+            Me.GridViewGeraeteVerfolgung.ViewCaption = "Geräteverfolgung für Geräte-ID: " & ID
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler bei Laden der Geräteverfolgung zu Gerät:")
+        End Try
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -235,16 +239,20 @@ Public Class frmNachverfolgung
         ' A cancelled dialog leaves FileName empty, so nothing is written.
         If fileform.FileName <> "" Then
             Me.Cursor = Cursors.WaitCursor
-            If fileform.FileName.EndsWith("xlsx") Then
-                Me.GridViewGeraeteVerfolgung.ExportToXlsx(fileform.FileName)
-            Else
-                Me.GridViewGeraeteVerfolgung.ExportToXls(fileform.FileName)
-            End If
-            Dim result As MsgBoxResult
-            result = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If result = MsgBoxResult.Yes Then
-                Process.Start(fileform.FileName)
-            End If
+            Try
+                If fileform.FileName.EndsWith("xlsx") Then
+                    Me.GridViewGeraeteVerfolgung.ExportToXlsx(fileform.FileName)
+                Else
+                    Me.GridViewGeraeteVerfolgung.ExportToXls(fileform.FileName)
+                End If
+                Dim result As MsgBoxResult
+                result = MessageBox.Show("Datei wurde erstellt! Wollen Sie diese nun öffnen?", "Erfolgsmeldung:", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                If result = MsgBoxResult.Yes Then
+                    Process.Start(fileform.FileName)
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Export:")
+            End Try
         End If
         Me.Cursor = Cursors.Default
     End Sub
@@ -291,6 +299,7 @@ Public Class frmNachverfolgung
                     App.Range("A2").Offset(row_i).Resize(1, col_i).Value = dt.Rows(row_i).ItemArray
                 Next
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler beim Export nach Excel:")
             Finally
                 ' Screen updating is switched back on even when copying fails part way.
                 App.ScreenUpdating = True
@@ -305,6 +314,8 @@ Public Class frmNachverfolgung
 
         ' Verweise löschen
         App = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     Private Sub ToolStripButton12_Click(sender As Object, e As EventArgs) Handles ToolStripButton12.Click
