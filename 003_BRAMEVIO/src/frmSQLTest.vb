@@ -51,13 +51,17 @@ Public Class frmSQLTest
 
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "GetDataFromMSSQL - Fehler bei Verbindung zur Datenbank aufbauen:")
+                Cursor = [Default]
                 Exit Sub
             End Try
 
             Dim ds2 = New DataSet()
             Dim adapter2 = New SqlDataAdapter(vSQL, sqlConn)
-            adapter2.Fill(ds2)
-            sqlConn.Close()
+            Try
+                adapter2.Fill(ds2)
+            Finally
+                sqlConn.Close()
+            End Try
             ' Only the first result set is shown. A query that returns no rows set makes Tables(0)
             ' throw, which the outer handler reports.
             BindingSource1.DataSource = ds2.Tables(0)
