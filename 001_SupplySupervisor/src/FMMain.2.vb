@@ -209,6 +209,7 @@ Partial Public Class FMMain
             Dim sCN As New SqlClient.SqlConnection(strConn.ConnectionString)
             Me.Cursor = Cursors.WaitCursor
             sCN.Open()
+            sCN.Dispose()
             ' Open throws on failure, so the Catch also has to restore the cursor.
             Me.Cursor = Cursors.Default
 
