@@ -11,7 +11,7 @@ Partial Public Class FMMain
     ''' adapters hold at this point, not My.Settings.ConfigConnectionString. They are also outside
     ''' the Try below, so its message box does not report their failures.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FMMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Hinzugefügt, um Daten in die Tabelle "MyDataset.VWGERAET_ORDER" zu laden. Sie können diese bei Bedarf verschieben oder entfernen.
         Me.VWGERAET_ORDERTableAdapter.Fill(Me.MyDataset.VWGERAET_ORDER)
 
@@ -45,7 +45,7 @@ Partial Public Class FMMain
 
             'Layout der Datagrids laden:
             VWSUPPLIES_DG.LoadLayout(Application.StartupPath.ToString & "\VWSUPPLIES_DG.xml")
-            ' These files are written by SaveLayout in Form1_FormClosing. The file names in both
+            ' These files are written by SaveLayout in FMMain_FormClosing. The file names in both
             ' places must stay the same.
             VWGERAET_ORDERDG.LoadLayout(Application.StartupPath.ToString & "\VWGERAET_ORDERDG.xml")
 
@@ -159,13 +159,13 @@ Partial Public Class FMMain
 
     End Sub
 
-    Private Sub Form1_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub FMMain_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         'Variablen des Formstatus übergeben:
         FormLoaded = True
 
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FMMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             ' The cursor is not reset here.
             Me.Cursor = Cursors.WaitCursor

@@ -47,7 +47,7 @@ Partial Public Class FMMain
     End Sub
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FMMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ClassLogger.Init("", "BRAMEVIO")
             tscmbaktiv.SelectedIndex = 0
@@ -68,7 +68,7 @@ Partial Public Class FMMain
             StatusUser.Text = Environment.UserName
 
 
-            ' Without a saved string the adapters are not rewired. Form1_Shown then sends the user
+            ' Without a saved string the adapters are not rewired. FMMain_Shown then sends the user
             ' to the connection settings.
             If My.Settings.ConfigConnectionString <> String.Empty Then
                 CS_uebergeben()
@@ -238,7 +238,7 @@ Partial Public Class FMMain
 #End Region
 
 
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FMMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             ' The cursor is not reset afterwards because the form is closing anyway.
             Me.Cursor = Cursors.WaitCursor
@@ -315,7 +315,7 @@ Partial Public Class FMMain
 
     End Sub
 
-    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub FMMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' This is set before any refresh, so the calls below and later selection events may query
         ' the database.
         FormLoaded = True
@@ -582,7 +582,7 @@ Partial Public Class FMMain
         Try
 
 
-            ' FormLoaded becomes True only in Form1_Shown. Selection events raised while the form
+            ' FormLoaded becomes True only in FMMain_Shown. Selection events raised while the form
             ' is still loading therefore trigger no database query.
             If FormLoaded = True Then
 
@@ -595,7 +595,7 @@ Partial Public Class FMMain
                     Me.Cursor = Cursors.WaitCursor
 
                     Dim aktiv As Boolean
-                    ' Index 0 of tscmbaktiv is the active filter, and Form1_Load preselects it.
+                    ' Index 0 of tscmbaktiv is the active filter, and FMMain_Load preselects it.
                     If tscmbaktiv.SelectedIndex = 0 Then
                         aktiv = True
                     Else

@@ -183,7 +183,7 @@ Partial Public Class FMMain
         End Try
     End Sub
 
-    Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs) Handles tsbSetBest_gesendet.Click
+    Private Sub tsbSetBest_gesendet_Click(sender As Object, e As EventArgs) Handles tsbSetBest_gesendet.Click
 
 
         If VWSUPPLIES_2_ORDERBindingSource.Count > 0 Then

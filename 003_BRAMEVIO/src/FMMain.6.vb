@@ -597,7 +597,7 @@ Partial Public Class FMMain
 
     End Sub
 
-    Private Sub ToolStripButton10_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton10.Click
+    Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs) Handles ToolStripButton10.Click
         Dim frm As New frmServiceImportLog
         frm.ShowDialog()
     End Sub

@@ -251,7 +251,7 @@ Partial Public Class FMMain
         Process.Start(Application.UserAppDataPath)
     End Sub
 
-    Private Sub ToolStripButton38_Click(sender As Object, e As EventArgs) Handles tsbtnSet2BestelltManually.Click
+    Private Sub tsbtnSet2BestelltManually_Click(sender As Object, e As EventArgs) Handles tsbtnSet2BestelltManually.Click
         ' MessageBox.Show returns a DialogResult, which is compared here with MsgBoxResult. Both
         ' enums give No the value 7 and Yes the value 6, so the comparison holds.
         Dim res As MsgBoxResult = MessageBox.Show("Wirklich manuell auf BESTELLT setzen?", "Bestätigung::", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -390,7 +390,7 @@ Partial Public Class FMMain
 
     End Sub
 
-    Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles tsbtnManaulOrders.Click
+    Private Sub tsbtnManaulOrders_Click(sender As Object, e As EventArgs) Handles tsbtnManaulOrders.Click
         Load_Bestellungen_Manuell()
     End Sub
 

@@ -64,7 +64,7 @@ Partial Public Class FMMain
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub ToolStripButton38_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton38.Click
+    Private Sub ToolStripButton38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton38.Click
         ' Toggle the tracking panel; its data is loaded once the panel is shown.
         If Not SPCOrder.Panel2Collapsed Then
             SPCOrder.Panel2Collapsed = True

@@ -175,7 +175,7 @@ Partial Public Class frmImport_Report
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExcel_Geraetemeldung.Click
+    Private Sub tsbExcel_Geraetemeldung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExcel_Geraetemeldung.Click
         Try
             Cursor = Cursors.WaitCursor
             XLS_Mit_Filter(Me.DS_Reporting, "VWGERAET_MELDUNG_FEHLT", "Gerätemeldung fehlt")
