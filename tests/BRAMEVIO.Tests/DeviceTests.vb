@@ -1,12 +1,12 @@
 Imports System.Drawing
 Imports BRAMEVIO
 
-''' <summary>The devices of a client (J8), the current supplies of a device (J9) and the supplies overview (J10).</summary>
+''' <summary>The devices of a client, the current supplies of a device and the supplies overview.</summary>
 <Collection("UI")>
 Public Class DeviceTests
 
     <Fact>
-    Public Sub J8_devices_of_a_client_active_or_not_focus_loads_supplies_and_change_log_on_hold_and_tracking()
+    Public Sub Devices_of_a_client_active_or_not_focus_loads_supplies_and_change_log_on_hold_and_tracking()
         Dim g = NeuesGeraet()
         Dim zweites = NeuesGeraetZu(g, "SN" & Uid(), True)
         Dim inaktiv = NeuesGeraetZu(g, "SN" & Uid(), False)
@@ -69,7 +69,7 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub J9_supply_of_a_device_shows_history_and_marker_is_put_on_hold_and_set_to_ordered()
+    Public Sub Supply_of_a_device_shows_history_and_marker_is_put_on_hold_and_set_to_ordered()
         Dim g = NeuesGeraet()
         Dim toner = NeuerSupply(g, "Toner", 50, 1)
         Dim trommel = NeuerSupply(g, "Trommel", 10, 2)
@@ -108,7 +108,7 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
-    Public Sub J10_supplies_overview_with_status_filter_and_a_threshold_edited_in_the_grid()
+    Public Sub Supplies_overview_with_status_filter_and_a_threshold_edited_in_the_grid()
         Dim g = NeuesGeraet()
         Dim ok = NeuerSupply(g, "Toner", 50, 1)
         Dim leer = NeuerSupply(g, "Trommel", 10, 2)

@@ -2,7 +2,7 @@ Imports System.IO
 Imports BRAMEVIO
 Imports NPOI.SS.UserModel
 
-''' <summary>The main window's Excel exports (J16) and the store tracking report with its export (J17).</summary>
+''' <summary>The main window's Excel exports and the store tracking report with its export.</summary>
 <Collection("UI")>
 Public Class ExportTests
 
@@ -13,7 +13,7 @@ Public Class ExportTests
     End Function
 
     <Fact>
-    Public Sub J16_each_grid_export_writes_the_xls_or_xlsx_file_chosen()
+    Public Sub Each_grid_export_writes_the_xls_or_xlsx_file_chosen()
         Dim g = NeuesGeraet()
         Dim supply = NeuerSupply(g, "Toner " & g.U, 10, 2)
         Sql("UPDATE TBSUPPLIES SET STATUS_ID = 10, GEAENDERTWER = 'test' WHERE GUID = @p0", supply)
@@ -51,7 +51,7 @@ Public Class ExportTests
     End Sub
 
     <Fact>
-    Public Sub J17_store_tracking_by_store_and_dates_and_its_export_to_Excel()
+    Public Sub Store_tracking_by_store_and_dates_and_its_export_to_Excel()
         Dim g = NeuesGeraet()
         For Each report In {(40, 500), (10, 1000), (2, 1500)}
             Sql("INSERT INTO TBGERAETE_VERFOLGUNG (GERAETE_ID, BEZEICHNUNG, SERIENNR, MARKT, PAGE_COUNT, MELDEDATUM, A4MONOTotalImpressions) " &

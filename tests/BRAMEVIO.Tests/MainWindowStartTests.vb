@@ -1,7 +1,7 @@
 Imports System.IO
 Imports BRAMEVIO
 
-''' <summary>J1: start and shutdown of the main window, status bar, layouts kept across a restart.</summary>
+''' <summary>The start and shutdown of the main window, status bar, layouts kept across a restart.</summary>
 <Collection("UI")>
 Public Class MainWindowStartTests
 

@@ -2,9 +2,8 @@ Imports System.IO
 Imports BRAMEVIO
 
 ''' <summary>
-''' The master data of the main window: database connection (J2), import folders and the configuration
-''' record (J3), status list (J4), clients (J5), supply types (J18), model/supply assignment (J19),
-''' contracts and product list (J20).
+''' The master data of the main window: database connection, import folders and the configuration
+''' record, status list, clients, supply types, model/supply assignment, contracts and product list.
 ''' </summary>
 <Collection("UI")>
 Public Class MasterDataTests
@@ -27,7 +26,7 @@ Public Class MasterDataTests
     End Function
 
     <Fact>
-    Public Sub J2_database_list_comes_from_sp_databases_and_the_connection_is_saved_for_the_next_start()
+    Public Sub Database_list_comes_from_sp_databases_and_the_connection_is_saved_for_the_next_start()
         NewClient()
         Dim cs = "Server=127.0.0.1," & Port & ";Database=MC2_SUPPLYWATCH;User Id=sa;Password=standin;"
         Using w = MainWindow.Open("")
@@ -69,7 +68,7 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
-    Public Sub J3_empty_import_folders_are_asked_for_at_start_and_saved()
+    Public Sub Empty_import_folders_are_asked_for_at_start_and_saved()
         Sql("UPDATE TBKONFIGURATION SET IMPORT_XML = '', IMPORT_XMLARCHIV = '', IMPORT_BESTELLUNGEN = ''")
         Dim folder = NewFolder()
         Using w = MainWindow.Open(answer:=DialogResult.OK, path:=folder)
@@ -84,7 +83,7 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
-    Public Sub J3_folder_buttons_save_the_choice_and_a_cancelled_choice_changes_nothing()
+    Public Sub Folder_buttons_save_the_choice_and_a_cancelled_choice_changes_nothing()
         Using w = MainWindow.Open()
             w.Form.TCMain.SelectedIndex = 1
             w.Form.TabControlEinstellungen.SelectedIndex = 0
@@ -115,7 +114,7 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
-    Public Sub J4_status_list_is_refreshed_and_a_changed_status_saved()
+    Public Sub Status_list_is_refreshed_and_a_changed_status_saved()
         Using w = MainWindow.Open()
             w.Form.TCMain.SelectedIndex = 1
             w.Form.TabControlEinstellungen.SelectedIndex = 0
@@ -143,7 +142,7 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
-    Public Sub J5_clients_are_listed_a_client_selected_and_a_new_client_saved()
+    Public Sub Clients_are_listed_a_client_selected_and_a_new_client_saved()
         Dim name = NewClient()
         Using w = MainWindow.Open()
             Dim items = w.Form.cmbMandanten.Items.Cast(Of Object).Select(Function(i) CStr(i)).ToList()
@@ -176,7 +175,7 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
-    Public Sub J18_supply_types_are_refreshed_added_and_saved()
+    Public Sub Supply_types_are_refreshed_added_and_saved()
         Using w = MainWindow.Open()
             w.Form.TCMain.SelectedIndex = 1
             w.Form.TabControlEinstellungen.SelectedIndex = 0
@@ -203,7 +202,7 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
-    Public Sub J19_model_supply_assignment_is_added_its_threshold_changed_and_deleted()
+    Public Sub Model_supply_assignment_is_added_its_threshold_changed_and_deleted()
         Dim model = "Modell " & Uid()
         Sql("INSERT INTO TBGERAET (BEZEICHNUNG, SERIENNR, MARKT) VALUES (@p0, @p1, 'Markt 1')", model, "S" & Uid())
         Dim supply = "Toner " & Uid()
@@ -250,7 +249,7 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
-    Public Sub J20_contracts_and_the_product_list_are_refreshed()
+    Public Sub Contracts_and_the_product_list_are_refreshed()
         Dim contract = "V" & Uid()
         Dim contractId = NewId("INSERT INTO TBVERTRAEGE (VERTRAGSNR, ERFASSTWER) VALUES (@p0, 'TEST')", contract)
         Dim serial = "SN" & Uid()

@@ -1,8 +1,8 @@
 Imports BRAMEVIO
 
 ''' <summary>
-''' Orders in the main window: supplies to order (J11), the order report (J12), orders sent (J13) and the
-''' orders overview (J14). The database's triggers keep the to-order list and the sent orders.
+''' Orders in the main window: supplies to order, the order report, orders sent and the orders overview.
+''' The database's triggers keep the to-order list and the sent orders.
 ''' </summary>
 <Collection("UI")>
 Public Class OrderTests
@@ -32,7 +32,7 @@ Public Class OrderTests
     End Function
 
     <Fact>
-    Public Sub J11_supplies_to_order_selected_sent_ordered_deleted_and_tracked()
+    Public Sub Supplies_to_order_selected_sent_ordered_deleted_and_tracked()
         Dim g = NeuesGeraet()
         Dim zweites As New Geraet With {.Id = NeuesGeraetZu(g, "SN" & Uid(), True)}
         Dim toner = NeuerSupply(g, "Toner", 10, 2)
@@ -107,7 +107,7 @@ Public Class OrderTests
     End Sub
 
     <Fact>
-    Public Sub J12_order_report_shows_the_supplies_to_order_of_the_client()
+    Public Sub Order_report_shows_the_supplies_to_order_of_the_client()
         Dim g = NeuesGeraet()
         NeuerSupply(g, "Toner", 10, 2)
         NeuerSupply(g, "Trommel", 10, 2)
@@ -132,7 +132,7 @@ Public Class OrderTests
     End Sub
 
     <Fact>
-    Public Sub J13_orders_sent_are_refreshed_undone_and_set_to_ordered()
+    Public Sub Orders_sent_are_refreshed_undone_and_set_to_ordered()
         Dim g = NeuesGeraet()
         Dim a = Gesendet(g, "Toner")
         Dim b = Gesendet(g, "Trommel")
@@ -194,7 +194,7 @@ Public Class OrderTests
     End Sub
 
     <Fact>
-    Public Sub J14_orders_overview_by_client_store_and_date_and_an_order_number_edited()
+    Public Sub Orders_overview_by_client_store_and_date_and_an_order_number_edited()
         Dim g = NeuesGeraet()
         Dim heute = Gesendet(g, "Toner")
         Dim alt = Gesendet(g, "Trommel")

@@ -1,11 +1,11 @@
 Imports BRAMEVIO
 
-''' <summary>The windows the main window opens from its tool bar (J21): the results report and today's import log.</summary>
+''' <summary>The windows the main window opens from its tool bar: the results report and today's import log.</summary>
 <Collection("UI")>
 Public Class ToolWindowTests
 
     <Fact>
-    Public Sub J21_results_report_and_service_import_log_open_from_the_main_window()
+    Public Sub Results_report_and_service_import_log_open_from_the_main_window()
         Dim vertrag = "V" & Uid()
         Sql("INSERT INTO TBVERTRAG_NOTEXIST (VERTRAGSNR, MARKT, DATEINAME) VALUES (@p0, 'Markt 1', 'report.xml')", vertrag)
         Sql("INSERT INTO TBSERVICE_IMP_LOG (VERTRAG, MELDEDATUM, IMPORT_STATE, DATEI) VALUES (@p0, @p1, 'OK', 'report.xml')", vertrag, Today.ToString("dd.MM.yyyy"))
