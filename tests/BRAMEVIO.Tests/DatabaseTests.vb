@@ -46,7 +46,7 @@ Public Class DatabaseTests
     <Fact>
     Public Sub Execute_non_Query_changes_the_row_and_returns_False_on_a_bad_statement()
         Dim guid = NewOrder()
-        ' FMMain.3's order-number update, values quoted as it quotes them
+        ' the order import's order-number update (FMMain.ImportRuns), values quoted as it quotes them
         Dim bestellNr = "2014\0815 O'Neil", datei = "Bestätigung 0815.pdf"
         Dim sql = String.Format("UPDATE TBSUPPLY_BESTELLUNG SET BESTELLNR = '{0}', FILE_ORDER_CONFIRM = '{1}' WHERE GUID = {2}", bestellNr.Replace("'", "''"), datei.Replace("'", "''"), guid)
         Assert.True(ClassDatabase.Execute_non_Query(sql, True))
@@ -67,7 +67,7 @@ Public Class DatabaseTests
         Dim supplyId = New Random().Next(100000, 900000)
         NewOrder(supplyId)
         Dim last = NewOrder(supplyId)
-        ' the order import's query (FMMain.3)
+        ' the order import's query (FMMain.ImportRuns)
         Dim sql = "SELECT ISNULL(MAX(GUID), 0) FROM TBSUPPLY_BESTELLUNG WHERE (SUPPLY_ID = {0})"
         Assert.Equal(CObj(last), ClassDatabase.Execute_Scalar(String.Format(sql, supplyId)))
         Assert.Equal(CObj(0), ClassDatabase.Execute_Scalar(String.Format(sql, supplyId + 1)))
@@ -77,13 +77,13 @@ Public Class DatabaseTests
     <Fact>
     Public Sub FMMain_order_status_updates_set_the_order_time_to_now()
         Dim guid = NewOrder()
-        ' FMMain.5: order sent manually
+        ' FMMain.OrdersAndExports: order sent manually
         Assert.True(ClassDatabase.Execute_non_Query(String.Format("UPDATE TBSUPPLY_BESTELLUNG SET BESTELLT_WANN = GETDATE(), MARKER = 'STATUS GESENDET MANUELL', MANUELL_BESTELLT = 1 WHERE (GUID ={0})", guid), True))
         Dim row = Order(guid)
         Assert.InRange(CDate(row("BESTELLT_WANN")), Date.Now.AddMinutes(-2), Date.Now.AddMinutes(2))
         Assert.Equal("STATUS GESENDET MANUELL", row("MARKER"))
         Assert.Equal(True, row("MANUELL_BESTELLT"))
-        ' FMMain.7: sending undone, then set to ordered by hand
+        ' FMMain.SentOrdersAndGridLayouts: sending undone, then set to ordered by hand
         Assert.True(ClassDatabase.Execute_non_Query(String.Format("UPDATE TBSUPPLY_BESTELLUNG SET MARKER = 'Rückgängig Bestellung gesendet',MANUELL_BESTELLT = 0 WHERE GUID = {0}", guid), True))
         Assert.Equal("Rückgängig Bestellung gesendet", Order(guid)("MARKER"))
         Assert.True(ClassDatabase.Execute_non_Query("UPDATE TBSUPPLY_BESTELLUNG SET BESTELLT_WANN = '2014-12-24' WHERE GUID = " & guid))

@@ -1,4 +1,0 @@
-Partial Class frmImport_Report
-    Inherits System.Windows.Forms.Form
-
-End Class
