@@ -275,7 +275,7 @@ Partial Public Class FMMain
             ' Only columns with a saved entry are restored. A grid with more columns than the
             ' saved layout keeps the current layout of the extra columns.
             For i = 0 To Math.Min(_Datagrid.Columns.Count, layout_columns.Length - 1) - 1
-                Dim layout_columnprops() As String = layout_columns(i).Split(CType("/", Char))
+                Dim layout_columnprops() As String = layout_columns(i).Split("/"c)
                 _Datagrid.Columns(i).DisplayIndex = CType(layout_columnprops(0), Int32)
                 _Datagrid.Columns(i).Width = CType(layout_columnprops(1), Int32)
             Next
