@@ -1,7 +1,7 @@
 Imports System.IO
 Imports BRAMEVIO
 
-''' <summary>J1: start and shutdown of the main window, status bar, layouts kept across a restart.</summary>
+''' <summary>The start and shutdown of the main window, status bar, layouts kept across a restart.</summary>
 <Collection("UI")>
 Public Class MainWindowStartTests
 
@@ -23,6 +23,13 @@ Public Class MainWindowStartTests
 
         Using w = MainWindow.Open()
             Assert.Equal(123, w.Form.TBSTATUSDataGridView.Columns(1).Width)
+            Assert.Equal(111, w.Form.colBEZEICHNUNG.Width)
+        End Using
+
+        ' a layout saved when the grid had fewer columns: the columns it names are restored, and so are the later grids
+        BRAMEVIO.My.MySettings.Default.TBSTATUSDataGridView = "0/77$"
+        Using w = MainWindow.Open()
+            Assert.Equal(77, w.Form.TBSTATUSDataGridView.Columns(0).Width)
             Assert.Equal(111, w.Form.colBEZEICHNUNG.Width)
         End Using
     End Sub

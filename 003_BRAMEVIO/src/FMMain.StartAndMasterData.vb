@@ -47,7 +47,7 @@ Partial Public Class FMMain
     End Sub
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FMMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ClassLogger.Init("", "BRAMEVIO")
             tscmbaktiv.SelectedIndex = 0
@@ -68,7 +68,7 @@ Partial Public Class FMMain
             StatusUser.Text = Environment.UserName
 
 
-            ' Without a saved string the adapters are not rewired. Form1_Shown then sends the user
+            ' Without a saved string the adapters are not rewired. FMMain_Shown then sends the user
             ' to the connection settings.
             If My.Settings.ConfigConnectionString <> String.Empty Then
                 CS_uebergeben()
@@ -179,9 +179,9 @@ Partial Public Class FMMain
 
             Try
                 ' The archive folder for orders is created beside the configured order folder
-                ' whenever the configuration is loaded.
+                ' whenever the configuration is loaded and an order folder is set.
                 Dim tmpDirInfo As New DirectoryInfo(pathBestellungen + "\Archiv")
-                If tmpDirInfo.Exists = False Then
+                If pathBestellungen <> String.Empty AndAlso tmpDirInfo.Exists = False Then
                     Directory.CreateDirectory(pathBestellungen + "\Archiv")
                 End If
             Catch a As Exception
@@ -238,7 +238,7 @@ Partial Public Class FMMain
 #End Region
 
 
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FMMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             ' The cursor is not reset afterwards because the form is closing anyway.
             Me.Cursor = Cursors.WaitCursor
@@ -272,10 +272,10 @@ Partial Public Class FMMain
 
             Dim layout_columns() As String = My.Settings.Item(_settings_String).Split("$"c)
 
-            ' The saved string must hold at least one entry per current column. A grid with more
-            ' columns than the saved layout makes layout_columns(i) run past the end.
-            For i = 0 To _Datagrid.Columns.Count - 1
-                Dim layout_columnprops() As String = layout_columns(i).Split(CType("/", Char))
+            ' Only columns with a saved entry are restored. A grid with more columns than the
+            ' saved layout keeps the current layout of the extra columns.
+            For i = 0 To Math.Min(_Datagrid.Columns.Count, layout_columns.Length - 1) - 1
+                Dim layout_columnprops() As String = layout_columns(i).Split("/"c)
                 _Datagrid.Columns(i).DisplayIndex = CType(layout_columnprops(0), Int32)
                 _Datagrid.Columns(i).Width = CType(layout_columnprops(1), Int32)
             Next
@@ -315,7 +315,7 @@ Partial Public Class FMMain
 
     End Sub
 
-    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub FMMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' This is set before any refresh, so the calls below and later selection events may query
         ' the database.
         FormLoaded = True
@@ -368,6 +368,7 @@ Partial Public Class FMMain
             Dim sqlCon As New SqlConnection(cs)
             Me.Cursor = Cursors.WaitCursor
             sqlCon.Open()
+            sqlCon.Dispose()
             Me.Cursor = Cursors.Default
 
             Dim tmpresult As MsgBoxResult
@@ -581,7 +582,7 @@ Partial Public Class FMMain
         Try
 
 
-            ' FormLoaded becomes True only in Form1_Shown. Selection events raised while the form
+            ' FormLoaded becomes True only in FMMain_Shown. Selection events raised while the form
             ' is still loading therefore trigger no database query.
             If FormLoaded = True Then
 
@@ -594,7 +595,7 @@ Partial Public Class FMMain
                     Me.Cursor = Cursors.WaitCursor
 
                     Dim aktiv As Boolean
-                    ' Index 0 of tscmbaktiv is the active filter, and Form1_Load preselects it.
+                    ' Index 0 of tscmbaktiv is the active filter, and FMMain_Load preselects it.
                     If tscmbaktiv.SelectedIndex = 0 Then
                         aktiv = True
                     Else
