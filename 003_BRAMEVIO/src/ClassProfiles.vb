@@ -22,6 +22,8 @@ Public Class ClassBWProfileExport
 
             Return True
         Catch ex As Exception
+            ' Only a missing file is created empty; an existing one that cannot be read stays as it is.
+            If System.IO.File.Exists(xmlConfigFile) Then Return False
             Try
                 Dim xmlWriter As New System.IO.StreamWriter(xmlConfigFile) 'oeffnet die Datei xmlConfigFile
                 xmlWriter.WriteLine("<?xml version=""1.0"" encoding=""ISO-8859-1"" standalone=""yes""?>") ' Kopfzeile Element-Editor
@@ -338,6 +340,18 @@ Public Class ClassBWProfilExport
                     _originalSQLAnweisung = _SQLAnweisung
                     _originaldays = _days
                     _originalemailbest = _emailbest
+                    _originalFormat = _Format
+                    _originalPath = _Path
+                    _originalEmail = _Email
+                    _originalEmailto = _Emailto
+                    _originalEmailBetreff = _EmailBetreff
+                    _originalEmailBody = _EmailBody
+                    _originalemailfrom = _emailfrom
+                    _originalEmailAbsender = _EmailAbsender
+                    _originalemailsmtp = _emailsmtp
+                    _originalemailuser = _emailuser
+                    _originalemailPW = _emailPW
+                    _originallastExport = _lastExport
 
                     xmlElement.Attributes("profilname").Value = _profilname
                     xmlElement.Attributes("sqlanweisung").Value = _SQLAnweisung

@@ -157,6 +157,7 @@ Partial Public Class FMMain
         For Each File As IO.FileInfo In CleanGAF.GetFiles
             If File.Name.EndsWith(".xls") Then
                 Dim DS As New DataSet
+                Dim Bestellungen_vorher As Integer = Anzahl_Bestellungen
                 Anzahl_Dateien += 1
                 ' p is cumulative over the run. It stays within Maximum only if the folder still
                 ' holds the files counted before the worker started.
@@ -235,9 +236,9 @@ Partial Public Class FMMain
                                         If CStr(IsbeMcData) <> "Gerätebezeichnung" Then
                                             PA_Nr = Row.Item(startrowFound)
                                             Serial = Row.Item(startrowFound + 1)
-                                            S_Name = Row.Item(startrowFound + 3)
+                                            S_Name = Row.Item(startrowFound + 3).ToString
                                             OrderID = RTrim(LTrim(Row.Item(startrowFound + 4)))
-                                            Anzahl = Row.Item(startrowFound + 5)
+                                            Anzahl = Row.Item(startrowFound + 5).ToString
                                             ' All whitespace is removed, including line breaks
                                             ' inside the cell, so "PA 12\n3" becomes "PA123".
                                             Device = RTrim(LTrim(Row.Item(startrowFound + 9).ToString)).ToString.Replace(" ", "")
@@ -324,9 +325,8 @@ Partial Public Class FMMain
                 Gesamtfiles -= 1
                 bwBestellungen_verarbeiten.ReportProgress(p)
 
-                ' Anzahl_Bestellungen counts across all files of the run, so once one update has
-                ' succeeded, every later file is moved as well.
-                If Anzahl_Bestellungen > 0 Then
+                ' Only a file that updated at least one order is moved.
+                If Anzahl_Bestellungen > Bestellungen_vorher Then
                     MoveFile(File.FullName, File.Name, pathBestellungen, pathBestellungen, False)
                 End If
             End If
@@ -480,6 +480,7 @@ Partial Public Class FMMain
         If e.Cancelled = True Then
             MsgBox("Der Importvorgang wurde abgebrochen.", MsgBoxStyle.Information, "Vorgang abgebrochen")
         ElseIf e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical, "Fehler bei bwBestellungen_verarbeiten:")
 
         Else
 

@@ -35,8 +35,9 @@ Public Class MainWindowStartTests
     End Sub
 
     <Fact>
-    Public Sub Start_without_connection_string_sends_the_user_to_the_connection_settings()
-        Using w = MainWindow.Open("")
+    Public Sub First_start_without_a_saved_connection_sends_the_user_to_the_connection_settings()
+        ' the compiled default of ConfigConnectionString, as on a machine where nothing was saved yet
+        Using w = MainWindow.Open(CStr(BRAMEVIO.My.MySettings.Default.Properties("ConfigConnectionString").DefaultValue))
             Assert.Contains("Bitte konfigurieren Sie die Datenbankverbindung!", MessageBoxes.Texts)
             Assert.Equal(1, w.Form.TCMain.SelectedIndex)
             Assert.Equal(1, w.Form.TabControlEinstellungen.SelectedIndex)

@@ -24,6 +24,13 @@ Public Class ProfileStoreTests
         Assert.Equal("01.01.1990", profil.lastExport)
         Assert.True(ClassBWProfileExport.Exists(name))
 
+        ' a saved edit becomes the profile's original values
+        profil.Format = "XLS" : profil.Path = "/var/tmp"
+        Assert.True(profil.Save(False))
+        Assert.False(profil.HasChanges)
+        profil.SetBackToOriginal()
+        Assert.Equal("XLS", profil.Format) : Assert.Equal("/var/tmp", profil.Path)
+
         Assert.True(ClassBWProfileExport.DeleteProfil(name))
         Assert.False(ClassBWProfileExport.Exists(name))
         Assert.DoesNotContain(name, File.ReadAllText(xmlFile))
@@ -31,12 +38,17 @@ Public Class ProfileStoreTests
     End Sub
 
     <Fact>
-    Public Sub Unreadable_store_is_replaced_by_an_empty_one()
+    Public Sub Missing_store_is_created_empty_and_an_unreadable_one_is_kept()
         ClassBWProfileExport.Init()
         Dim xmlFile = ClassBWProfileExport.xmlConfigFile
+        File.Delete(xmlFile)
+        ClassBWProfileExport.LoadFromXmlFile()
+        Assert.Contains("<Profile>", File.ReadAllText(xmlFile))
+
         File.WriteAllText(xmlFile, "kein xml")
         ClassBWProfileExport.LoadFromXmlFile()
         Assert.Equal(0, ClassBWProfileExport.Count)
-        Assert.Contains("<Profile>", File.ReadAllText(xmlFile))
+        Assert.Equal("kein xml", File.ReadAllText(xmlFile))
+        File.Delete(xmlFile)
     End Sub
 End Class
